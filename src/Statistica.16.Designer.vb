@@ -750,4 +750,176 @@ Partial Public Class Statistica
         End Property
     End Class
     
+    Public Delegate Sub MudaPerRepartoRowChangeEventHandler(ByVal sender As Object, ByVal e As MudaPerRepartoRowChangeEvent)
+    
+    Public Delegate Sub MudaPerOperatoreRowChangeEventHandler(ByVal sender As Object, ByVal e As MudaPerOperatoreRowChangeEvent)
+    
+    Public Delegate Sub LavoriRowChangeEventHandler(ByVal sender As Object, ByVal e As LavoriRowChangeEvent)
+    
+    Public Delegate Sub DettaglioLavoriRowChangeEventHandler(ByVal sender As Object, ByVal e As DettaglioLavoriRowChangeEvent)
+    
+    Public Delegate Sub LavoriPerRepartoRowChangeEventHandler(ByVal sender As Object, ByVal e As LavoriPerRepartoRowChangeEvent)
+    
+    Public Delegate Sub DettaglioLavoriPerRepartoRowChangeEventHandler(ByVal sender As Object, ByVal e As DettaglioLavoriPerRepartoRowChangeEvent)
+    
+    Public Delegate Sub DettaglioMudaPerRepartoRowChangeEventHandler(ByVal sender As Object, ByVal e As DettaglioMudaPerRepartoRowChangeEvent)
+    
+    Public Delegate Sub DettaglioMudaPerOperatoreRowChangeEventHandler(ByVal sender As Object, ByVal e As DettaglioMudaPerOperatoreRowChangeEvent)
+    
+    Public Delegate Sub LavoriPerOperatoreRowChangeEventHandler(ByVal sender As Object, ByVal e As LavoriPerOperatoreRowChangeEvent)
+    
+    Public Delegate Sub DettaglioLavoriPerOperatoreRowChangeEventHandler(ByVal sender As Object, ByVal e As DettaglioLavoriPerOperatoreRowChangeEvent)
+    
+    Public Delegate Sub MudaCommentoRowChangeEventHandler(ByVal sender As Object, ByVal e As MudaCommentoRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class DettaglioMudaPerRepartoRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As DettaglioMudaPerRepartoRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As DettaglioMudaPerRepartoRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As DettaglioMudaPerRepartoRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class DettaglioMudaPerOperatoreRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As DettaglioMudaPerOperatoreRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As DettaglioMudaPerOperatoreRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As DettaglioMudaPerOperatoreRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class LavoriPerOperatoreRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As LavoriPerOperatoreRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As LavoriPerOperatoreRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As LavoriPerOperatoreRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class DettaglioLavoriPerOperatoreRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As DettaglioLavoriPerOperatoreRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As DettaglioLavoriPerOperatoreRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As DettaglioLavoriPerOperatoreRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class MudaCommentoRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As MudaCommentoRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As MudaCommentoRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As MudaCommentoRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
 End Class

@@ -481,7 +481,7 @@ Public Class LavoroManager
                 ' the three builds must give the same string for the files to land in the same
                 ' folder.
                 Dim cartSoggetto As String = CFGManager.FilesArchPath.Trim & "\" & lavoro.CodiceCliente.Trim & "\" & _
-                    Year(lavoro.DataDocumento).ToString("0000") & Month(lavoro.DataDocumento).ToString("00") & Day(lavoro.DataDocumento).ToString("00") & "_" & _
+                    Year(lavoro.DataDocumento).ToString("0000") & Month(lavoro.DataDocumento).ToString("00") & DateAndTime.Day(lavoro.DataDocumento).ToString("00") & "_" & _
                     lavoro.TipoDocumento.Trim.PadLeft(3, "_").Substring(0, 3) & "_" & lavoro.CodiceDocumento.Trim
                 ' salvaAllegati copies files and writes Allegati rows through its own connections,
                 ' not TransactionSerializable. A later failure rolls back the job and activity
@@ -523,7 +523,7 @@ Public Class LavoroManager
             If cartellaAllegati Is Nothing OrElse cartellaAllegati.Trim = "" Then
                 lavoro = getLavoro(idLavoro, False)
                 cartsogg = CFGManager.FilesArchPath.Trim & "\" & lavoro.CodiceCliente.Trim & "\" & _
-                    Year(lavoro.DataDocumento).ToString("0000") & Month(lavoro.DataDocumento).ToString("00") & Day(lavoro.DataDocumento).ToString("00") & "_" & _
+                    Year(lavoro.DataDocumento).ToString("0000") & Month(lavoro.DataDocumento).ToString("00") & DateAndTime.Day(lavoro.DataDocumento).ToString("00") & "_" & _
                     lavoro.TipoDocumento.Trim.PadLeft(3, "_").Substring(0, 3) & "_" & lavoro.CodiceDocumento.Trim
             End If
             If Directory.Exists(cartsogg) Then
@@ -752,7 +752,7 @@ Public Class LavoroManager
                 ' FilesArchPath, CodiceCliente, TipoDocumento or CodiceDocumento. Stored values
                 ' with surrounding spaces would give a different folder name.
                 cartsogg = CFGManager.FilesArchPath & "\" & lavoro.CodiceCliente & "\" & _
-                     Year(lavoro.DataDocumento).ToString("0000") & Month(lavoro.DataDocumento).ToString("00") & Day(lavoro.DataDocumento).ToString("00") & "_" & _
+                     Year(lavoro.DataDocumento).ToString("0000") & Month(lavoro.DataDocumento).ToString("00") & DateAndTime.Day(lavoro.DataDocumento).ToString("00") & "_" & _
                      lavoro.TipoDocumento.PadLeft(3, "_").Substring(0, 3) & "_" & lavoro.CodiceDocumento
             End If
             ' An attachment in use that already sits in the target folder is only written to the

@@ -173,7 +173,7 @@ Namespace fendalia.common
             Next
             If cleanAttivita.Length > 0 Then cleanAttivita = cleanAttivita.Substring(0, cleanAttivita.Length - 1)
 
-            Using cnn As SqlConnection = getNewOpenConnection()
+            Using cnn As SqlConnection = SQLDatabase.getNewOpenConnection()
                 cmdNuovo.Connection = cnn
                 cmdNuovo.Parameters("@Nome").Value = Nome
                 cmdNuovo.Parameters("@Password").Value = cleanPassword
@@ -193,7 +193,7 @@ Namespace fendalia.common
         End Sub
 
         Public Sub Cancella(ByVal Nome As String)
-            Using cnn As SqlConnection = getNewOpenConnection()
+            Using cnn As SqlConnection = SQLDatabase.getNewOpenConnection()
                 cmdCancella.Connection = cnn
                 cmdCancella.Parameters("@Nome").Value = Nome
                 cmdCancella.ExecuteNonQuery()
@@ -210,7 +210,7 @@ Namespace fendalia.common
             Next
             If cleanAttivita.Length > 0 Then cleanAttivita = cleanAttivita.Substring(0, cleanAttivita.Length - 1)
 
-            Using cnn As SqlConnection = getNewOpenConnection()
+            Using cnn As SqlConnection = SQLDatabase.getNewOpenConnection()
                 cmdAggiorna.Connection = cnn
                 cmdAggiorna.Parameters("@Nome").Value = NuovoNome
                 cmdAggiorna.Parameters("@Descrizione").Value = NuovaDescrizione

@@ -85,9 +85,9 @@ Namespace fendalia.common
         End Sub
 
         Public Sub nuovo(ByVal DesVar As DesVar)
-            Using accettaTransazionePerCancellare As New System.Transactions.TransactionScope(Transactions.TransactionScopeOption.Required, objTO)
+            Using accettaTransazionePerCancellare As New System.Transactions.TransactionScope(Transactions.TransactionScopeOption.Required, SQLDatabase.objTO)
                 Try
-                    Using cnn As SqlConnection = getNewOpenConnection()
+                    Using cnn As SqlConnection = SQLDatabase.getNewOpenConnection()
                         cmdAggiorna.Connection = cnn
                         cmdAggiorna.Parameters("@Descrizione").Value = DesVar.Descrizione
                         cmdAggiorna.Parameters("@UserMod").Value = frmMain.UtenteCorrente.Nome
@@ -128,7 +128,7 @@ Namespace fendalia.common
             Dim r As SqlDataReader = Nothing
             Dim Vars As New List(Of DesVar)
             Try
-                Using cnn As SqlConnection = getNewOpenConnection()
+                Using cnn As SqlConnection = SQLDatabase.getNewOpenConnection()
                     cmdLeggi.Connection = cnn
                     cmdLeggi.Parameters("@Chiave").Value = Chiave
                     r = cmdLeggi.ExecuteReader
