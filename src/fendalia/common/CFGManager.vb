@@ -36,6 +36,8 @@ Public Class CFGManager
     Private Shared mExportDettaglioStatistica As Boolean
     Private Shared mMesiArchivioMuda As Integer
     Private Shared mMarginiEtichetta As String
+    Private Shared mcheckRisorsePlanning As Boolean
+    Private Shared mcheckSingolaAttivitaPlanning As Boolean
 
 
 
@@ -348,6 +350,30 @@ Public Class CFGManager
         End Set
     End Property
 
+    Public Shared Property checkRisorsePlanning() As Boolean
+        Get
+            Return mcheckRisorsePlanning
+        End Get
+        Set(ByVal Value As Boolean)
+            Dim cnf As New XMLFileConfig(My.Application.Info.DirectoryPath & "\ConfigurationFiles\Generale.xml")
+            cnf.SetSetting("checkRisorsePlanning", CStr(Value))
+            mcheckRisorsePlanning = Value
+            cnf = Nothing
+        End Set
+    End Property
+
+    Public Shared Property checkSingolaAttivitaPlanning() As Boolean
+        Get
+            Return mcheckSingolaAttivitaPlanning
+        End Get
+        Set(ByVal Value As Boolean)
+            Dim cnf As New XMLFileConfig(My.Application.Info.DirectoryPath & "\ConfigurationFiles\Generale.xml")
+            cnf.SetSetting("checkSingolaAttivitaPlanning", CStr(Value))
+            mcheckSingolaAttivitaPlanning = Value
+            cnf = Nothing
+        End Set
+    End Property
+
     ''' <summary>
     ''' GetSettingDefault supplies the second argument when a key is absent, so a missing or new
     ''' file still yields usable values. Any value present but unparsable makes CBool or CInt throw
@@ -389,6 +415,10 @@ Public Class CFGManager
         ' The default is four values separated by semicolons. The setter stores whatever string it
         ' receives, so any check of the format must be done where it is parsed.
         mMarginiEtichetta = cnf.GetSettingDefault("MarginiEtichetta", "0;0;0;0")
+        mPathExportStatistica = cnf.GetSettingDefault("PathExportStatistica", "")
+        mExportDettaglioStatistica = CBool(cnf.GetSettingDefault("ExportDettaglioStatistica", "False"))
+        mcheckRisorsePlanning = CBool(cnf.GetSettingDefault("checkRisorsePlanning", "False"))
+        mcheckSingolaAttivitaPlanning = CBool(cnf.GetSettingDefault("checkSingolaAttivitaPlanning", "False"))
         cnf = Nothing
     End Sub
 

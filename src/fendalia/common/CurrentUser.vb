@@ -80,6 +80,35 @@ Namespace fendalia.common
             End Get
         End Property
 
+        ''' <summary>
+        ''' The planning resources named after the user: their types and their IDs. Empty for a user with none.
+        ''' </summary>
+        Public ReadOnly Property TipoRisorsePlanning() As List(Of String)
+            Get
+                Return leggiRisorsePlanning("Tipo")
+            End Get
+        End Property
+
+        Public ReadOnly Property IdRisorsePlanning() As List(Of String)
+            Get
+                Return leggiRisorsePlanning("ID")
+            End Get
+        End Property
+
+        Private Function leggiRisorsePlanning(ByVal colonna As String) As List(Of String)
+            Dim lista As New List(Of String)
+            Using cnn As SqlConnection = SQLDatabase.getNewOpenConnection()
+                Dim cmd As New SqlCommand("SELECT [" & colonna & "] FROM Risorse WHERE Nome = @Nome AND Disabilitata = 0", cnn)
+                cmd.Parameters.Add(New SqlParameter("@Nome", SqlDbType.NVarChar, 50)).Value = mNome
+                Using r As SqlDataReader = cmd.ExecuteReader
+                    While r.Read
+                        lista.Add(r(0).ToString)
+                    End While
+                End Using
+            End Using
+            Return lista
+        End Function
+
 #End Region
 
 #Region "Costruttori"
