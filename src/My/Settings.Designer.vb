@@ -65,6 +65,24 @@ Namespace My
                 Return CType(Me("cnnDbImagingpro"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Update")>  _
+        Public ReadOnly Property RemotePath() As String
+            Get
+                Return CType(Me("RemotePath"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>  _
+        Public ReadOnly Property RemoteIPPing() As String
+            Get
+                Return CType(Me("RemoteIPPing"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

@@ -63,6 +63,13 @@ Namespace My.Resources
             End Get
         End Property
         
+        Friend ReadOnly Property attrezzi() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("attrezzi", resourceCulture)
+                Return CType(obj, System.Drawing.Bitmap)
+            End Get
+        End Property
+        
         Friend ReadOnly Property barcode() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("barcode", resourceCulture)
@@ -276,6 +283,20 @@ Namespace My.Resources
         Friend ReadOnly Property users_32() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("users_32", resourceCulture)
+                Return CType(obj, System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Viaggio_32() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("Viaggio_32", resourceCulture)
+                Return CType(obj, System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property wi0122_32() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("wi0122_32", resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
