@@ -93,6 +93,7 @@ Namespace Janus.Windows.UI.Tab
         Public Event SelectedTabChanged As EventHandler(Of TabEventArgs)
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
             TabPages = New UITabPageCollection(Me)
             Controls.Add(mStrip)
             AddHandler mStrip.PageClicked, Sub(p) SelectedTab = DirectCast(p, UITabPage)
