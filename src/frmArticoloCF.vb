@@ -215,6 +215,15 @@ Public Class frmArticoloCF
         AddHandler comboArticolo.KeyDown, AddressOf comboArticolo_KeyDown
     End Sub
 
+    ' Enter moves on: from the customer to the article, from the article to its barcodes.
+    Private Sub comboCliente_KeyDown(sender As Object, e As KeyEventArgs)
+        If e.KeyCode = Keys.Enter Then comboArticolo.Focus()
+    End Sub
+
+    Private Sub comboArticolo_KeyDown(sender As Object, e As KeyEventArgs)
+        If e.KeyCode = Keys.Enter Then edBarcode.Focus()
+    End Sub
+
     Private Sub comboArticolo_TextChanged(sender As Object, e As EventArgs) Handles comboArticolo.TextChanged
         comboArticolo.DroppedDown = False
     End Sub

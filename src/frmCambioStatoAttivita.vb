@@ -201,7 +201,7 @@ Public Class frmCambioStatoAttivita
     Private Function caricaDatiAttivita(ByVal IDAttivita As Long) As AttivitaLavoro
         Dim lMan As New Manager.LavoroManager
         Dim att As AttivitaLavoro
-        Dim lav As Lavoro
+        Dim lav As Manager.LavoroManager.Lavoro
 
         Try
             att = Manager.LavoroManager.leggiDatiAttivita(IDAttivita)

@@ -66,11 +66,17 @@ Partial Public Class frmMain
 
         ' A user named "Default" counts as not logged in, so no badge is printed.
         If Not UtenteCorrente.Nome = "Default" Then
+            stampaEtichettaOperatore(UtenteCorrente.Nome, UtenteCorrente.Descrizione, UtenteCorrente.Codice)
+        Else
+            frmMsgBox.MostraMessaggio("Effettua il login.", frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
+        End If
 
-            Dim UserName As String = UtenteCorrente.Nome
-            Dim UserDescrizione As String = UtenteCorrente.Descrizione
-            Dim barcode As String = UtenteCorrente.Codice
+    End Sub
 
+    ''' <summary>
+    ''' Prints the badge of the operator given (also used by viewUtenti for the selected user).
+    ''' </summary>
+    Public Sub stampaEtichettaOperatore(ByVal UserName As String, ByVal UserDescrizione As String, ByVal barcode As String)
             Try
                 ' The configured label printer is preselected; the printer chosen in the dialog is
                 ' the one used.
@@ -99,9 +105,6 @@ Partial Public Class frmMain
             Catch ex As Exception
                 frmMsgBox.MostraMessaggio("Errore in stampa etichette operatore: " & vbNewLine & ex.Message, frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
             End Try
-        Else
-            frmMsgBox.MostraMessaggio("Effettua il login.", frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
-        End If
 
     End Sub
 
@@ -176,6 +179,14 @@ Partial Public Class frmMain
 
     End Sub
 #End Region
+
+    ' The colours of the job and activity states and of the priorities, as the job list shows them.
+    Public colore_DAAVVIARE As Color = Color.Yellow
+    Public colore_INLAVORO As Color = Color.GreenYellow
+    Public colore_TERMINATO As Color = Color.Gainsboro
+    Public colore_SOSPESO As Color = Color.LightPink
+    Public colore_URGENTE As Color = Color.Red
+    Public colore_TASSATIVO As Color = Color.Fuchsia
 
     Public Enum tipoVistaLavoro
         IN_PRODUZIONE = 0

@@ -4,7 +4,6 @@ Imports System.Transactions
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Private WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
 
 
     ''' <summary>

@@ -42,6 +42,11 @@ Partial Public Class frmSelezioneCliente
 		comboCliente.DroppedDown = False
 	End Sub
 
+	' Enter confirms the customer, as the OK button does.
+	Private Sub comboCliente_KeyDown(sender As Object, e As KeyEventArgs)
+		If e.KeyCode = Keys.Enter Then btnOk_Click(sender, e)
+	End Sub
+
 	Private Sub btnAnnulla_Click(sender As Object, e As EventArgs) Handles btnAnnulla.Click
 		DialogResult = DialogResult.Cancel
 		Close()

@@ -27,7 +27,7 @@ Partial Public Class viewLavori
         sqlJoin = ""
         ' Any other view type returns before any query, so the grid keeps its current rows.
         Select Case tipoVista
-            Case frmMain.tipoVistaLavoro.DA_CONSEGNARE
+            Case frmMain.tipoVistaLavoro.IN_CONSEGNA
                 sqlWhere = " WHERE (Lavoro.EliminatoIl IS NULL) AND (Lavoro.Stato <> 'TERMINATO') "
                 sqlJoin = " INNER JOIN LavoriInConsegna ON Lavoro.ID =LavoriInConsegna.IDLavoro "
             Case frmMain.tipoVistaLavoro.IN_PRODUZIONE

@@ -73,7 +73,7 @@ Partial Public Class viewLavori
                     ' The date segment is always eight digits: a four-digit year, then a two-digit
                     ' month, then a two-digit day. A missing or unparsable date becomes "00000000"
                     ' instead, so the folder layout stays the same.
-                    mFilesArchivePath = mFilesArchivePath & "\" & Year(giorno).ToString("0000") & Month(giorno).ToString("00") & Day(giorno).ToString("00")
+                    mFilesArchivePath = mFilesArchivePath & "\" & Year(giorno).ToString("0000") & Month(giorno).ToString("00") & DateAndTime.Day(giorno).ToString("00")
                 Else
                     edDataDocumento.Text = ""
                     mFilesArchivePath = mFilesArchivePath + "\00000000"
@@ -146,7 +146,7 @@ Partial Public Class viewLavori
                     ' This builds the same folder layout as mFilesArchivePath, but the type
                     ' segment comes from the cell's stored Value rather than its displayed Text. A
                     ' Nothing value is treated as empty, so it pads to "___".
-                    safety = CFGManager.FilesArchPath & "\" & edCliente.Text & "\" & Year(giorno).ToString("0000") & Month(giorno).ToString("00") & Day(giorno).ToString("00") + "_" & If(gridLavori.GetRow.Cells("TipoDocumento").Value Is Nothing, "", CStr(gridLavori.GetRow.Cells("TipoDocumento").Value)).PadLeft(3, "_").Substring(0, 3) + "_" & edCodiceDocumento.Text
+                    safety = CFGManager.FilesArchPath & "\" & edCliente.Text & "\" & Year(giorno).ToString("0000") & Month(giorno).ToString("00") & DateAndTime.Day(giorno).ToString("00") + "_" & If(gridLavori.GetRow.Cells("TipoDocumento").Value Is Nothing, "", CStr(gridLavori.GetRow.Cells("TipoDocumento").Value)).PadLeft(3, "_").Substring(0, 3) + "_" & edCodiceDocumento.Text
                 Else
                     safety = CFGManager.FilesArchPath & "\" & edCliente.Text & "\00000000_" & If(gridLavori.GetRow.Cells("TipoDocumento").Value Is Nothing, "", gridLavori.GetRow.Cells("TipoDocumento").Value.ToString).PadLeft(3, "_").Substring(0, 3) + "_" & edCodiceDocumento.Text
                 End If

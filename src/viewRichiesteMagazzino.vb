@@ -49,11 +49,11 @@ Public Class viewRichiesteMagazzino
         edCodice.SelectAll()
     End Sub
 
-    Private Sub caricaDatiArticolo()
-        Dim db As New SqlClient.SqlCommand
-        Dim dr As SqlClient.SqlDataReader = Nothing
-        Dim cnn As SqlClient.SqlConnection
-        Dim qta As Double = 1.0
+    ''' <summary>
+    ''' The stock query (CodArt, TotGiacenza), also used by viewMagazzino. With FiltroDeposito it
+    ''' takes the parameter @CodDep.
+    ''' </summary>
+    Friend Shared Function sqlQtaGiacenza() As String
         ' Stock per article is the opening quantity for the current year (or with a null year)
         ' plus this year's movements up to now. Each movement is multiplied by its causal's
         ' FlagQtaGiacenza. Example: opening 10, a load of 5 with flag 1 and an issue of 3 with
@@ -73,6 +73,15 @@ Public Class viewRichiesteMagazzino
                                         & "(MAGQtaDepositiIniz.CodEsercizio = Year(getdate()) OR MAGQtaDepositiIniz.CodEsercizio Is Null) " _
                                         & ") AS TMPQtaGiacenza " _
                                         & "GROUP BY CodArt "
+        Return strSQLQtaGiacenza
+    End Function
+
+    Private Sub caricaDatiArticolo()
+        Dim db As New SqlClient.SqlCommand
+        Dim dr As SqlClient.SqlDataReader = Nothing
+        Dim cnn As SqlClient.SqlConnection
+        Dim qta As Double = 1.0
+        Dim strSQLQtaGiacenza As String = sqlQtaGiacenza()
 
         Try
             ' TOP(1) keeps a single row even when the joins produce several for one code.
@@ -551,9 +560,11 @@ Public Class viewRichiesteMagazzino
 
     End Sub
 
-    Private Sub esportaRichieste(ByVal strFileName As String)
-        If strFileName = "" Then Exit Sub
-
+    ''' <summary>
+    ''' Writes the export files from the rows given (columns Data, CodArt, Descrizione, Quantita,
+    ''' Stato, Note, Barcode); also used by viewMagazzino.
+    ''' </summary>
+    Friend Shared Sub scriviFileEsportazione(ByVal strFileName As String, ByVal righe() As Janus.Windows.GridEX.GridEXRow)
         ' -----------------------------------------------------------------------------------------------------------
         ' Scrivi il file mercurio
         Dim i As Integer = 0
@@ -571,7 +582,7 @@ Public Class viewRichiesteMagazzino
             str = "Data" & vbTab & "Ora" & vbTab & "Codice" & vbTab & "Descrizione" & vbTab & "Quantità" & vbTab & "Stato" & vbTab & "Note" & vbTab & "Barcode"
             fw.WriteLine(str)
 
-            For Each objRec In grdEsporta.GetRows
+            For Each objRec In righe
                 str = CDate(objRec.Cells("Data").Value).ToShortDateString()
                 str &= vbTab & CDate(objRec.Cells("Data").Value).ToLongTimeString()
                 str &= vbTab & CStr(objRec.Cells("CodArt").Value)
@@ -605,6 +616,16 @@ Public Class viewRichiesteMagazzino
                     i += 1
                 End If
             Next
+        Finally
+            fw.Close()
+            fw_ots.Close()
+        End Try
+    End Sub
+
+    Private Sub esportaRichieste(ByVal strFileName As String)
+        If strFileName = "" Then Exit Sub
+        Try
+            scriviFileEsportazione(strFileName, grdEsporta.GetRows)
 
             ' Aggiorna lo stato dei movimenti acquisiti
             Dim cmd As New SqlClient.SqlCommand
@@ -636,9 +657,6 @@ Public Class viewRichiesteMagazzino
         Catch ex As Exception
             fendalia.common.MyLog.SystemError(My.Computer.Name & " (" & My.Application.Info.Version.ToString() & "): frmRichiesteMagazzino", "Errore in esportazione movimenti", ex)
             frmMsgBox.MostraMessaggio("Esportazione non riuscita per il seguente motivo: " & vbNewLine & ex.Message, frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
-        Finally
-            fw.Close()
-            fw_ots.Close()
         End Try
     End Sub
 
