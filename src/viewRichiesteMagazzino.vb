@@ -710,7 +710,7 @@ Public Class viewRichiesteMagazzino
     Private Sub uiTabs_SelectedTabChanged(ByVal sender As Object, ByVal e As Janus.Windows.UI.Tab.TabEventArgs) Handles uiTab.SelectedTabChanged
 
         Select Case e.Page.Name
-            Case "uiTabScarico"
+            Case "uiTabRichiesta"
                 edCodice.Text = "<Inserisci Codice Articolo>"
                 edDescrizione.Text = ""
                 edBarcode.Text = ""
