@@ -6,6 +6,7 @@ Namespace Janus.Windows.GridEX
     Public Enum AggregateFunction
         Count
         Max
+        Sum
     End Enum
 
     Public Enum Appearance

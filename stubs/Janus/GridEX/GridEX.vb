@@ -321,14 +321,18 @@ Namespace Janus.Windows.GridEX
             Dim list = If(_cm Is Nothing, Nothing, _cm.List)
             If TypeOf list Is BindingSource Then list = DirectCast(list, BindingSource).List
             Dim table = TryCast(list, DataView)?.Table
-            If table Is Nothing Then Return
-            For Each child In RootTable.ChildTables
+            If table IsNot Nothing Then WatchChildDataTables(RootTable, table)
+        End Sub
+
+        Private Sub WatchChildDataTables(gridTable As GridEXTable, table As DataTable)
+            For Each child In gridTable.ChildTables
                 If child.Relation Is Nothing OrElse Not table.ChildRelations.Contains(child.Relation.Name) Then Continue For
                 Dim t = table.ChildRelations(child.Relation.Name).ChildTable
                 AddHandler t.RowChanged, AddressOf ChildRowChanged
                 AddHandler t.RowDeleted, AddressOf ChildRowChanged
                 AddHandler t.TableCleared, AddressOf ChildTableCleared
                 _childDataTables.Add(t)
+                WatchChildDataTables(child, t)
             Next
         End Sub
 
@@ -377,6 +381,11 @@ Namespace Janus.Windows.GridEX
         End Sub
 
         Private Sub List_ListChanged(sender As Object, e As ListChangedEventArgs)
+            ' A BindingSource that ends its initialisation after the grid gives its members only now.
+            If e.ListChangedType = ListChangedType.PropertyDescriptorChanged Then
+                Bind()
+                Return
+            End If
             If _editing IsNot Nothing AndAlso _editing Is _newRow AndAlso e.ListChangedType = ListChangedType.ItemAdded Then Return
             Refetch()
         End Sub
@@ -431,14 +440,7 @@ Namespace Janus.Windows.GridEX
                     If _editing Is _newRow AndAlso _newRow IsNot Nothing AndAlso item Is _newRow.Item Then Continue For
                     Dim row = KnownRow(old, item, RootTable, Nothing)
                     row.ListIndex = i
-                    row.Children.Clear()
-                    For Each child In RootTable.ChildTables
-                        If child.Relation Is Nothing Then Continue For
-                        Dim items = TryCast(child.Relation.GetValue(item), IEnumerable)
-                        If items Is Nothing Then Continue For
-                        Dim rows = items.Cast(Of Object).Select(Function(x) KnownRow(old, x, child, row)).ToList()
-                        row.Children.AddRange(Sort(rows, child))
-                    Next
+                    LoadChildren(row, old)
                     If Passes(row) Then _records.Add(row)
                 Next
             End If
@@ -449,9 +451,6 @@ Namespace Janus.Windows.GridEX
             Try
                 For Each r In _records
                     RaiseLoading(r)
-                    For Each c In r.Children
-                        RaiseLoading(c)
-                    Next
                 Next
             Finally
                 _quiet -= 1
@@ -459,6 +458,19 @@ Namespace Janus.Windows.GridEX
             If _columnsDirty Then RefreshColumns()
             Reflow()
             If Owner IsNot Nothing Then Owner.DropDownChanged()
+        End Sub
+
+        ' A row's children through its table's child relations, and theirs in turn (a MUDA's comments under its detail row).
+        Private Sub LoadChildren(row As GridEXRow, old As Dictionary(Of Object, GridEXRow))
+            row.Children.Clear()
+            For Each child In row.Table.ChildTables
+                If child.Relation Is Nothing Then Continue For
+                Dim items = TryCast(child.Relation.GetValue(row.Item), IEnumerable)
+                If items Is Nothing Then Continue For
+                Dim rows = items.Cast(Of Object).Select(Function(x) KnownRow(old, x, child, row)).ToList()
+                rows.ForEach(Sub(r) LoadChildren(r, old))
+                row.Children.AddRange(Sort(rows, child))
+            Next
         End Sub
 
         Private Function KnownRow(old As Dictionary(Of Object, GridEXRow), item As Object, table As GridEXTable, parent As GridEXRow) As GridEXRow
@@ -473,6 +485,7 @@ Namespace Janus.Windows.GridEX
         Private Sub RaiseLoading(row As GridEXRow)
             row.ResetLooks()
             RaiseEvent LoadingRow(Me, New RowLoadEventArgs(row))
+            row.Children.ForEach(AddressOf RaiseLoading)
         End Sub
 
         Private Function Passes(row As GridEXRow) As Boolean
@@ -509,10 +522,7 @@ Namespace Janus.Windows.GridEX
         Friend Sub Reflow()
             If _initializing Then Return
             _display.Clear()
-            For Each r In _records
-                _display.Add(r)
-                If r.Expanded Then _display.AddRange(r.Children)
-            Next
+            _records.ForEach(AddressOf Show)
             If CanAddNew() Then
                 If _newRow Is Nothing Then _newRow = New GridEXRow(Me, RootTable, RowType.Record, Nothing, Nothing)
                 _display.Add(_newRow)
@@ -522,6 +532,11 @@ Namespace Janus.Windows.GridEX
                 _display(i).DisplayIndex = i
             Next
             SyncView()
+        End Sub
+
+        Private Sub Show(row As GridEXRow)
+            _display.Add(row)
+            If row.Expanded Then row.Children.ForEach(AddressOf Show)
         End Sub
 
         Private Sub SyncView()
@@ -582,7 +597,9 @@ Namespace Janus.Windows.GridEX
             Dim row = CurrentRow
             If _filterRowCurrent OrElse row Is _current Then Return False
             _current = row
-            If row IsNot Nothing AndAlso row.Parent IsNot Nothing Then row = row.Parent
+            While row IsNot Nothing AndAlso row.Parent IsNot Nothing
+                row = row.Parent
+            End While
             If _cm IsNot Nothing AndAlso Owner Is Nothing AndAlso row IsNot Nothing AndAlso row.Item IsNot Nothing AndAlso row.ListIndex >= 0 AndAlso row.ListIndex < _cm.Count AndAlso _cm.Position <> row.ListIndex Then
                 _pushing = True
                 Try
@@ -602,7 +619,11 @@ Namespace Janus.Windows.GridEX
 
         Private Sub MoveTo(row As GridEXRow)
             _filterRowCurrent = False
-            If row.Parent IsNot Nothing AndAlso Not row.Parent.Expanded Then row.Parent.Expanded = True
+            Dim p = row.Parent
+            While p IsNot Nothing
+                If Not p.Expanded Then p.Expanded = True
+                p = p.Parent
+            End While
             If Owner IsNot Nothing Then
                 _picked = row
                 _current = row
@@ -763,11 +784,12 @@ Namespace Janus.Windows.GridEX
             Return GetTotal(column, aggregateFunction, Nothing)
         End Function
 
-        ' Count: rows matching the condition. Max: largest non-empty value (Nothing if none).
+        ' Count: rows matching the condition. Max: largest non-empty value (Nothing if none). Sum: of the non-empty values.
         Public Function GetTotal(column As GridEXColumn, aggregateFunction As AggregateFunction, filterCondition As GridEXFilterCondition) As Object
             Dim rows = If(column.Table Is RootTable, _records, _records.SelectMany(Function(r) r.Children).Where(Function(r) r.Table Is column.Table).ToList())
             rows = rows.Where(Function(r) filterCondition Is Nothing OrElse filterCondition.Matches(r)).ToList()
             If aggregateFunction = AggregateFunction.Count Then Return rows.Count
+            If aggregateFunction = AggregateFunction.Sum Then Return rows.Select(Function(r) r.GetValue(column)).Where(Function(v) Not CellValues.IsNull(v)).Sum(Function(v) CDec(v))
             Dim max As Object = Nothing
             For Each r In rows
                 Dim v = r.GetValue(column)
@@ -977,7 +999,7 @@ Namespace Janus.Windows.GridEX
             If row Is Nothing OrElse e.ColumnIndex >= _colMap.Count Then Return
             Select Case _colMap(e.ColumnIndex)
                 Case ExpanderColumn
-                    e.Value = If(row.Parent Is Nothing AndAlso row.Children.Count > 0, If(row.Expanded, "-", "+"), "")
+                    e.Value = If(row.Children.Count > 0, If(row.Expanded, "-", "+"), "")
                 Case CheckColumn
                     e.Value = row.Parent Is Nothing AndAlso row.CheckState = RowCheckState.Checked
                 Case Else
@@ -995,13 +1017,19 @@ Namespace Janus.Windows.GridEX
             End Select
         End Sub
 
-        ' A child row's first cell is indented.
+        ' A child row's first cell is indented, once per level.
         Private Function CellText(row As GridEXRow, column As GridEXColumn) As String
-            Return If(row.Parent IsNot Nothing AndAlso row.Table.VisibleColumns.IndexOf(column) = 0, "      ", "") & row.Cell(column).Text
+            Dim indent = ""
+            Dim p = row.Parent
+            While p IsNot Nothing AndAlso row.Table.VisibleColumns.IndexOf(column) = 0
+                indent &= "      "
+                p = p.Parent
+            End While
+            Return indent & row.Cell(column).Text
         End Function
 
         ' Text is drawn here (without "&" prefixes); check boxes and buttons only on root records,
-        ' other rows get their own column's text or nothing in those places.
+        ' other rows get their own column's text (the total row also in check-box columns) or nothing there.
         Private Sub View_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs)
             Dim row = RowAt(e.RowIndex)
             If row Is Nothing OrElse e.ColumnIndex < 0 OrElse e.ColumnIndex >= _colMap.Count OrElse _colMap(e.ColumnIndex) = ExpanderColumn Then Return
@@ -1014,7 +1042,7 @@ Namespace Janus.Windows.GridEX
                 e.Graphics.FillRectangle(back, e.CellBounds)
             End Using
             e.Paint(e.ClipBounds, DataGridViewPaintParts.Border)
-            If c IsNot Nothing AndAlso c.ColumnType = GridEXColumn.Kind.Text Then
+            If c IsNot Nothing AndAlso (c.ColumnType = GridEXColumn.Kind.Text OrElse row.RowType = RowType.TotalRow) Then
                 TextRenderer.DrawText(e.Graphics, CellText(row, c), e.CellStyle.Font, Rectangle.Inflate(e.CellBounds, -3, 0), If(selected, e.CellStyle.SelectionForeColor, e.CellStyle.ForeColor),
                                       TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine Or TextFormatFlags.EndEllipsis Or TextFormatFlags.NoPrefix)
             End If

@@ -28,11 +28,6 @@ Namespace Janus.Windows.GridEX.Export
                 WriteLine(w, GridEX.RootTable.VisibleColumns.Select(Function(c) c.Caption))
                 For Each row In GridEX.GetDataRows()
                     WriteRow(w, row)
-                    If IncludeChildTables Then
-                        For Each child In row.Children
-                            WriteRow(w, child)
-                        Next
-                    End If
                 Next
             End Using
         End Sub
@@ -40,6 +35,7 @@ Namespace Janus.Windows.GridEX.Export
         Private Sub WriteRow(w As StreamWriter, row As GridEXRow)
             GridEX.FormatRow(row)
             WriteLine(w, row.Table.VisibleColumns.Select(Function(c) row.Cells(c.Key).Text))
+            If IncludeChildTables Then row.Children.ForEach(Sub(child) WriteRow(w, child))
         End Sub
 
         Private Shared Sub WriteLine(w As StreamWriter, cells As IEnumerable(Of String))

@@ -30,7 +30,8 @@
 '   or empty = unbound column), Caption (header; default Key), Visible (default True), Width
 '   (pixels), ColumnType (Text | CheckBox | Button; default Text), ButtonText (for Button), DropDown
 '   (key of a <DropDown>: the cell shows the DisplayMember of the drop-down row whose ValueMember
-'   equals the cell value; editing picks from it).
+'   equals the cell value; editing picks from it), AggregateFunction (Count | Max | Sum: what the
+'   total row shows in the column unless code sets that cell).
 ' - Column order in the file is the column order (Cells(i)).
 ' - RootTable/@CheckBoxes="True": rows have a check box.
 ' - Condition/@Operator is a ConditionOperator name; @Value is a string compared with the
@@ -79,6 +80,7 @@ Namespace Janus.Windows.GridEX
                         If child.HasAttribute("ColumnType") Then c.ColumnType = CType([Enum].Parse(GetType(GridEXColumn.Kind), child.GetAttribute("ColumnType"), True), GridEXColumn.Kind)
                         c.ButtonText = child.GetAttribute("ButtonText")
                         c.DropDownKey = child.GetAttribute("DropDown")
+                        If child.HasAttribute("AggregateFunction") Then c.Aggregate = CType([Enum].Parse(GetType(AggregateFunction), child.GetAttribute("AggregateFunction")), AggregateFunction)
                     Case "ChildTable"
                         ReadTable(table.ChildTables.Add(), child)
                     Case "StoredFilter"

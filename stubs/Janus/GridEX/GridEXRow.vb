@@ -129,6 +129,7 @@ Namespace Janus.Windows.GridEX
             If RowType = RowType.Record AndAlso column.Descriptor IsNot Nothing AndAlso Item IsNot Nothing Then
                 Return column.Descriptor.GetValue(Item)
             End If
+            If RowType = RowType.TotalRow AndAlso column.Aggregate.HasValue AndAlso Cell(column).StoredValue Is Nothing Then Return GridEX.GetTotal(column, column.Aggregate.Value)
             Return Cell(column).StoredValue
         End Function
 

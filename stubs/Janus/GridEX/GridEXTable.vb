@@ -287,6 +287,8 @@ Namespace Janus.Windows.GridEX
         Friend ColumnType As Kind
         Friend ButtonText As String = ""
         Friend DropDownKey As String = ""
+        ' The total row shows this total of the column (layout attribute AggregateFunction).
+        Friend Aggregate As AggregateFunction?
         Friend Width As Integer
         Friend OnDemand As Boolean
         Friend Descriptor As PropertyDescriptor

@@ -270,8 +270,9 @@ Namespace Janus.Windows.UI.Dock
             End Set
         End Property
 
+        ''' <summary>Activating the panel already selected raises SelectedPanelChanged again (viewStatistica loads its first tab so).</summary>
         Public Sub SelectPanel(panel As UIPanelBase, activate As Boolean)
-            If panel Is mSelected Then Return
+            If panel Is mSelected AndAlso Not activate Then Return
             mSelected = panel
             UpdateView()
             If mInit OrElse panel Is Nothing Then Return
