@@ -47,6 +47,7 @@ Namespace Janus.Windows.GridEX
         Private _reportedCount As Integer
         Private _filterRowCurrent As Boolean
         Private _editing As GridEXRow
+        Private _finishing As GridEXRow
         Private _totalRow As GridEXRow
         Private _filterRow As GridEXRow
         Private _newRow As GridEXRow
@@ -378,6 +379,13 @@ Namespace Janus.Windows.GridEX
 
         Private Sub List_ListChanged(sender As Object, e As ListChangedEventArgs)
             If _editing IsNot Nothing AndAlso _editing Is _newRow AndAlso e.ListChangedType = ListChangedType.ItemAdded Then Return
+            ' A BindingSource given another DataSource (or bound after the grid) has other members now.
+            If e.ListChangedType = ListChangedType.Reset Then
+                Dim n = RootTable.Columns.Count
+                _rootProps = _cm.GetItemProperties()
+                BindTable(RootTable, _rootProps)
+                If RootTable.Columns.Count <> n Then RefreshColumns()
+            End If
             Refetch()
         End Sub
 
@@ -652,6 +660,7 @@ Namespace Janus.Windows.GridEX
             Get
                 If _filterRowCurrent Then Return _filterRow
                 If Owner IsNot Nothing Then Return _picked
+                If _finishing IsNot Nothing Then Return _finishing
                 Dim cell = _view.CurrentCell
                 If cell Is Nothing OrElse cell.RowIndex >= _display.Count Then Return Nothing
                 Return _display(cell.RowIndex)
@@ -1134,7 +1143,13 @@ Namespace Janus.Windows.GridEX
         Private Function FinishRowEdit() As Boolean
             Dim row = _editing
             Dim args As New CancelEventArgs
-            If row Is _newRow Then RaiseEvent AddingRecord(Me, args) Else RaiseEvent UpdatingRecord(Me, args)
+            ' The row being left stays the current one for the handlers (the view may have moved on).
+            _finishing = row
+            Try
+                If row Is _newRow Then RaiseEvent AddingRecord(Me, args) Else RaiseEvent UpdatingRecord(Me, args)
+            Finally
+                _finishing = Nothing
+            End Try
             If args.Cancel Then Return False
             _editing = Nothing
             If row Is _newRow Then
@@ -1266,6 +1281,12 @@ Namespace Janus.Windows.GridEX
                 row.CancelEdit()
                 Refetch()
             End If
+        End Sub
+
+        ' Leaving the grid (say for a Save button) ends the edit of the row, as leaving the row does.
+        Protected Overrides Sub OnLeave(e As EventArgs)
+            MyBase.OnLeave(e)
+            If _editing IsNot Nothing OrElse _view.IsCurrentCellInEditMode Then UpdateData()
         End Sub
 
         Protected Overrides Sub OnGotFocus(e As EventArgs)
