@@ -38,7 +38,9 @@ CREATE FUNCTION ts_to_datetime(text, integer) RETURNS timestamp LANGUAGE sql IMM
     WHEN $2 IN (102, 111) THEN to_timestamp($1, 'YYYY/MM/DD HH24:MI:SS')::timestamp
     ELSE $1::timestamp END$$;
 -- dates
-CREATE FUNCTION getdate() RETURNS timestamp LANGUAGE sql STABLE AS 'SELECT localtimestamp(3)';
+-- rounded to 1/300 s as a SQL Server datetime is, so a value read and sent back compares equal
+CREATE FUNCTION getdate() RETURNS timestamp LANGUAGE sql STABLE AS
+  $$SELECT (timestamp 'epoch' + round(extract(epoch FROM localtimestamp) * 300) / 300 * interval '1 second')::timestamp(3)$$;
 CREATE FUNCTION year(timestamp) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT extract(year FROM $1)::integer';
 CREATE FUNCTION month(timestamp) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT extract(month FROM $1)::integer';
 CREATE FUNCTION day(timestamp) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT extract(day FROM $1)::integer';
