@@ -444,6 +444,7 @@ Partial Public Class frmMain
         End If
         If (password Is Nothing OrElse password = "") AndAlso Not (operatore.ToLower = "default" OrElse operatore.Trim = "" OrElse operatore.ToLower = CurrentUser.GetInstance.Nome.ToLower) Then
             CurrentUser.getUtenteDaCodice(operatore, password)
+            password = CurrentUser.Decode(password)
         End If
 
         ' The dialog is shown for "default", for an empty name, or for a different name given

@@ -70,14 +70,14 @@ Public Class frmUtente
             edConfermaPsw.Visible = False
             lblConfermaPsw.Visible = False
 
-            comboTipo.SelectedValue = mTipo
+            comboTipo.SelectedValue = mTipo.ToString
             Dim attivita() As String = mAttivita.Split(";"c)
             If attivita.Length > 0 Then
                 For s As Integer = 0 To attivita.Length - 1
                     For Each row As Janus.Windows.GridEX.GridEXRow In gridAttivita.GetRows()
 
                         If attivita(s) = row.Cells("Codice").Value.ToString Then
-                            row.CheckState = CheckState.Unchecked
+                            row.CheckState = CheckState.Checked
                             Exit For
                         End If
                     Next
@@ -233,7 +233,7 @@ Public Class frmUtente
                     For Each riga As Janus.Windows.GridEX.GridEXRow In gridAttivita.GetCheckedRows
                         listaAttivita.Add(riga.Cells.Item("Codice").Value.ToString)
                     Next
-                    CurrentUser.GetInstance.Nuovo(edNome.Text, edPassword.Text, edDescrizione.Text, tipo, listaAttivita, "")
+                    CurrentUser.GetInstance.Nuovo(edNome.Text, edPassword.Text, edDescrizione.Text, tipo, listaAttivita, edCodice.Text)
                     Me.DialogResult = Windows.Forms.DialogResult.OK
                     Me.Close()
                 End If
