@@ -34,8 +34,12 @@ Friend Module Finestre
     ''' <summary>Clicks a ribbon tab or command, or a menu item, by its text, as the user does.</summary>
     Friend Sub Clicca(ByVal radice As Control, ByVal testo As String)
         For Each s As ToolStrip In Trova(Of ToolStrip)(radice)
-            For Each i As ToolStripItem In s.Items
-                If i.Text = testo AndAlso i.Visible Then
+            ' Commands a narrow window moves to the overflow still count; the ribbon's application
+            ' menu (Menu) holds its commands in a drop-down.
+            Dim voci = s.Items.Cast(Of ToolStripItem).Where(Function(i) i.Available).ToList()
+            voci.AddRange(voci.OfType(Of ToolStripDropDownItem).SelectMany(Function(d) d.DropDownItems.Cast(Of ToolStripItem)).Where(Function(i) i.Available))
+            For Each i As ToolStripItem In voci
+                If i.Text = testo Then
                     i.PerformClick()
                     Application.DoEvents()
                     Return
