@@ -194,15 +194,17 @@ Namespace Janus.Windows.GridEX.EditControls
                 Return If(_selected < 0, Nothing, Member(_items(_selected), _valueMember))
             End Get
             Set(value As Object)
-                Dim index = -1
-                If value IsNot Nothing AndAlso Not TypeOf value Is DBNull Then
-                    For i = 0 To _items.Count - 1
-                        If CellValues.Compare(Member(_items(i), _valueMember), value) = 0 Then index = i : Exit For
-                    Next
-                End If
-                SelectIndex(index)
+                SelectIndex(IndexOfValue(value))
             End Set
         End Property
+
+        Private Function IndexOfValue(value As Object) As Integer
+            If value Is Nothing OrElse TypeOf value Is DBNull Then Return -1
+            For i = 0 To _items.Count - 1
+                If CellValues.Compare(Member(_items(i), _valueMember), value) = 0 Then Return i
+            Next
+            Return -1
+        End Function
 
         Private Shared Function Member(item As Object, name As String) As Object
             If item Is Nothing OrElse name = "" Then Return item
@@ -215,7 +217,9 @@ Namespace Janus.Windows.GridEX.EditControls
             Return If(CellValues.IsNull(v), "", v.ToString())
         End Function
 
+        ' A new list keeps the selected value when it has it, without a ValueChanged.
         Private Sub Fill()
+            Dim kept = If(_valueMember = "", Nothing, Value)
             Dim list = If(_source Is Nothing, Nothing, ListBindingHelper.GetList(_source))
             _items = If(TryCast(list, IList), If(TryCast(list, IEnumerable)?.Cast(Of Object).ToList(), New List(Of Object)))
             _filling = True
@@ -227,7 +231,9 @@ Namespace Janus.Windows.GridEX.EditControls
             Finally
                 _filling = False
             End Try
-            SelectIndex(-1)
+            Dim index = IndexOfValue(kept)
+            If index >= 0 Then _selected = index
+            SelectIndex(index)
         End Sub
 
         Private Sub SelectIndex(index As Integer)

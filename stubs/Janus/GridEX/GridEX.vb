@@ -378,6 +378,16 @@ Namespace Janus.Windows.GridEX
 
         Private Sub List_ListChanged(sender As Object, e As ListChangedEventArgs)
             If _editing IsNot Nothing AndAlso _editing Is _newRow AndAlso e.ListChangedType = ListChangedType.ItemAdded Then Return
+            ' A row the code adds through the data (BindingSource.AddNew) becomes current, which
+            ' Mono's BindingSource does not do itself.
+            If e.ListChangedType = ListChangedType.ItemAdded AndAlso e.NewIndex < _cm.Count AndAlso TypeOf _cm.List(e.NewIndex) Is DataRowView AndAlso DirectCast(_cm.List(e.NewIndex), DataRowView).IsNew Then _cm.Position = e.NewIndex
+            ' The list's members changed (a BindingSource given another table): the columns bind again.
+            If e.ListChangedType = ListChangedType.Reset OrElse e.ListChangedType = ListChangedType.PropertyDescriptorChanged Then
+                If Not _cm.GetItemProperties().Cast(Of PropertyDescriptor).SequenceEqual(_rootProps.Cast(Of PropertyDescriptor)) Then
+                    Bind()
+                    Return
+                End If
+            End If
             Refetch()
         End Sub
 
@@ -635,6 +645,13 @@ Namespace Janus.Windows.GridEX
             For Each row As GridEXRow In rows.Where(Function(r) r.RowType = RowType.Record AndAlso r.Item IsNot Nothing).ToList()
                 If row.Parent Is Nothing Then
                     Dim i = _cm.List.IndexOf(row.Item)
+                    ' Mono's CurrencyManager keeps its position past the end of a plain list
+                    ' that shrinks, and then fails on the next move: it steps back first.
+                    If i >= 0 AndAlso _list Is Nothing AndAlso _cm.Position = _cm.Count - 1 AndAlso _cm.Position > 0 Then
+                        _pushing = True
+                        _cm.Position -= 1
+                        _pushing = False
+                    End If
                     If i >= 0 Then _cm.RemoveAt(i)
                 ElseIf TypeOf row.Item Is DataRowView Then
                     DirectCast(row.Item, DataRowView).Delete()
