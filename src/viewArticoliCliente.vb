@@ -158,6 +158,8 @@ Public Class viewArticoliCliente
         articoliconBarcode = tbl.Rows.Cast(Of ArticoliCF.ArticoliconBarcodeRow). _
             Select(Function(r As ArticoliCF.ArticoliconBarcodeRow) New articoloXLS(If(r.IsIDClienteNull, clientesel, r.IDCliente), r.Codice, If(r.IsDescrizioneNull, "", r.Descrizione), If(r.IsBarcodeNull, "", r.Barcode), idarticolo:=r.IDArticolo)). _
             ToList()
+        impostaStatoArticoliXLS()
+        gridArticoli.DataSource = articoliconBarcode
 
     End Sub
 
@@ -238,7 +240,7 @@ Public Class viewArticoliCliente
         ' back after a reload.
         articoliXLS.AddRange(articoliXLSLocal)
 
-        articoliconBarcode.AddRange(articoliXLS)
+        articoliconBarcode.AddRange(articoliXLSLocal)
         impostaStatoArticoliXLS()
         gridArticoli.DataSource = articoliconBarcode
         gridArticoli.Refetch()
@@ -531,6 +533,7 @@ Public Class viewArticoliCliente
                 ' saved ones are deleted from the database after confirmation.
                 If eancode <> "" Then
                     If idarticolo = -1 Then
+                        articoliXLS.Remove(gridArticoli.GetRow.DataRow)
                         gridArticoli.GetRow.Delete()
                     Else
                         If frmMsgBox.MostraMessaggio("Sei sicuro di voler eliminare il barcode '" & eancode & "' per l'articolo '" & articolo & "'?", frmMsgBox.tipoFinestra.SiNo, frmMsgBox.defaultposition.Si) Then
