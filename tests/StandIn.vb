@@ -1,7 +1,7 @@
 ''' <summary>
 ''' The tests' way to the SQL Server stand-in. The test host reads StatoAttivita.Tests.dll.config, not
-''' the program's StatoAttivita.exe.config, so the program's connection string is copied from the
-''' latter into My.Settings before any adapter builds its connection. Rows are written with plain
+''' the program's StatoAttivita.exe.config, so the program's connection strings (both databases) are
+''' copied from the latter into My.Settings before any adapter builds its connection. Rows are written with plain
 ''' parameterised commands (@p0, @p1, ... in the order given; NULLs as typed
 ''' SqlTypes nulls).
 ''' </summary>
@@ -15,7 +15,9 @@ Friend Module StandIn
             If Not impostata Then
                 Dim cfg As New Xml.XmlDocument()
                 cfg.Load(GetType(StatoAttivita.Statistica).Assembly.Location & ".config")
-                StatoAttivita.My.MySettings.Default("cnnDbSQL") = cfg.SelectSingleNode("//connectionStrings/add[@name='StatoAttivita.My.MySettings.cnnDbSQL']/@connectionString").Value
+                For Each nome In {"cnnDbSQL", "cnnDbImagingpro"}
+                    StatoAttivita.My.MySettings.Default(nome) = cfg.SelectSingleNode("//connectionStrings/add[@name='StatoAttivita.My.MySettings." & nome & "']/@connectionString").Value
+                Next
                 impostata = True
             End If
         End SyncLock
