@@ -34,6 +34,7 @@ Public Class viewArticoliClienteTests
     ''' <summary>The customer and, when given, one of its articles, as the user picks them.</summary>
     Private Sub Scegli(ByVal v As viewArticoliCliente, Optional ByVal n As Integer = -1)
         v.comboCliente.Value = cliente
+        Assert.Equal(cliente, v.comboCliente.Value)
         If n >= 0 Then v.comboArticolo.Value = id + n
     End Sub
 

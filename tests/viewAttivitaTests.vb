@@ -6,8 +6,10 @@ Imports Janus.Windows.GridEX
 ''' user's own moves on a grid: a click on a cell, a value typed into one, a key.
 ''' </summary>
 Friend Module Accesso
+    ''' <summary>A main window of its own: whatever an earlier test left in the default instance goes.</summary>
     Friend Function Entra(ByVal scheda As String) As frmMain
         Connessione().Dispose()
+        StatoAttivita.My.MyProject.Forms.frmMain = Nothing
         Dim f = StatoAttivita.My.MyProject.Forms.frmMain
         ConRisposte(Sub()
                         f.Show()
