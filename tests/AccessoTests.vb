@@ -28,7 +28,7 @@ Public Class AccessoTests
                             Sub(w)
                                 Dim l = TryCast(w, frmLogin)
                                 If l Is Nothing Then Return
-                                Principale.Accedi(l, nome, "sbagliata")
+                                Sessione.Accedi(l, nome, "sbagliata")
                                 rifiutato = l.Visible AndAlso l.UsernameTextBox.Text = ""
                                 ' The badge code alone, with no password.
                                 l.UsernameTextBox.Text = codice
@@ -38,8 +38,8 @@ Public Class AccessoTests
                     Assert.True(rifiutato)
                     Assert.Equal(nome, f.UtenteCorrente.Nome)
                     Assert.Equal("Utente: " & nome & " - ruolo: operatore", f.lcUtente.Text)
-                    Assert.True(Principale.Attendi(Function() f.lcData.Text.StartsWith(FormatDateTime(Now, DateFormat.LongDate)), 5))
-                    Principale.ConFileDiConfigurazione(
+                    Assert.True(Sessione.Attendi(Function() f.lcData.Text.StartsWith(FormatDateTime(Now, DateFormat.LongDate)), 5))
+                    Sessione.ConFileDiConfigurazione(
                         Sub()
                             CFGManager.StampanteEtichetteColli = ""
                             ConRisposte(Sub() Clicca(f.Ribbon1, "Etichetta"), Sub(w) Premi(w, "OK"))
@@ -62,19 +62,19 @@ Public Class AccessoTests
         Using cnn = Connessione()
             Try
                 NuovoUtente(cnn, nome, "pw" & n, "operatore", codice)
-                Principale.ConFileDiConfigurazione(
+                Sessione.ConFileDiConfigurazione(
                     Sub()
                         CFGManager.secCambioUtente = 1
-                        Dim f = Principale.Avvia("admin", "admin")
+                        Dim f = Sessione.Avvia("admin", "admin")
                         Try
                             ' Kept logged in: not switched back when idle.
                             ConRisposte(Sub() Clicca(f.Ribbon1, "Accesso Utente"),
                                         Sub(w)
                                             DirectCast(w, frmLogin).chcSempreLoggato.Checked = True
-                                            Principale.Accedi(DirectCast(w, frmLogin), nome, "pw" & n)
+                                            Sessione.Accedi(DirectCast(w, frmLogin), nome, "pw" & n)
                                         End Sub)
                             Assert.Equal(nome, f.UtenteCorrente.Nome)
-                            Assert.False(Principale.Attendi(Function() f.UtenteCorrente.Nome = "Default", 3))
+                            Assert.False(Sessione.Attendi(Function() f.UtenteCorrente.Nome = "Default", 3))
 
                             ConRisposte(Sub() Clicca(f.Ribbon1, "Accesso Utente"), Sub(w) Premi(w, "LogOut"))
                             Assert.Equal("Default", f.UtenteCorrente.Nome)
@@ -82,7 +82,7 @@ Public Class AccessoTests
                             ' An action's operator given by badge alone signs in, until idle.
                             Assert.Equal(nome, f.controllaOperatore(codice, ""))
                             Assert.Equal(nome, f.UtenteCorrente.Nome)
-                            Assert.True(Principale.Attendi(Function() f.UtenteCorrente.Nome = "Default", 8))
+                            Assert.True(Sessione.Attendi(Function() f.UtenteCorrente.Nome = "Default", 8))
                             Assert.Equal("Utente: Default - ruolo: operatore", f.lcUtente.Text)
 
                             ' For Default the operator is asked for; a badge code alone answers.
@@ -116,10 +116,10 @@ Public Class AccessoTests
                 For Each tipo In attesi.Keys
                     NuovoUtente(cnn, tipo.Substring(0, 4) & n, "pw" & n, tipo, "")
                 Next
-                Dim f = Principale.Avvia("admin", "admin")
+                Dim f = Sessione.Avvia("admin", "admin")
                 Try
                     For Each a In attesi
-                        ConRisposte(Sub() Clicca(f.Ribbon1, "Accesso Utente"), Sub(w) Principale.Accedi(DirectCast(w, frmLogin), a.Key.Substring(0, 4) & n, "pw" & n))
+                        ConRisposte(Sub() Clicca(f.Ribbon1, "Accesso Utente"), Sub(w) Sessione.Accedi(DirectCast(w, frmLogin), a.Key.Substring(0, 4) & n, "pw" & n))
                         Assert.Equal(a.Key, f.UtenteCorrente.Tipo.ToString)
                         Assert.Equal(a.Value, {f.RTAttivita.Visible, f.RTReparti.Visible, f.RTUtenti.Visible, f.RTStatistica.Visible, f.RTArticoliCF.Visible,
                                                f.btnCancellaLavoro.Visible, f.btnEsportaMuda.Visible, f.btnDesVar.Visible, f.btnImpostazioni.Visible})
@@ -137,7 +137,7 @@ Public Class AccessoTests
 End Class
 
 ''' <summary>The main window started as the program starts, and what the tests of this area share.</summary>
-Friend Module Principale
+Friend Module Sessione
     Friend Function Avvia(ByVal nome As String, ByVal password As String) As frmMain
         Connessione().Dispose()
         Dim f = StatoAttivita.My.MyProject.Forms.frmMain

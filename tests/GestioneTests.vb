@@ -41,7 +41,7 @@ Public Class GestioneTests
             Try
                 Esegui(cnn, "INSERT INTO defReparto (Codice, Descrizione, Note, Sequenza, ProponiSempre) VALUES (@p0, 'Reparto', '', 1, 0)", reparto)
                 Esegui(cnn, "INSERT INTO defAttivita (Codice, Reparto, Descrizione, Sequenza, Disabilitata) VALUES (@p0, @p1, 'Attività', 1, 0)", att, reparto)
-                Dim f = Principale.Avvia("admin", "admin")
+                Dim f = Sessione.Avvia("admin", "admin")
                 Try
                     Clicca(f.Ribbon1, "Utenti")
                     Dim v = DirectCast(f.objCurrentView.myView, viewUtenti)
@@ -116,7 +116,7 @@ Public Class GestioneTests
         Dim reparto = "R" & n, nuovo = "S" & n, att = "A" & n, muda = New Random().Next(1000000000, 2000000000)
         Using cnn = Connessione()
             Try
-                Dim f = Principale.Avvia("admin", "admin")
+                Dim f = Sessione.Avvia("admin", "admin")
                 Try
                     Clicca(f.Ribbon1, "Reparti")
                     Dim v = DirectCast(f.objCurrentView.myView, viewReparti)
@@ -188,7 +188,7 @@ Public Class GestioneTests
         Dim priorita = "P" & n, documento = "D" & n
         Using cnn = Connessione()
             Try
-                Dim f = Principale.Avvia("admin", "admin")
+                Dim f = Sessione.Avvia("admin", "admin")
                 Try
                     ' First key (TIPO_LAV) and the second (TIPO_DOC) get a value each.
                     ConRisposte(Sub() Clicca(f.Ribbon1, "Definizioni"),
@@ -239,9 +239,9 @@ Public Class GestioneTests
     Public Sub ImpostazioniScritteNeiTreFileERilette()
         Dim cartella = Path.GetDirectoryName(GetType(frmMain).Assembly.Location)
         Dim imaging = "Data Source=127.0.0.1,1;Initial Catalog=IMAGING" & n, statistica = Path.Combine(Path.GetTempPath(), "stat" & n)
-        Principale.ConFileDiConfigurazione(
+        Sessione.ConFileDiConfigurazione(
             Sub()
-                Dim f = Principale.Avvia("admin", "admin")
+                Dim f = Sessione.Avvia("admin", "admin")
                 Dim letta As String = Nothing
                 Try
                     ConRisposte(Sub() Clicca(f.Ribbon1, "Impostazioni"),
@@ -285,9 +285,9 @@ Public Class GestioneTests
                                   n & ";;;;;;;;;;Cliente " & n & ";" & New String("x"c, 40) & "Seconda riga;Sig. " & n & vbCrLf,
                              Text.Encoding.GetEncoding(1250))
         Try
-            Dim f = Principale.Avvia("admin", "admin")
+            Dim f = Sessione.Avvia("admin", "admin")
             Try
-                Principale.ConFileDiConfigurazione(
+                Sessione.ConFileDiConfigurazione(
                     Sub()
                         CFGManager.StampanteEtichetteColli = ""
                         ConRisposte(Sub() Clicca(f.Ribbon1, "da file CSV"),
