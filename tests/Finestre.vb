@@ -6,15 +6,26 @@ Imports System.Windows.Forms
 ''' </summary>
 Friend Module Finestre
     Friend Sub ConRisposte(ByVal azione As Action, ByVal rispondi As Action(Of Form))
-        Dim viste As New List(Of Form)(Application.OpenForms.Cast(Of Form))
+        Dim prima As New List(Of Form)(Application.OpenForms.Cast(Of Form))
+        Dim viste As New List(Of Form)(prima)
+        Dim orologio = Diagnostics.Stopwatch.StartNew()
+        Dim scaduto As Boolean
         Dim t As New Timer With {.Interval = 200}
+        ' Each answer runs after the tick has returned, so that a window the answer opens is answered too.
+        ' A window still open after a minute is closed and the test fails, rather than waiting forever.
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                    If f.Visible AndAlso Not viste.Contains(f) Then
                                        viste.Add(f)
-                                       rispondi(f)
+                                       f.BeginInvoke(New MethodInvoker(Sub() rispondi(f)))
                                    End If
                                Next
+                               If orologio.Elapsed.TotalSeconds > 60 Then
+                                   scaduto = True
+                                   For Each f In Application.OpenForms.Cast(Of Form).Except(prima).ToList()
+                                       f.Close()
+                                   Next
+                               End If
                            End Sub
         t.Start()
         Try
@@ -23,6 +34,7 @@ Friend Module Finestre
             t.Stop()
             t.Dispose()
         End Try
+        If scaduto Then Throw New TimeoutException("Finestra rimasta aperta")
     End Sub
 
     ''' <summary>Clicks the button of the window whose text is testo.</summary>

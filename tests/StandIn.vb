@@ -18,6 +18,8 @@ Friend Module StandIn
                 For Each nome In {"cnnDbSQL", "cnnDbImagingpro"}
                     StatoAttivita.My.MySettings.Default(nome) = cfg.SelectSingleNode("//connectionStrings/add[@name='StatoAttivita.My.MySettings." & nome & "']/@connectionString").Value
                 Next
+                ' Mono's file window opens on the desktop folder and stops on a message box where there is none.
+                IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
                 impostata = True
             End If
         End SyncLock

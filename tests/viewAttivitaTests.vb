@@ -118,13 +118,13 @@ Public Class viewAttivitaTests
     Public Sub ElencoConRepartoEDettaglio()
         Using cnn = Connessione()
             Try
-                Dim a = Nuova(cnn, "Attiva", 900)
+                Dim a = Nuova(cnn, "Attiva", 98)
                 Dim b = Nuova(cnn, "Spenta", 99, True)
                 Dim v = Vista(cnn)
                 Assert.Equal("Reparto " & reparto, Riga(v.gridAttivita, "Codice", a).Cells("DescrizioneReparto").Value)
                 Assert.True(CBool(Riga(v.gridAttivita, "Codice", b).Cells("Disabilitata").Value))
                 Assert.True(v.gridAttivita.Find(v.gridAttivita.RootTable.Columns("Codice"), ConditionOperator.Equal, a, -1, 1))
-                Assert.Equal({"Attiva", "note di prova", "900"}, {v.edDescrAttivita.Text, v.edNoteReparto.Text, v.SequenzaUpDown.Value.ToString()})
+                Assert.Equal({"Attiva", "note di prova", "98"}, {v.edDescrAttivita.Text, v.edNoteReparto.Text, v.SequenzaUpDown.Value.ToString()})
             Finally
                 Pulisci(cnn)
             End Try
@@ -137,6 +137,7 @@ Public Class viewAttivitaTests
             Dim c = Codice("T")
             codici.Add(c)
             Try
+                Nuova(cnn, "Esistente", 5)
                 Dim v = Vista(cnn)
                 Dim ultima = CInt(Valore(cnn, "SELECT MAX(Sequenza) FROM defAttivita WHERE Disabilitata = 0"))
                 ConRisposte(Sub() Clicca(Principale.Ribbon1, "Nuova"),
