@@ -416,7 +416,8 @@ Namespace Janus.Windows.UI.Dock
         End Sub
 
         ' By now the designer has added its panels to the container: add the ones it left out and
-        ' bring the filling panels to the front so that WinForms docks them last.
+        ' bring the filling panels to the front so that WinForms docks them last; controls that
+        ' are not docked (a grid placed over a filling panel) stay in front of them, in their order.
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             If ContainerControl Is Nothing Then Return
             For Each p In Panels
@@ -424,6 +425,9 @@ Namespace Janus.Windows.UI.Dock
             Next
             For Each p In Panels
                 If p.Dock = DockStyle.Fill Then p.BringToFront()
+            Next
+            For Each c In ContainerControl.Controls.Cast(Of Control)().Where(Function(x) x.Dock = DockStyle.None).Reverse().ToList()
+                c.BringToFront()
             Next
         End Sub
     End Class
