@@ -47,6 +47,7 @@ Namespace Janus.Windows.GridEX
         Private _reportedCount As Integer
         Private _filterRowCurrent As Boolean
         Private _editing As GridEXRow
+        Private _finishing As GridEXRow
         Private _totalRow As GridEXRow
         Private _filterRow As GridEXRow
         Private _newRow As GridEXRow
@@ -378,7 +379,18 @@ Namespace Janus.Windows.GridEX
 
         Private Sub List_ListChanged(sender As Object, e As ListChangedEventArgs)
             If _editing IsNot Nothing AndAlso _editing Is _newRow AndAlso e.ListChangedType = ListChangedType.ItemAdded Then Return
+            ' The list's members changed (a BindingSource given another table): the columns bind again.
+            If e.ListChangedType = ListChangedType.Reset OrElse e.ListChangedType = ListChangedType.PropertyDescriptorChanged Then
+                If Not _cm.GetItemProperties().Cast(Of PropertyDescriptor).SequenceEqual(_rootProps.Cast(Of PropertyDescriptor)) Then
+                    Bind()
+                    Return
+                End If
+            End If
             Refetch()
+            ' A row made by BindingSource.AddNew becomes the current one, as on .NET (Mono's leaves
+            ' the position where it was, and the program fills BindingSource.Current).
+            If e.ListChangedType = ListChangedType.ItemAdded AndAlso TypeOf _cm.List Is BindingSource AndAlso e.NewIndex < _cm.Count AndAlso
+                TryCast(_cm.List(e.NewIndex), DataRowView)?.IsNew Then _cm.Position = e.NewIndex
         End Sub
 
         Private Sub Cm_PositionChanged(sender As Object, e As EventArgs)
@@ -652,6 +664,7 @@ Namespace Janus.Windows.GridEX
             Get
                 If _filterRowCurrent Then Return _filterRow
                 If Owner IsNot Nothing Then Return _picked
+                If _finishing IsNot Nothing Then Return _finishing
                 Dim cell = _view.CurrentCell
                 If cell Is Nothing OrElse cell.RowIndex >= _display.Count Then Return Nothing
                 Return _display(cell.RowIndex)
@@ -1134,7 +1147,13 @@ Namespace Janus.Windows.GridEX
         Private Function FinishRowEdit() As Boolean
             Dim row = _editing
             Dim args As New CancelEventArgs
-            If row Is _newRow Then RaiseEvent AddingRecord(Me, args) Else RaiseEvent UpdatingRecord(Me, args)
+            ' The row being left stays the current one for the handlers (the view may have moved on).
+            _finishing = row
+            Try
+                If row Is _newRow Then RaiseEvent AddingRecord(Me, args) Else RaiseEvent UpdatingRecord(Me, args)
+            Finally
+                _finishing = Nothing
+            End Try
             If args.Cancel Then Return False
             _editing = Nothing
             If row Is _newRow Then
@@ -1268,6 +1287,12 @@ Namespace Janus.Windows.GridEX
             End If
         End Sub
 
+        ' Leaving the grid (say for a Save button) ends the edit of the row, as leaving the row does.
+        Protected Overrides Sub OnLeave(e As EventArgs)
+            MyBase.OnLeave(e)
+            If _editing IsNot Nothing OrElse _view.IsCurrentCellInEditMode Then UpdateData()
+        End Sub
+
         Protected Overrides Sub OnGotFocus(e As EventArgs)
             MyBase.OnGotFocus(e)
             _view.Focus()
@@ -1277,6 +1302,13 @@ Namespace Janus.Windows.GridEX
         ' Enter outside editing leaves the current row where it is (KeyPress handlers act on it).
         Private Class View
             Inherits DataGridView
+
+            ' A click gives the grid the keyboard (Mono leaves the focus where it was when the
+            ' clicked view sits in a UserControl).
+            Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+                If Not Focused Then Focus()
+                MyBase.OnMouseDown(e)
+            End Sub
 
             Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
                 If (keyData And Keys.KeyCode) = Keys.Enter AndAlso Not IsCurrentCellInEditMode Then Return False
