@@ -142,11 +142,11 @@ Partial Public Class InserisciAttivita
     Private Sub assegnaSequenza()
         sequenza = 0
         Dim row As GridEXRow
-        ' Rows whose CheckState is 0 are numbered 1, 2, 3… in grid order, and every other row is
+        ' Checked rows are numbered 1, 2, 3… in grid order, and every other row is
         ' pushed past 1000. For example, three such rows get 1, 2 and 3, while another row with
         ' Sequenza 5 becomes 1005.
         For Each row In gridAttivita.GetDataRows
-            If (row.CheckState = 0) Then
+            If (row.CheckState = RowCheckState.Checked) Then
                 sequenza += 1
                 row.BeginEdit()
                 row.Cells("Sequenza").Value = sequenza
@@ -222,10 +222,10 @@ Partial Public Class InserisciAttivita
         AttivitaBindingSource.Sort = "Sequenza"
         sequenza = 0
         Dim row2 As GridEXRow
-        ' After the sort, the rows with CheckState 0 are renumbered 1..n to remove the gaps and
+        ' After the sort, the checked rows are renumbered 1..n to remove the gaps and
         ' duplicates left above.
         For Each row2 In gridAttivita.GetDataRows
-            If (row2.CheckState = 0) Then
+            If (row2.CheckState = RowCheckState.Checked) Then
                 sequenza += 1
                 row2.BeginEdit()
                 row2.Cells("Sequenza").Value = sequenza
