@@ -314,9 +314,11 @@ Public Class LavoroManager
                     ' Example: if the highest stored number under the prefix ends in 0041, the
                     ' scalar is 41 and the new number is the prefix followed by 0042. If the
                     ' scalar does not parse, NumCommessa keeps whatever the Lavoro already
-                    ' carried. The {1:0000} format only pads, so a counter past 9999 gives a
-                    ' five-digit suffix.
-                    If Integer.TryParse(cmdGetCommessa.ExecuteScalar, nc) Then
+                    ' carried; with no job yet under the prefix the scalar is NULL, read as 0.
+                    ' The {1:0000} format only pads, so a counter past 9999 gives a five-digit
+                    ' suffix.
+                    Dim ultima As Object = cmdGetCommessa.ExecuteScalar
+                    If Integer.TryParse(If(IsDBNull(ultima), "0", ultima), nc) Then
                         lavoro.NumCommessa = String.Format("{0}{1:0000}", ns, nc + 1)
                     End If
                     cmdNuovoLavoro.Parameters("@NumCommessa").Value = lavoro.NumCommessa
@@ -545,7 +547,7 @@ Public Class LavoroManager
                             ' A failed delete is logged and skipped, and the remaining files are
                             ' still processed. OnlyErrorDialogs can show a dialog to the user in
                             ' that case.
-                            My.Computer.FileSystem.DeleteFile(a, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+                            FileIO.FileSystem.DeleteFile(a, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
                         Catch ex As Exception
                             MyLog.SystemError(My.Computer.Name & " (" & My.Application.Info.Version.ToString & "): LavoroManager", "Errore in cancellazione Allegato " & a, ex)
                         End Try
@@ -570,7 +572,7 @@ Public Class LavoroManager
                                 ' other copy failure marks the attachment as discarded with "file
                                 ' non trovato", and the row below is still written with the target
                                 ' path.
-                                My.Computer.FileSystem.CopyFile(v.PathFile, nPath, FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                                FileIO.FileSystem.CopyFile(v.PathFile, nPath, FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
                                 ' Blocks the calling thread for one second per copied file, so
                                 ' saving a job with many new attachments takes that many extra
                                 ' seconds.
@@ -598,7 +600,7 @@ Public Class LavoroManager
                 For Each v In lstAllegati
                     If v.EliminatoDa Is Nothing OrElse v.EliminatoDa.Trim = "" Then
                         Dim nPath As String = cartsogg & "\" & Path.GetFileName(v.PathFile)
-                        My.Computer.FileSystem.CopyFile(v.PathFile, nPath, FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                        FileIO.FileSystem.CopyFile(v.PathFile, nPath, FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
                         Thread.Sleep(1000)
                         v.IDLavoro = idLavoro
                         v.PathFile = nPath
@@ -771,7 +773,7 @@ Public Class LavoroManager
                         If Path.GetFileName(a) = np Then
                             If Not (allegato.EliminatoDa Is Nothing OrElse allegato.EliminatoDa.Trim = "") Then
                                 Try
-                                    My.Computer.FileSystem.DeleteFile(a, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                                    FileIO.FileSystem.DeleteFile(a, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
                                 Catch ex As Exception
                                     MyLog.SystemError(My.Computer.Name & " (" & My.Application.Info.Version.ToString & "): LavoroManager", "Errore in cancellazione Allegato " & a, ex)
                                 End Try
@@ -791,7 +793,7 @@ Public Class LavoroManager
                     If Not esistente Then
                         If allegato.EliminatoDa Is Nothing OrElse allegato.EliminatoDa.Trim = "" Then
                             Dim nPath As String = cartsogg & "\" & Path.GetFileName(allegato.PathFile)
-                            My.Computer.FileSystem.CopyFile(allegato.PathFile, nPath, FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                            FileIO.FileSystem.CopyFile(allegato.PathFile, nPath, FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
                             Threading.Thread.Sleep(50)
                             allegato.IDLavoro = idLavoro
                             allegato.PathFile = nPath
@@ -806,7 +808,7 @@ Public Class LavoroManager
                         Directory.CreateDirectory(cartsogg)
                         Threading.Thread.Sleep(50)
                         Dim nPath As String = cartsogg & "\" & Path.GetFileName(allegato.PathFile)
-                        My.Computer.FileSystem.CopyFile(allegato.PathFile, nPath, FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                        FileIO.FileSystem.CopyFile(allegato.PathFile, nPath, FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
                         Threading.Thread.Sleep(50)
                         allegato.IDLavoro = idLavoro
                         allegato.PathFile = nPath
