@@ -156,10 +156,10 @@ Partial Public Class frmLavoro
     cond = New GridEXFormatCondition(gridAttivita.RootTable.Columns("Stato"), ConditionOperator.Equal, "SOSPESO")
     cond.FormatStyle.BackColor = Color.LightPink
     gridAttivita.RootTable.FormatConditions.Add(cond)
-    cond = New GridEXFormatCondition(gridAttivita.RootTable.Columns("Stato"), ConditionOperator.Equal, "DA AVVIARE")
+    cond = New GridEXFormatCondition(gridAttivita.RootTable.Columns("Stato"), ConditionOperator.Equal, "DAAVVIARE")
     cond.FormatStyle.BackColor = Color.Yellow
     gridAttivita.RootTable.FormatConditions.Add(cond)
-    cond = New GridEXFormatCondition(gridAttivita.RootTable.Columns("Stato"), ConditionOperator.Equal, "IN LAVORO")
+    cond = New GridEXFormatCondition(gridAttivita.RootTable.Columns("Stato"), ConditionOperator.Equal, "INLAVORO")
     cond.FormatStyle.BackColor = Color.GreenYellow
     gridAttivita.RootTable.FormatConditions.Add(cond)
     cond = New GridEXFormatCondition(gridAttivita.RootTable.Columns("Stato"), ConditionOperator.Equal, "TERMINATO")
