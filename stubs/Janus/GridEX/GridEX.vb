@@ -383,9 +383,6 @@ Namespace Janus.Windows.GridEX
 
         Private Sub List_ListChanged(sender As Object, e As ListChangedEventArgs)
             If _editing IsNot Nothing AndAlso _editing Is _newRow AndAlso e.ListChangedType = ListChangedType.ItemAdded Then Return
-            ' A row the code adds through the data (BindingSource.AddNew) becomes current, which
-            ' Mono's BindingSource does not do itself.
-            If e.ListChangedType = ListChangedType.ItemAdded AndAlso e.NewIndex < _cm.Count AndAlso TypeOf _cm.List(e.NewIndex) Is DataRowView AndAlso DirectCast(_cm.List(e.NewIndex), DataRowView).IsNew Then _cm.Position = e.NewIndex
             ' The list's members changed (a BindingSource given another table): the columns bind again.
             If e.ListChangedType = ListChangedType.Reset OrElse e.ListChangedType = ListChangedType.PropertyDescriptorChanged Then
                 If Not _cm.GetItemProperties().Cast(Of PropertyDescriptor).SequenceEqual(_rootProps.Cast(Of PropertyDescriptor)) Then
@@ -394,6 +391,10 @@ Namespace Janus.Windows.GridEX
                 End If
             End If
             Refetch()
+            ' A row made by BindingSource.AddNew becomes the current one, as on .NET (Mono's leaves
+            ' the position where it was, and the program fills BindingSource.Current).
+            If e.ListChangedType = ListChangedType.ItemAdded AndAlso e.NewIndex < _cm.Count AndAlso
+                TryCast(_cm.List(e.NewIndex), DataRowView)?.IsNew Then _cm.Position = e.NewIndex
         End Sub
 
         Private Sub Cm_PositionChanged(sender As Object, e As EventArgs)
@@ -1331,6 +1332,13 @@ Namespace Janus.Windows.GridEX
         ' Enter outside editing leaves the current row where it is (KeyPress handlers act on it).
         Private Class View
             Inherits DataGridView
+
+            ' A click gives the grid the keyboard (Mono leaves the focus where it was when the
+            ' clicked view sits in a UserControl).
+            Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+                If Not Focused Then Focus()
+                MyBase.OnMouseDown(e)
+            End Sub
 
             Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
                 If (keyData And Keys.KeyCode) = Keys.Enter AndAlso Not IsCurrentCellInEditMode Then Return False
