@@ -175,7 +175,7 @@ Public Class frmFiltraLavori
                 ' Inserisco tutte quelle passate
                 For Each r As Janus.Windows.GridEX.GridEXRow In Me.gridAttivita.GetDataRows
                     ' Se è nell'elenco spunto la riga
-                    If strAttivita.Contains(r.Cells("Codice").Value) Then
+                    If strAttivita.Split(";"c).Contains(CStr(r.Cells("Codice").Value)) Then
                         r.CheckState = Janus.Windows.GridEX.RowCheckState.Checked
                     Else
                         r.CheckState = Janus.Windows.GridEX.RowCheckState.Unchecked
@@ -203,7 +203,7 @@ Public Class frmFiltraLavori
             If strAttivita IsNot Nothing Then
                 For Each r As Janus.Windows.GridEX.GridEXRow In Me.gridAttivita.GetDataRows
                     ' Se è nell'elenco spunto la riga
-                    If strAttivita.Contains(r.Cells("Codice").Value) Then
+                    If strAttivita.Split(";"c).Contains(CStr(r.Cells("Codice").Value)) Then
                         r.CheckState = Janus.Windows.GridEX.RowCheckState.Checked
                     Else
                         r.CheckState = Janus.Windows.GridEX.RowCheckState.Unchecked
