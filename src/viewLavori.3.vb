@@ -146,7 +146,7 @@ Partial Public Class viewLavori
                                     ", StatiAttivitaLavori.INLAVORO, StatiAttivitaLavori.DAAVVIARE, StatiAttivitaLavori.TERMINATO" & _
                                     " ORDER BY tblPriorita.Sequenza DESC, Lavoro.DataConsegna ASC, tblStato.Sequenza DESC, Lavoro.ID"
 
-
+        Dim timerAttivo As Boolean = Timer1.Enabled
         Try
             If Timer1.Enabled Then Timer1.Stop()
 
@@ -210,7 +210,7 @@ Partial Public Class viewLavori
         Finally
             dtLavori = Nothing
             daLavori = Nothing
-            If Timer1.Enabled Then
+            If timerAttivo Then
                 Timer1.Start()
             End If
         End Try

@@ -16,6 +16,7 @@ Partial Public Class viewLavori
             Return
         End If
 
+        Dim timerAttivo As Boolean = Timer1.Enabled
         Try
 
             ' The refresh timer is halted while the modal edit dialog is open.
@@ -110,7 +111,7 @@ Partial Public Class viewLavori
 
             End If
 
-            If Timer1.Enabled Then
+            If timerAttivo Then
                 Me.Timer1.Start()
             End If
 
