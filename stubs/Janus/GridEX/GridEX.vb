@@ -378,7 +378,18 @@ Namespace Janus.Windows.GridEX
 
         Private Sub List_ListChanged(sender As Object, e As ListChangedEventArgs)
             If _editing IsNot Nothing AndAlso _editing Is _newRow AndAlso e.ListChangedType = ListChangedType.ItemAdded Then Return
+            ' The list's members changed (a BindingSource given another table): the columns bind again.
+            If e.ListChangedType = ListChangedType.Reset OrElse e.ListChangedType = ListChangedType.PropertyDescriptorChanged Then
+                If Not _cm.GetItemProperties().Cast(Of PropertyDescriptor).SequenceEqual(_rootProps.Cast(Of PropertyDescriptor)) Then
+                    Bind()
+                    Return
+                End If
+            End If
             Refetch()
+            ' A row made by BindingSource.AddNew becomes the current one, as on .NET (Mono's leaves
+            ' the position where it was, and the program fills BindingSource.Current).
+            If e.ListChangedType = ListChangedType.ItemAdded AndAlso TypeOf _cm.List Is BindingSource AndAlso e.NewIndex < _cm.Count AndAlso
+                TryCast(_cm.List(e.NewIndex), DataRowView)?.IsNew Then _cm.Position = e.NewIndex
         End Sub
 
         Private Sub Cm_PositionChanged(sender As Object, e As EventArgs)
