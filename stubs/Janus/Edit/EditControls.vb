@@ -54,6 +54,14 @@ Namespace Janus.Windows.EditControls
         Public Property TextHorizontalAlignment As TextAlignment
         Public Property VisualStyle As Janus.Windows.UI.VisualStyle
         Public Property VisualStyleManager As VisualStyleManager
+
+        ' Mono's button draws no text when it is lower than its font's height plus 9 pixels (many of
+        ' the program's buttons are 20 pixels high): such a button draws its text itself.
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If Height < Font.Height + 9 Then TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, If(Enabled, ForeColor, SystemColors.GrayText),
+                                                                   TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine Or TextFormatFlags.EndEllipsis)
+        End Sub
     End Class
 
     Public Class UICheckBox
