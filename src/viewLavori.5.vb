@@ -85,7 +85,7 @@ Partial Public Class viewLavori
                 ' types are padded and long ones are cut. For example, "FT" becomes "_FT" and
                 ' "FATTURA" becomes "FAT". The folder name ends up as the date digits, "_", those
                 ' three characters, "_", and the document code.
-                mFilesArchivePath = mFilesArchivePath + "_" + edTipoDocumento.Text.PadLeft(3, "_").Substring(0, 3) + "_" & edCodiceDocumento.Text
+                mFilesArchivePath = (mFilesArchivePath + "_" + edTipoDocumento.Text.PadLeft(3, "_").Substring(0, 3) + "_" & edCodiceDocumento.Text).Replace("\"c, IO.Path.DirectorySeparatorChar)
                 lblLavoroAttivita.Text = edTipoDocumento.Text & " " & edCodiceDocumento.Text & " del " & edDataDocumento.Text & " - Cliente: " & edCliente.Text & " " & edSocieta.Text
                 lblLavoroAllegati.Text = lblLavoroAttivita.Text
                 lblLavoroMateriale.Text = lblLavoroAttivita.Text

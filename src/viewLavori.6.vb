@@ -403,7 +403,7 @@ Partial Public Class viewLavori
     Private Sub gridAllegati_FormattingRow(sender As Object, e As Janus.Windows.GridEX.RowLoadEventArgs) Handles gridAllegati.FormattingRow
 
         'non faccio updating nel database ma mi serve per le etichette grafiche
-        e.Row.Cells("NomeFile").Text = System.IO.Path.GetFileName(e.Row.Cells("PathFile").Value)
+        e.Row.Cells("NomeFile").Text = System.IO.Path.GetFileName(CStr(e.Row.Cells("PathFile").Value).Replace("\"c, IO.Path.DirectorySeparatorChar))
 
     End Sub
 
@@ -440,7 +440,7 @@ Partial Public Class viewLavori
 
             If fldBrowser.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
 
-                fpathdestinazione = My.Computer.FileSystem.CombinePath(fldBrowser.SelectedPath, System.IO.Path.GetFileName(pathfile))
+                fpathdestinazione = My.Computer.FileSystem.CombinePath(fldBrowser.SelectedPath, System.IO.Path.GetFileName(pathfile.Replace("\"c, IO.Path.DirectorySeparatorChar)))
 
                 ' If the user declines to overwrite, nothing is copied and no message follows.
                 If My.Computer.FileSystem.FileExists(fpathdestinazione) Then

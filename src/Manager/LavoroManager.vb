@@ -545,7 +545,7 @@ Public Class LavoroManager
                             ' A failed delete is logged and skipped, and the remaining files are
                             ' still processed. OnlyErrorDialogs can show a dialog to the user in
                             ' that case.
-                            My.Computer.FileSystem.DeleteFile(a, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+                            FileIO.FileSystem.DeleteFile(a, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
                         Catch ex As Exception
                             MyLog.SystemError(My.Computer.Name & " (" & My.Application.Info.Version.ToString & "): LavoroManager", "Errore in cancellazione Allegato " & a, ex)
                         End Try
@@ -570,7 +570,7 @@ Public Class LavoroManager
                                 ' other copy failure marks the attachment as discarded with "file
                                 ' non trovato", and the row below is still written with the target
                                 ' path.
-                                My.Computer.FileSystem.CopyFile(v.PathFile, nPath, FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                                FileIO.FileSystem.CopyFile(v.PathFile, nPath, FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
                                 ' Blocks the calling thread for one second per copied file, so
                                 ' saving a job with many new attachments takes that many extra
                                 ' seconds.
@@ -598,7 +598,7 @@ Public Class LavoroManager
                 For Each v In lstAllegati
                     If v.EliminatoDa Is Nothing OrElse v.EliminatoDa.Trim = "" Then
                         Dim nPath As String = cartsogg & "\" & Path.GetFileName(v.PathFile)
-                        My.Computer.FileSystem.CopyFile(v.PathFile, nPath, FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                        FileIO.FileSystem.CopyFile(v.PathFile, nPath, FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
                         Thread.Sleep(1000)
                         v.IDLavoro = idLavoro
                         v.PathFile = nPath
@@ -755,6 +755,8 @@ Public Class LavoroManager
                      Year(lavoro.DataDocumento).ToString("0000") & Month(lavoro.DataDocumento).ToString("00") & DateAndTime.Day(lavoro.DataDocumento).ToString("00") & "_" & _
                      lavoro.TipoDocumento.PadLeft(3, "_").Substring(0, 3) & "_" & lavoro.CodiceDocumento
             End If
+            ' Mono's Path takes only "/" between folders (MONO_IOMAP maps "\" for file access only).
+            cartsogg = cartsogg.Replace("\"c, Path.DirectorySeparatorChar) : allegato.PathFile = allegato.PathFile.Replace("\"c, Path.DirectorySeparatorChar)
             ' An attachment in use that already sits in the target folder is only written to the
             ' table. GetDirectoryName is compared as a plain string, so a different case or a
             ' trailing separator sends it through the copy branch instead.
@@ -771,7 +773,7 @@ Public Class LavoroManager
                         If Path.GetFileName(a) = np Then
                             If Not (allegato.EliminatoDa Is Nothing OrElse allegato.EliminatoDa.Trim = "") Then
                                 Try
-                                    My.Computer.FileSystem.DeleteFile(a, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                                    FileIO.FileSystem.DeleteFile(a, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
                                 Catch ex As Exception
                                     MyLog.SystemError(My.Computer.Name & " (" & My.Application.Info.Version.ToString & "): LavoroManager", "Errore in cancellazione Allegato " & a, ex)
                                 End Try
@@ -791,7 +793,7 @@ Public Class LavoroManager
                     If Not esistente Then
                         If allegato.EliminatoDa Is Nothing OrElse allegato.EliminatoDa.Trim = "" Then
                             Dim nPath As String = cartsogg & "\" & Path.GetFileName(allegato.PathFile)
-                            My.Computer.FileSystem.CopyFile(allegato.PathFile, nPath, FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                            FileIO.FileSystem.CopyFile(allegato.PathFile, nPath, FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
                             Threading.Thread.Sleep(50)
                             allegato.IDLavoro = idLavoro
                             allegato.PathFile = nPath
@@ -806,7 +808,7 @@ Public Class LavoroManager
                         Directory.CreateDirectory(cartsogg)
                         Threading.Thread.Sleep(50)
                         Dim nPath As String = cartsogg & "\" & Path.GetFileName(allegato.PathFile)
-                        My.Computer.FileSystem.CopyFile(allegato.PathFile, nPath, FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                        FileIO.FileSystem.CopyFile(allegato.PathFile, nPath, FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
                         Threading.Thread.Sleep(50)
                         allegato.IDLavoro = idLavoro
                         allegato.PathFile = nPath

@@ -96,7 +96,11 @@ Namespace Janus.Windows.GridEX
             AddHandler _view.DataError, Sub(s, e) e.ThrowException = False
             AddHandler _view.KeyDown, AddressOf View_KeyDown
             AddHandler _view.KeyPress, Sub(s, e) OnKeyPress(e)
-            AddHandler _view.MouseDown, Sub(s, e) OnMouseDown(e)
+            ' After a modal window Mono leaves the focus where it was when the grid is clicked.
+            AddHandler _view.MouseDown, Sub(s, e)
+                                            _view.Focus()
+                                            OnMouseDown(e)
+                                        End Sub
             AddHandler _view.MouseEnter, Sub(s, e) OnMouseEnter(e)
             Controls.Add(_view)
         End Sub
