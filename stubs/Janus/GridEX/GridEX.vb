@@ -47,6 +47,7 @@ Namespace Janus.Windows.GridEX
         Private _reportedCount As Integer
         Private _filterRowCurrent As Boolean
         Private _editing As GridEXRow
+        Private _finishing As GridEXRow
         Private _totalRow As GridEXRow
         Private _filterRow As GridEXRow
         Private _newRow As GridEXRow
@@ -325,14 +326,18 @@ Namespace Janus.Windows.GridEX
             Dim list = If(_cm Is Nothing, Nothing, _cm.List)
             If TypeOf list Is BindingSource Then list = DirectCast(list, BindingSource).List
             Dim table = TryCast(list, DataView)?.Table
-            If table Is Nothing Then Return
-            For Each child In RootTable.ChildTables
+            If table IsNot Nothing Then WatchChildDataTables(RootTable, table)
+        End Sub
+
+        Private Sub WatchChildDataTables(gridTable As GridEXTable, table As DataTable)
+            For Each child In gridTable.ChildTables
                 If child.Relation Is Nothing OrElse Not table.ChildRelations.Contains(child.Relation.Name) Then Continue For
                 Dim t = table.ChildRelations(child.Relation.Name).ChildTable
                 AddHandler t.RowChanged, AddressOf ChildRowChanged
                 AddHandler t.RowDeleted, AddressOf ChildRowChanged
                 AddHandler t.TableCleared, AddressOf ChildTableCleared
                 _childDataTables.Add(t)
+                WatchChildDataTables(child, t)
             Next
         End Sub
 
@@ -382,6 +387,9 @@ Namespace Janus.Windows.GridEX
 
         Private Sub List_ListChanged(sender As Object, e As ListChangedEventArgs)
             If _editing IsNot Nothing AndAlso _editing Is _newRow AndAlso e.ListChangedType = ListChangedType.ItemAdded Then Return
+            ' A row the code adds through the data (BindingSource.AddNew) becomes current, which
+            ' Mono's BindingSource does not do itself.
+            If e.ListChangedType = ListChangedType.ItemAdded AndAlso e.NewIndex < _cm.Count AndAlso TypeOf _cm.List(e.NewIndex) Is DataRowView AndAlso DirectCast(_cm.List(e.NewIndex), DataRowView).IsNew Then _cm.Position = e.NewIndex
             ' The list's members changed (a BindingSource given another table): the columns bind again.
             If e.ListChangedType = ListChangedType.Reset OrElse e.ListChangedType = ListChangedType.PropertyDescriptorChanged Then
                 If Not _cm.GetItemProperties().Cast(Of PropertyDescriptor).SequenceEqual(_rootProps.Cast(Of PropertyDescriptor)) Then
@@ -390,10 +398,6 @@ Namespace Janus.Windows.GridEX
                 End If
             End If
             Refetch()
-            ' A row made by BindingSource.AddNew becomes the current one, as on .NET (Mono's leaves
-            ' the position where it was, and the program fills BindingSource.Current).
-            If e.ListChangedType = ListChangedType.ItemAdded AndAlso TypeOf _cm.List Is BindingSource AndAlso e.NewIndex < _cm.Count AndAlso
-                TryCast(_cm.List(e.NewIndex), DataRowView)?.IsNew Then _cm.Position = e.NewIndex
         End Sub
 
         Private Sub Cm_PositionChanged(sender As Object, e As EventArgs)
@@ -446,14 +450,7 @@ Namespace Janus.Windows.GridEX
                     If _editing Is _newRow AndAlso _newRow IsNot Nothing AndAlso item Is _newRow.Item Then Continue For
                     Dim row = KnownRow(old, item, RootTable, Nothing)
                     row.ListIndex = i
-                    row.Children.Clear()
-                    For Each child In RootTable.ChildTables
-                        If child.Relation Is Nothing Then Continue For
-                        Dim items = TryCast(child.Relation.GetValue(item), IEnumerable)
-                        If items Is Nothing Then Continue For
-                        Dim rows = items.Cast(Of Object).Select(Function(x) KnownRow(old, x, child, row)).ToList()
-                        row.Children.AddRange(Sort(rows, child))
-                    Next
+                    LoadChildren(row, old)
                     If Passes(row) Then _records.Add(row)
                 Next
             End If
@@ -464,9 +461,6 @@ Namespace Janus.Windows.GridEX
             Try
                 For Each r In _records
                     RaiseLoading(r)
-                    For Each c In r.Children
-                        RaiseLoading(c)
-                    Next
                 Next
             Finally
                 _quiet -= 1
@@ -474,6 +468,19 @@ Namespace Janus.Windows.GridEX
             If _columnsDirty Then RefreshColumns()
             Reflow()
             If Owner IsNot Nothing Then Owner.DropDownChanged()
+        End Sub
+
+        ' A row's children through its table's child relations, and theirs in turn (a MUDA's comments under its detail row).
+        Private Sub LoadChildren(row As GridEXRow, old As Dictionary(Of Object, GridEXRow))
+            row.Children.Clear()
+            For Each child In row.Table.ChildTables
+                If child.Relation Is Nothing Then Continue For
+                Dim items = TryCast(child.Relation.GetValue(row.Item), IEnumerable)
+                If items Is Nothing Then Continue For
+                Dim rows = items.Cast(Of Object).Select(Function(x) KnownRow(old, x, child, row)).ToList()
+                rows.ForEach(Sub(r) LoadChildren(r, old))
+                row.Children.AddRange(Sort(rows, child))
+            Next
         End Sub
 
         Private Function KnownRow(old As Dictionary(Of Object, GridEXRow), item As Object, table As GridEXTable, parent As GridEXRow) As GridEXRow
@@ -488,6 +495,7 @@ Namespace Janus.Windows.GridEX
         Private Sub RaiseLoading(row As GridEXRow)
             row.ResetLooks()
             RaiseEvent LoadingRow(Me, New RowLoadEventArgs(row))
+            row.Children.ForEach(AddressOf RaiseLoading)
         End Sub
 
         Private Function Passes(row As GridEXRow) As Boolean
@@ -524,10 +532,7 @@ Namespace Janus.Windows.GridEX
         Friend Sub Reflow()
             If _initializing Then Return
             _display.Clear()
-            For Each r In _records
-                _display.Add(r)
-                If r.Expanded Then _display.AddRange(r.Children)
-            Next
+            _records.ForEach(AddressOf Show)
             If CanAddNew() Then
                 If _newRow Is Nothing Then _newRow = New GridEXRow(Me, RootTable, RowType.Record, Nothing, Nothing)
                 _display.Add(_newRow)
@@ -537,6 +542,11 @@ Namespace Janus.Windows.GridEX
                 _display(i).DisplayIndex = i
             Next
             SyncView()
+        End Sub
+
+        Private Sub Show(row As GridEXRow)
+            _display.Add(row)
+            If row.Expanded Then row.Children.ForEach(AddressOf Show)
         End Sub
 
         Private Sub SyncView()
@@ -597,7 +607,9 @@ Namespace Janus.Windows.GridEX
             Dim row = CurrentRow
             If _filterRowCurrent OrElse row Is _current Then Return False
             _current = row
-            If row IsNot Nothing AndAlso row.Parent IsNot Nothing Then row = row.Parent
+            While row IsNot Nothing AndAlso row.Parent IsNot Nothing
+                row = row.Parent
+            End While
             If _cm IsNot Nothing AndAlso Owner Is Nothing AndAlso row IsNot Nothing AndAlso row.Item IsNot Nothing AndAlso row.ListIndex >= 0 AndAlso row.ListIndex < _cm.Count AndAlso _cm.Position <> row.ListIndex Then
                 _pushing = True
                 Try
@@ -617,7 +629,11 @@ Namespace Janus.Windows.GridEX
 
         Private Sub MoveTo(row As GridEXRow)
             _filterRowCurrent = False
-            If row.Parent IsNot Nothing AndAlso Not row.Parent.Expanded Then row.Parent.Expanded = True
+            Dim p = row.Parent
+            While p IsNot Nothing
+                If Not p.Expanded Then p.Expanded = True
+                p = p.Parent
+            End While
             If Owner IsNot Nothing Then
                 _picked = row
                 _current = row
@@ -650,6 +666,13 @@ Namespace Janus.Windows.GridEX
             For Each row As GridEXRow In rows.Where(Function(r) r.RowType = RowType.Record AndAlso r.Item IsNot Nothing).ToList()
                 If row.Parent Is Nothing Then
                     Dim i = _cm.List.IndexOf(row.Item)
+                    ' Mono's CurrencyManager keeps its position past the end of a plain list
+                    ' that shrinks, and then fails on the next move: it steps back first.
+                    If i >= 0 AndAlso _list Is Nothing AndAlso _cm.Position = _cm.Count - 1 AndAlso _cm.Position > 0 Then
+                        _pushing = True
+                        _cm.Position -= 1
+                        _pushing = False
+                    End If
                     If i >= 0 Then _cm.RemoveAt(i)
                 ElseIf TypeOf row.Item Is DataRowView Then
                     DirectCast(row.Item, DataRowView).Delete()
@@ -667,6 +690,7 @@ Namespace Janus.Windows.GridEX
             Get
                 If _filterRowCurrent Then Return _filterRow
                 If Owner IsNot Nothing Then Return _picked
+                If _finishing IsNot Nothing Then Return _finishing
                 Dim cell = _view.CurrentCell
                 If cell Is Nothing OrElse cell.RowIndex >= _display.Count Then Return Nothing
                 Return _display(cell.RowIndex)
@@ -778,11 +802,12 @@ Namespace Janus.Windows.GridEX
             Return GetTotal(column, aggregateFunction, Nothing)
         End Function
 
-        ' Count: rows matching the condition. Max: largest non-empty value (Nothing if none).
+        ' Count: rows matching the condition. Max: largest non-empty value (Nothing if none). Sum: of the non-empty values.
         Public Function GetTotal(column As GridEXColumn, aggregateFunction As AggregateFunction, filterCondition As GridEXFilterCondition) As Object
             Dim rows = If(column.Table Is RootTable, _records, _records.SelectMany(Function(r) r.Children).Where(Function(r) r.Table Is column.Table).ToList())
             rows = rows.Where(Function(r) filterCondition Is Nothing OrElse filterCondition.Matches(r)).ToList()
             If aggregateFunction = AggregateFunction.Count Then Return rows.Count
+            If aggregateFunction = AggregateFunction.Sum Then Return rows.Select(Function(r) r.GetValue(column)).Where(Function(v) Not CellValues.IsNull(v)).Sum(Function(v) CDec(v))
             Dim max As Object = Nothing
             For Each r In rows
                 Dim v = r.GetValue(column)
@@ -992,7 +1017,7 @@ Namespace Janus.Windows.GridEX
             If row Is Nothing OrElse e.ColumnIndex >= _colMap.Count Then Return
             Select Case _colMap(e.ColumnIndex)
                 Case ExpanderColumn
-                    e.Value = If(row.Parent Is Nothing AndAlso row.Children.Count > 0, If(row.Expanded, "-", "+"), "")
+                    e.Value = If(row.Children.Count > 0, If(row.Expanded, "-", "+"), "")
                 Case CheckColumn
                     e.Value = row.Parent Is Nothing AndAlso row.CheckState = RowCheckState.Checked
                 Case Else
@@ -1010,13 +1035,19 @@ Namespace Janus.Windows.GridEX
             End Select
         End Sub
 
-        ' A child row's first cell is indented.
+        ' A child row's first cell is indented, once per level.
         Private Function CellText(row As GridEXRow, column As GridEXColumn) As String
-            Return If(row.Parent IsNot Nothing AndAlso row.Table.VisibleColumns.IndexOf(column) = 0, "      ", "") & row.Cell(column).Text
+            Dim indent = ""
+            Dim p = row.Parent
+            While p IsNot Nothing AndAlso row.Table.VisibleColumns.IndexOf(column) = 0
+                indent &= "      "
+                p = p.Parent
+            End While
+            Return indent & row.Cell(column).Text
         End Function
 
         ' Text is drawn here (without "&" prefixes); check boxes and buttons only on root records,
-        ' other rows get their own column's text or nothing in those places.
+        ' other rows get their own column's text (the total row also in check-box columns) or nothing there.
         Private Sub View_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs)
             Dim row = RowAt(e.RowIndex)
             If row Is Nothing OrElse e.ColumnIndex < 0 OrElse e.ColumnIndex >= _colMap.Count OrElse _colMap(e.ColumnIndex) = ExpanderColumn Then Return
@@ -1029,7 +1060,7 @@ Namespace Janus.Windows.GridEX
                 e.Graphics.FillRectangle(back, e.CellBounds)
             End Using
             e.Paint(e.ClipBounds, DataGridViewPaintParts.Border)
-            If c IsNot Nothing AndAlso c.ColumnType = GridEXColumn.Kind.Text Then
+            If c IsNot Nothing AndAlso (c.ColumnType = GridEXColumn.Kind.Text OrElse row.RowType = RowType.TotalRow) Then
                 TextRenderer.DrawText(e.Graphics, CellText(row, c), e.CellStyle.Font, Rectangle.Inflate(e.CellBounds, -3, 0), If(selected, e.CellStyle.SelectionForeColor, e.CellStyle.ForeColor),
                                       TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine Or TextFormatFlags.EndEllipsis Or TextFormatFlags.NoPrefix)
             End If
@@ -1149,7 +1180,13 @@ Namespace Janus.Windows.GridEX
         Private Function FinishRowEdit() As Boolean
             Dim row = _editing
             Dim args As New CancelEventArgs
-            If row Is _newRow Then RaiseEvent AddingRecord(Me, args) Else RaiseEvent UpdatingRecord(Me, args)
+            ' The row being left stays the current one for the handlers (the view may have moved on).
+            _finishing = row
+            Try
+                If row Is _newRow Then RaiseEvent AddingRecord(Me, args) Else RaiseEvent UpdatingRecord(Me, args)
+            Finally
+                _finishing = Nothing
+            End Try
             If args.Cancel Then Return False
             _editing = Nothing
             If row Is _newRow Then
@@ -1281,6 +1318,12 @@ Namespace Janus.Windows.GridEX
                 row.CancelEdit()
                 Refetch()
             End If
+        End Sub
+
+        ' Leaving the grid (say for a Save button) ends the edit of the row, as leaving the row does.
+        Protected Overrides Sub OnLeave(e As EventArgs)
+            MyBase.OnLeave(e)
+            If _editing IsNot Nothing OrElse _view.IsCurrentCellInEditMode Then UpdateData()
         End Sub
 
         Protected Overrides Sub OnGotFocus(e As EventArgs)
