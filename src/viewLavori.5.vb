@@ -85,7 +85,7 @@ Partial Public Class viewLavori
                 ' types are padded and long ones are cut. For example, "FT" becomes "_FT" and
                 ' "FATTURA" becomes "FAT". The folder name ends up as the date digits, "_", those
                 ' three characters, "_", and the document code.
-                mFilesArchivePath = (mFilesArchivePath + "_" + edTipoDocumento.Text.PadLeft(3, "_").Substring(0, 3) + "_" & edCodiceDocumento.Text).Replace("\"c, IO.Path.DirectorySeparatorChar)
+                mFilesArchivePath = (mFilesArchivePath + "_" + CStr(gridLavori.GetValue("TipoDocumento")).PadLeft(3, "_").Substring(0, 3) + "_" & edCodiceDocumento.Text).Replace("\"c, IO.Path.DirectorySeparatorChar)
                 lblLavoroAttivita.Text = edTipoDocumento.Text & " " & edCodiceDocumento.Text & " del " & edDataDocumento.Text & " - Cliente: " & edCliente.Text & " " & edSocieta.Text
                 lblLavoroAllegati.Text = lblLavoroAttivita.Text
                 lblLavoroMateriale.Text = lblLavoroAttivita.Text
@@ -143,9 +143,9 @@ Partial Public Class viewLavori
 
                 'Visualizzazione delle altre informazioni
                 If Date.TryParse(gridLavori.GetValue("DataDocumento").ToString, giorno) Then
-                    ' This builds the same folder layout as mFilesArchivePath, but the type
-                    ' segment comes from the cell's stored Value rather than its displayed Text. A
-                    ' Nothing value is treated as empty, so it pads to "___".
+                    ' This builds the same folder as mFilesArchivePath (the type's code, not its
+                    ' displayed text), and is not used. A Nothing value is treated as empty, so it
+                    ' pads to "___".
                     safety = CFGManager.FilesArchPath & "\" & edCliente.Text & "\" & Year(giorno).ToString("0000") & Month(giorno).ToString("00") & DateAndTime.Day(giorno).ToString("00") + "_" & If(gridLavori.GetRow.Cells("TipoDocumento").Value Is Nothing, "", CStr(gridLavori.GetRow.Cells("TipoDocumento").Value)).PadLeft(3, "_").Substring(0, 3) + "_" & edCodiceDocumento.Text
                 Else
                     safety = CFGManager.FilesArchPath & "\" & edCliente.Text & "\00000000_" & If(gridLavori.GetRow.Cells("TipoDocumento").Value Is Nothing, "", gridLavori.GetRow.Cells("TipoDocumento").Value.ToString).PadLeft(3, "_").Substring(0, 3) + "_" & edCodiceDocumento.Text
