@@ -15,28 +15,10 @@ Public Class LavoriTests
     ' first one's.
     Private ReadOnly G As String = "GRAF" & n, S As String = "STAM" & n, C As String = "GRAF" & n & "C"
 
-    Private Shared ReadOnly Property Principale As frmMain
-        Get
-            Return StatoAttivita.My.MyProject.Forms.frmMain
-        End Get
-    End Property
-
-    ''' <summary>The program's start with the login answered; the production list is shown.</summary>
+    ''' <summary>The program's start in a main window of its own, the login answered; the production list is shown.</summary>
     Private Function Avvia(Optional ByVal nome As String = "admin", Optional ByVal password As String = "admin") As viewLavori
-        Connessione().Dispose()
-        Dim f = Principale
-        ConRisposte(Sub()
-                        f.Show()
-                        Application.DoEvents()
-                    End Sub,
-                    Sub(w)
-                        If TypeOf w Is frmLogin Then
-                            DirectCast(w, frmLogin).UsernameTextBox.Text = nome
-                            DirectCast(w, frmLogin).PasswordTextBox.Text = password
-                            Premi(w, "LogIn")
-                        End If
-                    End Sub)
-        Return DirectCast(f.objCurrentView.myView, viewLavori)
+        StatoAttivita.My.MyProject.Forms.frmMain = Nothing
+        Return DirectCast(Sessione.Avvia(nome, password).objCurrentView.myView, viewLavori)
     End Function
 
     Private Function Scheda(ByVal chiave As String) As viewLavori
@@ -87,10 +69,6 @@ Public Class LavoriTests
         If Principale.Visible Then Principale.Close()
     End Sub
 
-    Private Shared Function Riga(ByVal grid As GridEX, ByVal chiave As String, ByVal valore As Object) As GridEXRow
-        Return grid.GetRows().FirstOrDefault(Function(r) r.Cells(chiave).Value IsNot Nothing AndAlso r.Cells(chiave).Value.Equals(valore))
-    End Function
-
     ''' <summary>The row made current as a click on it does.</summary>
     Private Shared Sub Seleziona(ByVal grid As GridEX, ByVal chiave As String, ByVal valore As Object)
         Assert.True(grid.Find(grid.RootTable.Columns(chiave), ConditionOperator.Equal, valore, -1, 1))
@@ -106,30 +84,6 @@ Public Class LavoriTests
             Return bmp.GetPixel(vista.RowHeadersWidth + 4, r.Top + r.Height \ 2)
         End Using
     End Function
-
-    ''' <summary>
-    ''' A button pressed once the answering tick is over, so that the windows it opens are answered in
-    ''' turn (ticks do not nest).
-    ''' </summary>
-    Private Shared Sub Poi(ByVal w As Form, ByVal azione As Action)
-        w.BeginInvoke(azione)
-    End Sub
-
-    ''' <summary>A key pressed in a control, as the keyboard (or a badge reader) gives it.</summary>
-    Private Shared Sub Tasto(ByVal c As Control, ByVal tasto As Keys)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(tasto)})
-    End Sub
-
-    ''' <summary>Waits for the view's refresh timer (made quick) to reload the list.</summary>
-    Private Shared Sub AttendiAggiornamento(ByVal v As viewLavori, ByVal finito As Func(Of Boolean))
-        v.Timer1.Interval = 100
-        Dim limite = Now.AddSeconds(10)
-        While Not finito() AndAlso Now < limite
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        End While
-        Assert.True(finito())
-    End Sub
 
     Private Sub Operatore(ByVal cnn As Data.SqlClient.SqlConnection, ByVal attivita As String)
         Esegui(cnn, "INSERT INTO Utente (Nome, Password, Descrizione, Tipo, Attivita, Codice, Disabilitato) VALUES (@p0, @p1, 'Operatore', 'operatore', @p2, @p3, 0)",
@@ -219,12 +173,13 @@ Public Class LavoriTests
                 Dim nuovo = Lavoro(cnn, "NORMALE", Now.AddDays(-1), G & ":DAAVVIARE")
                 Esegui(cnn, "UPDATE Attivita SET OperatorePref = @p0 WHERE IDLavoro = @p1", "op" & n, nuovo)
                 Dim diAltri = Lavoro(cnn, "NORMALE", Now.AddDays(-1), G & ":DAAVVIARE")
-                AttendiAggiornamento(v, Function() visibili().Contains(nuovo))
+                v.Timer1.Interval = 100
+                Assert.True(Attendi(Function() visibili().Contains(nuovo), 10))
                 Assert.Equal({suo, nuovo}, visibili())
 
                 Clicca(Principale.Ribbon1, "Aggiorna")
                 Assert.Equal(lavori.Count, visibili().Count)
-                AttendiAggiornamento(v, Function() visibili().Count = 2)
+                Assert.True(Attendi(Function() visibili().Count = 2, 10))
                 Clicca(Principale.Ribbon1, "Rimuovi Filtro")
                 Assert.Equal(lavori.Count, visibili().Count)
                 Assert.Contains(diAltri, visibili())
@@ -234,25 +189,6 @@ Public Class LavoriTests
                 Pulisci(cnn)
             End Try
         End Using
-    End Sub
-
-    ''' <summary>The cell of the grid's own view, made current.</summary>
-    Private Shared Function Cella(ByVal grid As GridEX, ByVal riga As GridEXRow, ByVal chiave As String) As DataGridViewCell
-        grid.Row = riga.Position
-        grid.Col = grid.RootTable.Columns.Cast(Of GridEXColumn).ToList().FindIndex(Function(c) c.Key = chiave)
-        Return Trova(Of DataGridView)(grid).First().CurrentCell
-    End Function
-
-    ''' <summary>A cell given a value as the user does: typed (or picked) in the grid's own view.</summary>
-    Private Shared Sub Scrivi(ByVal grid As GridEX, ByVal riga As GridEXRow, ByVal chiave As String, ByVal testo As String)
-        Cella(grid, riga, chiave).Value = testo
-        Application.DoEvents()
-    End Sub
-
-    ''' <summary>A click on a cell (a column button, say).</summary>
-    Private Shared Sub Clic(ByVal grid As GridEX, ByVal riga As GridEXRow, ByVal chiave As String)
-        Dim c = Cella(grid, riga, chiave)
-        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c.DataGridView, {New DataGridViewCellEventArgs(c.ColumnIndex, c.RowIndex)})
     End Sub
 
     <Fact>
@@ -299,9 +235,9 @@ Public Class LavoriTests
 
                 Dim v = Avvia()
                 Seleziona(v.gridLavori, "IDLavoro", id)
-                Scrivi(v.gridLavori, v.gridLavori.GetRow(), "OraConsegna", "15")
+                ScriviCella(v.gridLavori, v.gridLavori.GetRow(), "Ora", "15")
                 Assert.Equal(giorno.AddHours(15), consegna())
-                Scrivi(v.gridLavori, v.gridLavori.GetRow(), "DataConsegna", giorno.AddDays(1).ToShortDateString())
+                ScriviCella(v.gridLavori, v.gridLavori.GetRow(), "Consegna", giorno.AddDays(1).ToShortDateString())
                 Assert.Equal(giorno.AddDays(1).AddHours(15), consegna())
             Finally
                 Chiudi()
@@ -330,11 +266,14 @@ Public Class LavoriTests
                                 Dim f = DirectCast(w, frmCambioStato)
                                 Assert.NotNull(Riga(f.gridNuoviLavori, "IDLavoro", nuovo))
                                 Assert.Null(Riga(f.gridNuoviLavori, "IDLavoro", cambiato))
+                                modificato = Riga(f.gridLavoriModificati, "IDLavoro", cambiato)
+                                ' The activities follow the job picked in the tab shown.
+                                f.uipDati.SelectedPanel = f.uipModificati
+                                Seleziona(f.gridLavoriModificati, "IDLavoro", cambiato)
+                                Assert.Equal({S}, f.gridAttivita.GetRows().Select(Function(r) CStr(r.Cells("Codice").Value)))
+                                f.uipDati.SelectedPanel = f.uipNuovi
                                 Seleziona(f.gridNuoviLavori, "IDLavoro", nuovo)
                                 Assert.Equal({G}, f.gridAttivita.GetRows().Select(Function(r) CStr(r.Cells("Codice").Value)))
-                                modificato = Riga(f.gridLavoriModificati, "IDLavoro", cambiato)
-                                f.uipDati.SelectedPanel = f.uipModificati
-                                Application.DoEvents()
                                 Premi(f, "Chiudi")
                             End Sub)
                 Assert.Equal("NORMALE", modificato.Cells("PrioritaPrec").Value)
@@ -347,15 +286,6 @@ Public Class LavoriTests
             End Try
         End Using
     End Sub
-
-    Private Shared Function Valore(ByVal cnn As Data.SqlClient.SqlConnection, ByVal sql As String, ByVal ParamArray valori() As Object) As Object
-        Using cmd As New Data.SqlClient.SqlCommand(sql, cnn)
-            For i = 0 To valori.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valori(i))
-            Next
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
 
     ''' <summary>
     ''' The four state buttons on one activity, each confirmed in frmCambioStatoAttivita by the
@@ -412,9 +342,9 @@ Public Class LavoriTests
                 Avvia()
                 Dim v = Scheda("RTArchivio")
                 Seleziona(v.gridLavori, "IDLavoro", id)
-                ConRisposte(Sub() Clic(v.gridAttivita, Riga(v.gridAttivita, "IDAttivita", id * 10 + 1), "Duplica"), Sub(w) Premi(w, "OK"))
+                ConRisposte(Sub() CliccaCella(v.gridAttivita, Riga(v.gridAttivita, "IDAttivita", id * 10 + 1), ""), Sub(w) Premi(w, "OK"))
                 Assert.Equal(3, v.gridAttivita.RecordCount)
-                ConRisposte(Sub() Clic(v.gridAttivita, Riga(v.gridAttivita, "IDAttivita", id * 10), "Duplica"), Sub(w) Premi(w, "Si"))
+                ConRisposte(Sub() CliccaCella(v.gridAttivita, Riga(v.gridAttivita, "IDAttivita", id * 10), ""), Sub(w) Premi(w, "Si"))
                 Assert.Equal(4, Valore(cnn, "SELECT COUNT(*) FROM Attivita WHERE IDLavoro = @p0", id))
                 Assert.Equal("NUOVO", Valore(cnn, "SELECT Stato FROM StatoLavori WHERE IDLavoro = @p0 AND Sequenza = 2 AND CodiceAttivita = @p1", id, G))
                 Assert.Equal(4, Valore(cnn, "SELECT Sequenza FROM Attivita WHERE ID = @p0", id * 10 + 2))
@@ -437,11 +367,11 @@ Public Class LavoriTests
                 Dim id = Lavoro(cnn, "NORMALE", Now.AddDays(-1), G & ":DAAVVIARE")
                 Dim v = Avvia()
                 Seleziona(v.gridLavori, "IDLavoro", id)
-                Scrivi(v.gridAttivita, v.gridAttivita.GetRow(), "OperatorePref", "op" & n)
+                ScriviCella(v.gridAttivita, v.gridAttivita.GetRow(), "Operatore", "op" & n)
                 Assert.Equal("op" & n, Valore(cnn, "SELECT OperatorePref FROM Attivita WHERE ID = @p0", id * 10))
-                Scrivi(v.gridAttivita, v.gridAttivita.GetRow(), "Note", "Carta lucida")
+                ScriviCella(v.gridAttivita, v.gridAttivita.GetRow(), "Note", "Carta lucida")
                 Assert.Equal("Carta lucida", Valore(cnn, "SELECT Note FROM Attivita WHERE ID = @p0", id * 10))
-                Scrivi(v.gridAttivita, v.gridAttivita.GetRow(), "OperatorePref", "(nessuno)")
+                ScriviCella(v.gridAttivita, v.gridAttivita.GetRow(), "Operatore", "(nessuno)")
                 Assert.Equal("", Valore(cnn, "SELECT OperatorePref FROM Attivita WHERE ID = @p0", id * 10))
             Finally
                 Chiudi()
@@ -475,10 +405,10 @@ Public Class LavoriTests
                                     Dim f = DirectCast(w, frmCreaEtichette)
                                     f.edQuantita.Value = 2
                                     f.edDescrizione.Text = "Scatola " & n
-                                    Poi(f, Sub()
-                                               Premi(f, "Crea")
-                                               Premi(f, "Chiudi")
-                                           End Sub)
+                                    f.BeginInvoke(New MethodInvoker(Sub()
+                                                                        Premi(f, "Crea")
+                                                                        Premi(f, "Chiudi")
+                                                                    End Sub))
                                 Else
                                     If TypeOf w Is frmMsgBox Then messaggi.Add(DirectCast(w, frmMsgBox).lblMsg.Text)
                                     Premi(w, "OK")
@@ -521,13 +451,13 @@ Public Class LavoriTests
                                 Sub(w)
                                     If TypeOf w Is frmInserisciColli Then
                                         Dim f = DirectCast(w, frmInserisciColli)
-                                        For Each codice In codici
-                                            f.edCodice.Text = codice
+                                        For Each etichetta In codici
+                                            f.edCodice.Text = etichetta
                                             Premi(f, If(f.btnScarica.Visible, "Scarica", "Inserisci"))
                                         Next
-                                        Poi(f, Sub() Premi(f, "OK"))
+                                        Dopo(f, "OK")
                                     Else
-                                        Poi(w, Sub() Premi(w, If(TypeOf w Is frmMsgBox AndAlso DirectCast(w, frmMsgBox).btnSi.Visible, "Si", "OK")))
+                                        Dopo(w, If(TypeOf w Is frmMsgBox AndAlso DirectCast(w, frmMsgBox).btnSi.Visible, "Si", "OK"))
                                     End If
                                 End Sub)
                 Next
@@ -537,6 +467,80 @@ Public Class LavoriTests
             Finally
                 Chiudi()
                 Pulisci(cnn)
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Attachments in the list: a file added goes into the job's archive folder (named from the
+    ''' document type's code, as the editor names it), its note is edited, it is opened (the file is
+    ''' a script that leaves a mark) and copied out to a chosen folder, then removed: the archived
+    ''' file is deleted.
+    ''' </summary>
+    <Fact>
+    Public Sub AllegatiNellaLista()
+        Dim temp = Path.Combine(Path.GetTempPath(), "allegati" & n)
+        Dim sorgente = Path.Combine(temp, "script" & n & ".sh"), fuori = Path.Combine(temp, "fuori"), segno = Path.Combine(temp, "aperto")
+        Directory.CreateDirectory(fuori)
+        File.WriteAllText(sorgente, "#!/bin/sh" & vbLf & "touch " & segno & vbLf)
+        Diagnostics.Process.Start("chmod", "+x " & sorgente).WaitForExit()
+        Using cnn = Connessione()
+            Try
+                Definizioni(cnn)
+                Dim id = Lavoro(cnn, "NORMALE", New Date(2026, 3, 4), G & ":DAAVVIARE")
+                Dim archiviato = Path.Combine(temp, "C" & n, "20260304_ORD_D" & id, "script" & n & ".sh")
+                Dim v As viewLavori = Nothing
+                Sessione.ConFileDiConfigurazione(
+                    Sub()
+                        CFGManager.FilesArchPath = temp
+                        v = Avvia()
+                        Seleziona(v.gridLavori, "IDLavoro", id)
+                        v.uipTabs.SelectedPanel = v.uipAllegati
+                        ConRisposte(Sub() v.btnAggiungiAllegato.PerformClick(),
+                                    Sub(w)
+                                        If TypeOf w Is frmMsgBox Then
+                                            Premi(w, "Si")
+                                        Else
+                                            Trova(Of ComboBox)(w).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = sorgente
+                                            Dopo(w, "Open")
+                                        End If
+                                    End Sub)
+                    End Sub)
+                Assert.True(File.Exists(archiviato))
+                Dim r = v.gridAllegati.GetDataRows().Single()
+                Assert.EndsWith("script" & n & ".sh", CStr(r.Cells("PathFile").Value))
+                Assert.Equal("admin", Valore(cnn, "SELECT InseritoDa FROM Allegati WHERE IDLavoro = @p0 AND EliminatoDa IS NULL", id))
+
+                ScriviCella(v.gridAllegati, r, "Note", "Bozza " & n)
+                Assert.Equal("Bozza " & n, Valore(cnn, "SELECT Note FROM Allegati WHERE IDLavoro = @p0", id))
+
+                v.gridAllegati.Row = r.Position
+                ConRisposte(Sub() v.btnVisualizzaAllegato.PerformClick(), Sub(w) Premi(w, "OK"))
+                Assert.True(Attendi(Function() File.Exists(segno), 10))
+
+                Dim messaggio = ""
+                ConRisposte(Sub() v.btnScaricaAllegato.PerformClick(),
+                            Sub(w)
+                                If TypeOf w Is frmMsgBox Then
+                                    messaggio = DirectCast(w, frmMsgBox).lblMsg.Text
+                                    Premi(w, "OK")
+                                Else
+                                    ' Mono's folder window: the folder picked as its tree would.
+                                    DirectCast(w.GetType().GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(w), FolderBrowserDialog).SelectedPath = fuori
+                                    Dopo(w, "OK")
+                                End If
+                            End Sub)
+                Assert.Equal("Copia correttamente avvenuta", messaggio)
+                Assert.True(File.Exists(Path.Combine(fuori, "script" & n & ".sh")))
+
+                ConRisposte(Sub() v.btnRimuoviAllegato.PerformClick(), Sub(w) Premi(w, "Si"))
+                Assert.Equal("admin", Valore(cnn, "SELECT EliminatoDa FROM Allegati WHERE IDLavoro = @p0", id))
+                Assert.False(File.Exists(archiviato))
+                Assert.Equal(0, v.gridAllegati.RecordCount)
+            Finally
+                Chiudi()
+                Pulisci(cnn)
+                Directory.Delete(temp, True)
             End Try
         End Using
     End Sub
