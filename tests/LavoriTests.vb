@@ -479,8 +479,10 @@ Public Class LavoriTests
     ''' </summary>
     <Fact>
     Public Sub AllegatiNellaLista()
+        ' The file is picked in the temporary folder itself: the file window remembers the last folder
+        ' (for every later test), which must stay.
         Dim temp = Path.Combine(Path.GetTempPath(), "allegati" & n)
-        Dim sorgente = Path.Combine(temp, "script" & n & ".sh"), fuori = Path.Combine(temp, "fuori"), segno = Path.Combine(temp, "aperto")
+        Dim sorgente = Path.Combine(Path.GetTempPath(), "script" & n & ".sh"), fuori = Path.Combine(temp, "fuori"), segno = Path.Combine(temp, "aperto")
         Directory.CreateDirectory(fuori)
         File.WriteAllText(sorgente, "#!/bin/sh" & vbLf & "touch " & segno & vbLf)
         Diagnostics.Process.Start("chmod", "+x " & sorgente).WaitForExit()
@@ -541,6 +543,7 @@ Public Class LavoriTests
                 Chiudi()
                 Pulisci(cnn)
                 Directory.Delete(temp, True)
+                File.Delete(sorgente)
             End Try
         End Using
     End Sub
