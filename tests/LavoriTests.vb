@@ -86,8 +86,8 @@ Public Class LavoriTests
     End Function
 
     Private Sub Operatore(ByVal cnn As Data.SqlClient.SqlConnection, ByVal attivita As String)
-        Esegui(cnn, "INSERT INTO Utente (Nome, Password, Descrizione, Tipo, Attivita, Codice, Disabilitato) VALUES (@p0, @p1, 'Operatore', 'operatore', @p2, @p3, 0)",
-               "op" & n, Convert.ToBase64String(Text.Encoding.UTF8.GetBytes("pw" & n)), attivita, "B" & n)
+        AccessoTests.NuovoUtente(cnn, "op" & n, "pw" & n, "operatore", "B" & n)
+        Esegui(cnn, "UPDATE Utente SET Attivita = @p1 WHERE Nome = @p0", "op" & n, attivita)
     End Sub
 
     <Fact>
