@@ -123,9 +123,10 @@ Public Class viewStatisticaTests
         Assert.Equal(Today, v.ccDataFine.Value.Date)
         ' The job of today is there without any click, drawn with its state's and priority's colours.
         Dim immagine As Bitmap = Nothing
+        Dim dgv = Trova(Of DataGridView)(v.gridStatistica).First()
+        dgv.ClearSelection()   ' the current row is drawn in the selection's colours
         Dim righe = Disegna(v.gridStatistica, immagine)
         Dim i = righe.IndexOf(RigaCon(righe, "D" & id, 5))
-        Dim dgv = Trova(Of DataGridView)(v.gridStatistica).First()
         Dim priorita = dgv.GetCellDisplayRectangle(Array.IndexOf(righe(i), "URG"), i, False)
         Assert.Equal(Color.LightPink.ToArgb(), immagine.GetPixel(priorita.Right - 3, priorita.Top + priorita.Height \ 2).ToArgb())
         Dim rosso = Enumerable.Range(priorita.Left, priorita.Width).Any(Function(x) Enumerable.Range(priorita.Top, priorita.Height).Any(Function(y) immagine.GetPixel(x, y).R > 200 AndAlso immagine.GetPixel(x, y).G < 80))

@@ -757,6 +757,8 @@ Public Class LavoroManager
                      Year(lavoro.DataDocumento).ToString("0000") & Month(lavoro.DataDocumento).ToString("00") & DateAndTime.Day(lavoro.DataDocumento).ToString("00") & "_" & _
                      lavoro.TipoDocumento.PadLeft(3, "_").Substring(0, 3) & "_" & lavoro.CodiceDocumento
             End If
+            ' Mono's Path takes only "/" between folders (MONO_IOMAP maps "\" for file access only).
+            cartsogg = cartsogg.Replace("\"c, Path.DirectorySeparatorChar) : allegato.PathFile = allegato.PathFile.Replace("\"c, Path.DirectorySeparatorChar)
             ' An attachment in use that already sits in the target folder is only written to the
             ' table. GetDirectoryName is compared as a plain string, so a different case or a
             ' trailing separator sends it through the copy branch instead.

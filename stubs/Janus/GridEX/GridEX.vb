@@ -558,7 +558,8 @@ Namespace Janus.Windows.GridEX
                 Return
             End If
             Dim target = _current
-            If target IsNot Nothing AndAlso target.Position < 0 Then target = Nothing
+            ' The total row stays current only while there are no records (it was current in an empty grid).
+            If target IsNot Nothing AndAlso (target.Position < 0 OrElse target.RowType = RowType.TotalRow) Then target = Nothing
             If _cm IsNot Nothing AndAlso Owner Is Nothing AndAlso Not _pushing AndAlso (target Is Nothing OrElse (target.Table Is RootTable AndAlso target.RowType = RowType.Record AndAlso target.Item IsNot Nothing AndAlso target.ListIndex <> _cm.Position)) Then
                 target = If(_records.FirstOrDefault(Function(r) r.ListIndex = _cm.Position), target)
             End If
