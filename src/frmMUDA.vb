@@ -215,9 +215,9 @@ Public Class frmMUDA
         Dim StatoRecord As String = ""
         If Not mMuda Is Nothing Then
             id = mMuda.ID
-            ' Stato may be DBNull. "EL" blocks any save, and only existing records are asked for
-            ' confirmation.
-            StatoRecord = If(mMuda.Stato Is DBNull.Value, "", mMuda.Stato)
+            ' Stato may be Nothing (NULL in the table). "EL" blocks any save, and only existing
+            ' records are asked for confirmation.
+            StatoRecord = If(mMuda.Stato, "")
             If StatoRecord = "EL" Then
                 frmMsgBox.MostraMessaggio("Impossibile modificare una voce cancellata!", frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
                 Return False
@@ -236,7 +236,8 @@ Public Class frmMUDA
 
         Dim reparto As String = If(Me.cmbReparto.Value, Me.cmbReparto.Text).ToString()
         Dim tipo As String = If(Me.cmbTipo.Value, Me.cmbTipo.Text).ToString()
-        Dim note As String = ""
+        ' The form has no field for the cause, so an existing record keeps its own.
+        Dim causa As String = If(mMuda?.Causa, "")
         gravita = If(Me.cmbGravita.Value, Me.cmbGravita.Text).ToString()
         ' Inverse of the split in caricaDati: 2 h 15 min gives 135.
         minutiFermo = CInt(Me.edOre.Value) * 60 + CInt(Me.edMinuti.Value)
@@ -282,7 +283,7 @@ Public Class frmMUDA
                 Try
                     ' id is 0 for a new record and the loaded ID otherwise. StatoRecord is passed
                     ' through unchanged.
-                    Dim mudaTMP As New MudaManager.Muda(operatore, Operatore1, Operatore2, operatore3, Me.ccData.Value, reparto, tipo, Me.edDescrizione.Text, note, gravita,
+                    Dim mudaTMP As New MudaManager.Muda(operatore, Operatore1, Operatore2, operatore3, Me.ccData.Value, reparto, tipo, Me.edDescrizione.Text, causa, gravita,
                                           Me.chkNuovo.Checked, Me.edSoluzione.Text, Me.edSuggerimenti.Text, Me.edModo.Text, minutiFermo, Me.edCosto.Value, StatoRecord, id, Nothing)
                     MudaManager.salva(mudaTMP)
                     ' mMuda is replaced only after salva returns without throwing.

@@ -136,12 +136,15 @@ Public Class Session
       Dim proc = If(nameLen = &HFFFF, "#" & r.U16(), r.Ucs(nameLen))
       r.U16()   ' option flags
       Dim ps As New List(Of TdsParam)
+      Dim missing As String = Nothing
       While Not r.AtEnd AndAlso r.PeekByte() < &H80
         Dim p As New TdsParam With {.Name = r.BVarChar()}
-        r.U8()  ' status flags
+        ' status flags; "default value" is how SqlClient sends a parameter whose Value is Nothing
+        If (r.U8() And 2) <> 0 AndAlso missing Is Nothing Then missing = p.Name
         p.Value = r.ParamValue(p)
         ps.Add(p)
       End While
+      If missing IsNot Nothing Then Throw New TdsError(8178, "The parameterized query '(" & CStr(ps(1).Value) & ")' expects the parameter '" & missing & "', which was not supplied.")
       Dim more = Not r.AtEnd
       If more Then r.U8()   ' batch separator of the next RPC
       Dim ok As Boolean, handle = 0

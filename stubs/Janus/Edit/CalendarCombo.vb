@@ -35,6 +35,8 @@ Namespace Janus.Windows.CalendarCombo
         Private mDateFormat As DateFormat
         Private mCustomFormat As String
         Private mReadOnly As Boolean
+        Private mSvuota As Boolean
+        Private mCalendario As Boolean
 
         Public Sub New()
             ApplyFormat()
@@ -55,6 +57,12 @@ Namespace Janus.Windows.CalendarCombo
                 Return mNull
             End Get
             Set(value As Boolean)
+                ' An empty box holds no time of day: a date then picked or typed is that day at 00:00.
+                If value Then
+                    mSvuota = True
+                    MyBase.Value = MyBase.Value.Date
+                    mSvuota = False
+                End If
                 mNull = value
                 ApplyFormat()
             End Set
@@ -129,6 +137,7 @@ Namespace Janus.Windows.CalendarCombo
 
         ' A date picked by the user ends the null state.
         Protected Overrides Sub OnValueChanged(e As EventArgs)
+            If mSvuota Then Return
             IsNullDate = False
             MyBase.OnValueChanged(e)
         End Sub
@@ -136,6 +145,19 @@ Namespace Janus.Windows.CalendarCombo
         Protected Overrides Sub OnCloseUp(e As EventArgs)
             IsNullDate = False
             MyBase.OnCloseUp(e)
+        End Sub
+
+        ' Mono's drop-down calendar raises no CloseUp, nor ValueChanged when the date already held
+        ' is picked; it hands the focus back as it closes, and that ends the null state.
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            mCalendario = e.X >= Width - Height
+            MyBase.OnMouseDown(e)
+        End Sub
+
+        Protected Overrides Sub OnGotFocus(e As EventArgs)
+            If mCalendario Then IsNullDate = False
+            mCalendario = False
+            MyBase.OnGotFocus(e)
         End Sub
     End Class
 
