@@ -7,20 +7,7 @@ Imports System.Windows.Forms
 Public Class AvvioTests
     <Fact>
     Public Sub LoginEOgniSchedaCaricaLaSuaVista()
-        Connessione().Dispose()
-        Dim f = StatoAttivita.My.MyProject.Forms.frmMain
-        Finestre.ConRisposte(Sub()
-                                 f.Show()
-                                 Application.DoEvents()
-                             End Sub,
-                             Sub(w)
-                                 If TypeOf w Is frmLogin Then
-                                     Dim login = DirectCast(w, frmLogin)
-                                     login.UsernameTextBox.Text = "admin"
-                                     login.PasswordTextBox.Text = "admin"
-                                     Finestre.Premi(w, "LogIn")
-                                 End If
-                             End Sub)
+        Dim f = Sessione.Avvia("admin", "admin")
         Try
             Assert.Equal("admin", f.UtenteCorrente.Nome)
             Assert.IsType(Of viewLavori)(f.objCurrentView.myView)

@@ -32,7 +32,7 @@ Public Class LavoroEditorTests
         Using cnn = Connessione()
             Esegui(cnn, "INSERT INTO defReparto (Codice, Descrizione, Sequenza) VALUES (@p0, 'Reparto di prova', 1)", codice)
             For Each a In {"A", "B", "C"}
-                Esegui(cnn, "INSERT INTO defAttivita (Codice, Reparto, Descrizione, Sequenza, ProponiSempre, InProduzione, Disabilitata) VALUES (@p0, @p1, @p2, 1, 0, 1, 0)", codice & a, codice, "Attività " & a)
+                Esegui(cnn, "INSERT INTO defAttivita (Codice, Reparto, Descrizione, Sequenza, ProponiSempre, InProduzione, Disabilitata) VALUES (@p0, @p1, @p2, @p3, 0, 1, 0)", codice & a, codice, "Attività " & a, AscW(a))
             Next
         End Using
     End Sub
@@ -70,7 +70,7 @@ Public Class LavoroEditorTests
             ultima = cmd.ExecuteScalar()
         End Using
         Dim recapito = ""
-        Dim m = Avvia()
+        Dim m = Sessione.Avvia("admin", "admin")
         Try
             ConRisposte(Sub() Clicca(m.Ribbon1, "Nuovo"),
                         Sub(w)
@@ -123,7 +123,7 @@ Public Class LavoroEditorTests
         Dim id = LavoroInProduzione(documento)
         Dim cartellaLavoro = archivio & "\" & codice & "\" & Today.ToString("yyyyMMdd") & "_ORD_" & documento
         Dim aperto = Path.Combine(cartella, "aperto")
-        Dim m = Avvia()
+        Dim m = Sessione.Avvia("admin", "admin")
         Try
             Dim lista = Seleziona(m, id)
             ConRisposte(Sub() DoppioClic(lista.gridLavori),
@@ -169,7 +169,7 @@ Public Class LavoroEditorTests
     <Fact>
     Public Sub DuplicaLavoroConESenzaAllegati()
         Dim id = LavoroInProduzione(codice & "D")
-        Dim m = Avvia()
+        Dim m = Sessione.Avvia("admin", "admin")
         Try
             For Each conAllegati In {False, True}
                 Dim documento = codice & If(conAllegati, "S", "N")
@@ -216,7 +216,7 @@ Public Class LavoroEditorTests
     <Fact>
     Public Sub CancellaLavoroDalNastro()
         Dim id = LavoroInProduzione(codice & "C")
-        Dim m = Avvia()
+        Dim m = Sessione.Avvia("admin", "admin")
         Try
             Dim lista = Seleziona(m, id)
             ConRisposte(Sub() Clicca(m.Ribbon1, "Cancella"), Sub(w) Rispondi(w))
@@ -237,7 +237,7 @@ Public Class LavoroEditorTests
         Dim documento = codice & "P"
         Dim id = LavoroInProduzione(documento)
         Dim schede As New List(Of String)
-        Dim m = Avvia()
+        Dim m = Sessione.Avvia("admin", "admin")
         Try
             Seleziona(m, id)
             Dim risposta = Sub(w As Form)
@@ -267,7 +267,7 @@ Public Class LavoroEditorTests
     Public Sub SalvataggioSenzaClienteSenzaDocumentoODiUnDocumentoGiaRegistrato()
         Dim documento = codice & "E"
         LavoroInProduzione(documento)
-        Dim m = Avvia()
+        Dim m = Sessione.Avvia("admin", "admin")
         Try
             ConRisposte(Sub() Clicca(m.Ribbon1, "Nuovo"),
                         Sub(w)
@@ -387,24 +387,6 @@ Public Class LavoroEditorTests
 
     Private Shared Function Riga(cnn As Data.SqlClient.SqlConnection, sql As String, ParamArray valori() As Object) As Object()
         Return Righe(cnn, sql, valori).Single()
-    End Function
-
-    ''' <summary>The main window after the first administrator's login.</summary>
-    Private Shared Function Avvia() As frmMain
-        Dim m = StatoAttivita.My.MyProject.Forms.frmMain
-        ConRisposte(Sub()
-                        m.Show()
-                        Application.DoEvents()
-                    End Sub,
-                    Sub(w)
-                        If TypeOf w Is frmLogin Then
-                            Dim login = DirectCast(w, frmLogin)
-                            login.UsernameTextBox.Text = "admin"
-                            login.PasswordTextBox.Text = "admin"
-                            Premi(w, "LogIn")
-                        End If
-                    End Sub)
-        Return m
     End Function
 
     ''' <summary>

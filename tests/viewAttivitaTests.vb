@@ -8,20 +8,8 @@ Imports Janus.Windows.GridEX
 Friend Module Accesso
     ''' <summary>A main window of its own: whatever an earlier test left in the default instance goes.</summary>
     Friend Function Entra(ByVal scheda As String) As frmMain
-        Connessione().Dispose()
         StatoAttivita.My.MyProject.Forms.frmMain = Nothing
-        Dim f = StatoAttivita.My.MyProject.Forms.frmMain
-        ConRisposte(Sub()
-                        f.Show()
-                        Application.DoEvents()
-                    End Sub,
-                    Sub(w)
-                        If TypeOf w Is frmLogin Then
-                            DirectCast(w, frmLogin).UsernameTextBox.Text = "admin"
-                            DirectCast(w, frmLogin).PasswordTextBox.Text = "admin"
-                            Premi(w, "LogIn")
-                        End If
-                    End Sub)
+        Dim f = Sessione.Avvia("admin", "admin")
         Clicca(f.Ribbon1, f.Ribbon1.Tabs.First(Function(t) t.Key = scheda).Text)
         Return f
     End Function

@@ -60,18 +60,7 @@ Public Class viewStatisticaTests
         End Using
         CFGManager.MesiStatistica = 3
 
-        f = StatoAttivita.My.MyProject.Forms.frmMain
-        ConRisposte(Sub()
-                        f.Show()
-                        Application.DoEvents()
-                    End Sub,
-                    Sub(w)
-                        If TypeOf w Is frmLogin Then
-                            DirectCast(w, frmLogin).UsernameTextBox.Text = "admin"
-                            DirectCast(w, frmLogin).PasswordTextBox.Text = "admin"
-                            Premi(w, "LogIn")
-                        End If
-                    End Sub)
+        f = Sessione.Avvia("admin", "admin")
         Clicca(f.Ribbon1, "Statistiche")
         v = DirectCast(f.objCurrentView.myView, viewStatistica)
     End Sub
