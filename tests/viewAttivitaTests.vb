@@ -52,9 +52,8 @@ Friend Module Accesso
     End Sub
 
     ''' <summary>
-    ''' Presses the button once the answer in progress has returned: a window it opens is then
-    ''' answered too (the timer does not tick inside its own tick), and Mono's open-file window
-    ''' takes its Open only outside a tick.
+    ''' Presses the button once the answer in progress has returned: Mono's open-file window
+    ''' takes its Open only then.
     ''' </summary>
     Friend Sub Dopo(ByVal f As Form, ByVal testo As String)
         f.BeginInvoke(New MethodInvoker(Sub() Premi(f, testo)))
