@@ -292,6 +292,11 @@ Partial Public Class frmLavoro
     comboCliente.DroppedDown = False
   End Sub
 
+  ' Enter moves on from the customer to the job's next field.
+  Private Sub comboCliente_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles comboCliente.KeyDown
+    If e.KeyCode = Keys.Enter Then comboDocumento.Focus()
+  End Sub
+
   Private Sub comboCliente_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles comboCliente.ValueChanged
     If comboCliente.SelectedItem IsNot Nothing Then
       If CType(comboCliente.SelectedItem, Manager.ClientiManager.Cliente).Telefono IsNot Nothing Then

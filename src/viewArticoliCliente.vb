@@ -210,6 +210,22 @@ Public Class viewArticoliCliente
         End If
     End Sub
 
+    ' Enter moves on: from the customer to the article, from the article to its barcode. A code typed
+    ' by hand, not in the customer's list, first opens its description for typing.
+    Private Sub comboCliente_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles comboCliente.KeyDown
+        If e.KeyCode = Keys.Enter Then comboArticolo.Focus()
+    End Sub
+
+    Private Sub comboArticolo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles comboArticolo.KeyDown
+        If e.KeyCode <> Keys.Enter Then Return
+        If comboArticolo.SelectedItem Is Nothing Then
+            comboArticolo_ValueChanged(sender, e)
+            edDescrizione.Focus()
+        Else
+            edBarcode.Focus()
+        End If
+    End Sub
+
 
     Private Sub caricaDaXLS(ByVal filename As String, IDCliente As String)
         Dim articoliXLSLocal As New List(Of articoloXLS)

@@ -70,6 +70,7 @@ Public Class LavoroEditorTests
             ultima = cmd.ExecuteScalar()
         End Using
         Dim recapito = ""
+        Dim dopoCliente = ""
         Dim m = Sessione.Avvia("admin", "admin")
         Try
             ConRisposte(Sub() Clicca(m.Ribbon1, "Nuovo"),
@@ -78,6 +79,8 @@ Public Class LavoroEditorTests
                                 Dim f = DirectCast(w, frmLavoro)
                                 Poi(f, Sub()
                                            f.comboCliente.Value = codice
+                                           Tasto(f.comboCliente, Keys.Enter)
+                                           dopoCliente = f.ActiveControl.Name
                                            recapito = f.edRecapitoRef.Text
                                            f.comboDocumento.SelectedValue = "ORD"
                                            f.edDocumento.Text = documento
@@ -99,6 +102,7 @@ Public Class LavoroEditorTests
             If errore IsNot Nothing Then Throw errore
             Assert.Equal({"Dati Lavoro salvati."}, messaggi)
             Assert.Equal("333 1234567, mario@esempio.it", recapito)
+            Assert.Equal("comboDocumento", dopoCliente)
 
             Using cnn = Connessione()
                 Dim lavoro = Riga(cnn, "SELECT ID, RagioneSocialeCliente, ReferenteCliente, TipoDocumento, NumCommessa FROM Lavoro WHERE CodiceDocumento = @p0", documento)

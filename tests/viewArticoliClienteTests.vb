@@ -203,6 +203,33 @@ Public Class viewArticoliClienteTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Enter moves from the customer to the article; after a code typed by hand it opens the
+    ''' description, which is saved with the new article.
+    ''' </summary>
+    <Fact>
+    Public Sub InvioDopoUnCodiceNuovo()
+        Using cnn = Connessione()
+            Try
+                Dim v = Vista()
+                Scegli(v)
+                Tasto(v.comboCliente, Keys.Enter)
+                Dim visti As New List(Of String) From {v.ActiveControl.Name}
+                v.comboArticolo.Text = "N2"
+                Tasto(v.comboArticolo, Keys.Enter)
+                visti.Add(v.ActiveControl.Name & If(v.edDescrizione.ReadOnly, " chiusa", ""))
+                v.edDescrizione.Text = "Scritta a mano"
+                v.edBarcode.Text = "P4"
+                v.btnAggiungi.PerformClick()
+                ConRisposte(Sub() Clicca(Principale.Ribbon1, "Salva"), Sub(w) Premi(w, "OK"))
+                Assert.Equal({"comboArticolo", "edDescrizione"}, visti)
+                Assert.Equal("Scritta a mano", Valore(cnn, "SELECT Descrizione FROM ArticoliCliFor WHERE IDCliente = @p0 AND Codice = 'N2'", cliente))
+            Finally
+                Pulisci(cnn)
+            End Try
+        End Using
+    End Sub
+
     <Fact>
     Public Sub AnnullaModifiche()
         Using cnn = Connessione()
