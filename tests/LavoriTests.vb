@@ -96,6 +96,8 @@ Public Class LavoriTests
             Try
                 Definizioni(cnn)
                 Dim inProduzione = Lavoro(cnn, "URGENTE", Now.AddDays(-2), G & ":DAAVVIARE", S & ":NUOVO")
+                Dim conConsegna = Lavoro(cnn, "URGENTE", Now.AddDays(-2), G & ":DAAVVIARE")
+                Esegui(cnn, "UPDATE Lavoro SET DataConsegna = GETDATE() WHERE ID = @p0", conConsegna)
                 Dim nonLavorabile = Lavoro(cnn, "NORMALE", Now.AddDays(-2), G & ":INLAVORO")
                 Esegui(cnn, "UPDATE Lavoro SET Lavorabile = 0 WHERE ID = @p0", nonLavorabile)
                 Dim daConsegnare = Lavoro(cnn, "TASSATIVO", Now.AddDays(-2), G & ":TERMINATO", C & ":DAAVVIARE")
@@ -106,6 +108,8 @@ Public Class LavoriTests
                 Dim r = Riga(v.gridLavori, "IDLavoro", inProduzione)
                 Assert.NotNull(r)
                 Assert.Equal("DAAVVIARE", r.Cells("Stato").Value)
+                ' A job without a delivery date comes before one with it, as SQL Server sorts NULL.
+                Assert.True(r.Position < Riga(v.gridLavori, "IDLavoro", conConsegna).Position)
                 Assert.NotNull(Riga(v.gridLavori, "IDLavoro", nonLavorabile))
                 Assert.Null(Riga(v.gridLavori, "IDLavoro", daConsegnare))
                 Seleziona(v.gridLavori, "IDLavoro", nonLavorabile)

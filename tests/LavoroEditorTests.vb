@@ -30,7 +30,7 @@ Public Class LavoroEditorTests
             Esegui(cnn, "INSERT INTO STDAnagRiferimenti (IDAnagrafica, Nome, Cognome, Cellulare, Mail) VALUES (@p0, 'Mario', 'Rossi', '333 1234567', 'mario@esempio.it')", codice)
         End Using
         Using cnn = Connessione()
-            Esegui(cnn, "INSERT INTO defReparto (Codice, Descrizione, Sequenza) VALUES (@p0, 'Reparto di prova', 1)", codice)
+            Esegui(cnn, "INSERT INTO defReparto (Codice, Descrizione, Note, Sequenza) VALUES (@p0, 'Reparto di prova', '', 1)", codice)
             For Each a In {"A", "B", "C"}
                 Esegui(cnn, "INSERT INTO defAttivita (Codice, Reparto, Descrizione, Sequenza, ProponiSempre, InProduzione, Disabilitata) VALUES (@p0, @p1, @p2, @p3, 0, 1, 0)", codice & a, codice, "Attività " & a, AscW(a))
             Next

@@ -37,7 +37,7 @@ Public Class StatisticaTableAdaptersTests
         Using cnn = Connessione()
             Try
                 ScriviUtenti(cnn)
-                Esegui(cnn, "INSERT INTO defReparto (Codice, Descrizione) VALUES (@p0, 'Stampa'), (@p1, 'Spedizione')", "Ra" & n, "Rb" & n)
+                Esegui(cnn, "INSERT INTO defReparto (Codice, Descrizione, Note) VALUES (@p0, 'Stampa', ''), (@p1, 'Spedizione', '')", "Ra" & n, "Rb" & n)
                 Esegui(cnn, "INSERT INTO defAttivita (Codice, Reparto, Descrizione) VALUES (@p0, @p1, 'Taglio'), (@p2, @p1, 'Piega'), (@p3, @p4, 'Imballo')", "Aa" & n, "Ra" & n, "Ab" & n, "Ac" & n, "Rb" & n)
                 ' Job id in the period, job id+1 ten days before it.
                 For Each j In {id, id + 1}
@@ -101,7 +101,7 @@ Public Class StatisticaTableAdaptersTests
         Using cnn = Connessione()
             Try
                 ScriviUtenti(cnn)
-                Esegui(cnn, "INSERT INTO defReparto (Codice, Descrizione) VALUES (@p0, 'Stampa')", "Ra" & n)
+                Esegui(cnn, "INSERT INTO defReparto (Codice, Descrizione, Note) VALUES (@p0, 'Stampa', '')", "Ra" & n)
                 ' The third is deleted (EL), the fourth ten days before the period.
                 Dim nessuno = Data.SqlTypes.SqlString.Null
                 Dim muda = {New Object() {giorno.AddHours(1), "A", "LAV_NON_CONF", opA, nessuno, ""},

@@ -14,7 +14,7 @@ Public Class frmReportsTests
         Using cnn = Connessione()
             SQLDatabase.ConnectionString = StatoAttivita.My.MySettings.Default.cnnDbSQL
             Try
-                Esegui(cnn, "INSERT INTO defReparto (Codice, Descrizione) VALUES (@p0, 'Reparto di prova')", codice)
+                Esegui(cnn, "INSERT INTO defReparto (Codice, Descrizione, Note) VALUES (@p0, 'Reparto di prova', '')", codice)
                 Esegui(cnn, "INSERT INTO defAttivita (Codice, Reparto, Descrizione) VALUES (@p0, @p0, 'Attività di prova')", codice)
                 Esegui(cnn, "INSERT INTO Lavoro (ID, IDCliente, RagioneSocialeCliente, TipoDocumento, CodiceDocumento, DataDocumento, DataConsegna, Lavorazione, Priorita, Stato, OrdineEsecuzione, Lavorabile) " &
                             "VALUES (@p0, 'C1', 'Cliente di prova', 'ORD', @p1, GETDATE(), GETDATE(), 'Taglio;Stampa', 'URGENTE', 'NUOVO', 0, 1)", id, codice)

@@ -24,7 +24,7 @@ Public Class viewStatisticaTests
         vecchioGenerale = If(File.Exists(generale), File.ReadAllText(generale), Nothing)
         Using cnn = Connessione()
             Esegui(cnn, "INSERT INTO Utente (Nome, Descrizione, Tipo, Disabilitato) VALUES (@p0, @p0, 'operatore', 0), (@p1, @p1, 'operatore', 0), (@p2, @p2, 'operatore', 1)", opA, opB, opC)
-            Esegui(cnn, "INSERT INTO defReparto (Codice, Descrizione) VALUES (@p0, @p1), (@p2, @p3)", "Ra" & n, "Stampa" & n, "Rb" & n, "Spedizione" & n)
+            Esegui(cnn, "INSERT INTO defReparto (Codice, Descrizione, Note) VALUES (@p0, @p1, ''), (@p2, @p3, '')", "Ra" & n, "Stampa" & n, "Rb" & n, "Spedizione" & n)
             Esegui(cnn, "INSERT INTO defAttivita (Codice, Reparto, Descrizione) VALUES (@p0, @p1, 'Taglio'), (@p2, @p1, 'Piega'), (@p3, @p4, 'Imballo')", "Aa" & n, "Ra" & n, "Ab" & n, "Ac" & n, "Rb" & n)
             ' Job id today; on the far day job id+1 (100 h 30 min) and job id+2 (20 h).
             Dim lavori = {New Object() {id, "URGENTE", "SOSPESO", True, Today.AddHours(1)},

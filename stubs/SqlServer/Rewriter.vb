@@ -372,6 +372,23 @@ Public Class Rewriter
         End Select
         i = close + 1
         Continue While
+      ElseIf t.Is("ORDER") AndAlso i + 1 < src.Count AndAlso src(i + 1).Is("BY") Then
+        ' SQL Server sorts NULL lowest: first going up, last going down.
+        r.Add(t) : r.Add(src(i + 1))
+        Dim depth = 0, e = i + 2
+        While e < src.Count
+          If src(e).Is("(") Then depth += 1
+          If src(e).Is(")") Then depth -= 1
+          If depth < 0 OrElse (depth = 0 AndAlso src(e).Is(";", "OFFSET", "FOR", "OPTION")) Then Exit While
+          e += 1
+        End While
+        For Each item In SplitCommas(src.GetRange(i + 2, e - i - 2))
+          If Not r(r.Count - 1).Is("BY") Then r.Add(O(","))
+          r.AddRange(Transform(item))
+          r.Add(W("NULLS")) : r.Add(W(If(item(item.Count - 1).Is("DESC"), "LAST", "FIRST")))
+        Next
+        i = e
+        Continue While
       ElseIf t.Is("LIKE") Then
         r.Add(W("ILIKE"))
       ElseIf t.Is("SELECT") AndAlso i + 1 < src.Count Then
