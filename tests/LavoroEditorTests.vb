@@ -108,9 +108,9 @@ Public Class LavoroEditorTests
                 Dim attivita = Righe(cnn, "SELECT Attivita.Codice, Attivita.Sequenza, StatoAttivita.Stato, Attivita.ID FROM Attivita INNER JOIN StatoAttivita ON StatoAttivita.IDAttivita = Attivita.ID WHERE IDLavoro = @p0 ORDER BY Attivita.Sequenza", lavoro(0))
                 Assert.Equal({codice & "A 1 NUOVO", codice & "B 2 NUOVO"}, attivita.Select(Function(a) a(0) & " " & a(1) & " " & a(2)))
                 Assert.Equal(CInt(Riga(cnn, "SELECT Valore FROM Contatore WHERE ID = 'Attivita'")(0)), attivita.Max(Function(a) CInt(a(3))))
-                Dim copia = archivio & "\" & codice & "\" & Today.ToString("yyyyMMdd") & "_ORD_" & documento & "\disegno.pdf"
+                Dim copia = Path.Combine(archivio, codice, Today.ToString("yyyyMMdd") & "_ORD_" & documento, "disegno.pdf")
                 Assert.Equal(copia, Riga(cnn, "SELECT PathFile FROM Allegati WHERE IDLavoro = @p0", lavoro(0))(0))
-                Assert.Equal("pdf", File.ReadAllText(copia.Replace("\", "/")))
+                Assert.Equal("pdf", File.ReadAllText(copia))
             End Using
         Finally
             m.Close()
@@ -198,7 +198,7 @@ Public Class LavoroEditorTests
                     Dim copia = CInt(Riga(cnn, "SELECT ID FROM Lavoro WHERE CodiceDocumento = @p0", documento)(0))
                     Dim attivita = Righe(cnn, "SELECT Attivita.Codice, StatoAttivita.Stato FROM Attivita INNER JOIN StatoAttivita ON StatoAttivita.IDAttivita = Attivita.ID WHERE IDLavoro = @p0 ORDER BY Attivita.Sequenza", copia)
                     Assert.Equal({codice & "A NUOVO", codice & "B NUOVO", codice & "C NUOVO"}, attivita.Select(Function(a) a(0) & " " & a(1)))
-                    Dim allegati = Righe(cnn, "SELECT PathFile FROM Allegati WHERE IDLavoro = @p0 ORDER BY PathFile", copia).Select(Function(a) CStr(a(0)).Substring(CStr(a(0)).LastIndexOf("\") + 1))
+                    Dim allegati = Righe(cnn, "SELECT PathFile FROM Allegati WHERE IDLavoro = @p0 ORDER BY PathFile", copia).Select(Function(a) Path.GetFileName(CStr(a(0))))
                     Dim nuovaCartella = Path.Combine(archivio, codice, Today.ToString("yyyyMMdd") & "_ORD_" & documento)
                     If conAllegati Then
                         Assert.Equal({"apri.sh", "disegno.pdf"}, allegati)
@@ -210,6 +210,56 @@ Public Class LavoroEditorTests
             Next
         Finally
             m.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The archive is a folder beside the program, as the program's own setting ("Archivio") has
+    ''' it: the attachment of a job made in the editor goes into the job's one folder, and its
+    ''' duplicate copies it.
+    ''' </summary>
+    <Fact>
+    Public Sub DuplicaConAllegatiDiUnLavoroNuovo()
+        CFGManager.FilesArchPath = codice
+        Dim allegato = Sorgente(Path.Combine(cartella, "disegno.pdf"))
+        Dim m = Sessione.Avvia("admin", "admin")
+        Try
+            For Each documento In {codice & "1", codice & "2"}
+                Dim nuovo = documento.EndsWith("1")
+                Dim risposta = Sub(w As Form)
+                                   If TypeOf w Is frmLavoro Then
+                                       Dim f = DirectCast(w, frmLavoro)
+                                       Poi(f, Sub()
+                                                  f.comboCliente.Value = codice
+                                                  f.comboDocumento.SelectedValue = "ORD"
+                                                  f.edDocumento.Text = documento
+                                                  f.tabsGrLavoro.SelectedTab = f.tabAllegati
+                                                  If nuovo Then Premi(f, "Aggiungi Allegato")
+                                                  Premi(f, "Salva")
+                                              End Sub)
+                                   Else
+                                       Rispondi(w, allegato)
+                                   End If
+                               End Sub
+                If Not nuovo Then
+                    Using cnn = Connessione()
+                        Seleziona(m, CInt(Riga(cnn, "SELECT ID FROM Lavoro WHERE CodiceDocumento = @p0", codice & "1")(0)))
+                    End Using
+                End If
+                ConRisposte(Sub() Clicca(m.Ribbon1, If(nuovo, "Nuovo", "Duplica")), risposta)
+                If errore IsNot Nothing Then Throw errore
+            Next
+            Using cnn = Connessione()
+                Dim copiati = Righe(cnn, "SELECT PathFile FROM Allegati WHERE IDLavoro = (SELECT ID FROM Lavoro WHERE CodiceDocumento = @p0)", codice & "2")
+                Assert.Equal("disegno.pdf", Path.GetFileName(CStr(Assert.Single(copiati)(0))))
+                Assert.True(IO.File.Exists(CStr(copiati(0)(0))))
+            End Using
+            Assert.Empty(Directory.GetDirectories(".").Where(Function(d) d.Contains(codice & "\")))
+        Finally
+            m.Close()
+            For Each d In Directory.GetDirectories(".").Where(Function(c) c.Contains(codice))
+                Process.Start("rm", "-r '" & d & "'").WaitForExit()
+            Next
         End Try
     End Sub
 

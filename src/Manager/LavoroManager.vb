@@ -528,6 +528,8 @@ Public Class LavoroManager
                     Year(lavoro.DataDocumento).ToString("0000") & Month(lavoro.DataDocumento).ToString("00") & DateAndTime.Day(lavoro.DataDocumento).ToString("00") & "_" & _
                     lavoro.TipoDocumento.Trim.PadLeft(3, "_").Substring(0, 3) & "_" & lavoro.CodiceDocumento.Trim
             End If
+            ' As in salvaAllegato: Mono makes one folder of a name with "\" in it.
+            cartsogg = cartsogg.Replace("\"c, Path.DirectorySeparatorChar)
             If Directory.Exists(cartsogg) Then
                 Dim filesAllegati() As String = Directory.GetFiles(cartsogg)
                 For Each a As String In filesAllegati
@@ -859,6 +861,8 @@ Public Class LavoroManager
         Dim cmdLeggiID As New SqlClient.SqlCommand("SELECT MAX(ID) FROM [Allegati]")
 
         aggiornaTabellaAllegati = allegato.ID
+        ' The paths are built with "\", which Mono's File.Exists does not take in a relative path.
+        allegato.PathFile = allegato.PathFile.Replace("\"c, Path.DirectorySeparatorChar)
         Try
             Using cnn = SQLDatabase.getNewOpenConnection
                 cmdAggiornaAllegato.Parameters("@IDLavoro").Value = allegato.IDLavoro
