@@ -183,6 +183,38 @@ Public Class GestioneTests
         End Using
     End Sub
 
+    ''' <summary>A click on a department's row selector makes it the one Cancella asks about.</summary>
+    <Fact>
+    Public Sub RepartoCliccatoSulSelettoreDiRigaECorrente()
+        Dim primo = "R" & n, secondo = "S" & n
+        Using cnn = Connessione()
+            Try
+                Esegui(cnn, "INSERT INTO defReparto (Codice, Descrizione, Note, Sequenza, ProponiSempre) VALUES (@p0, @p1, '', -2, 0), (@p2, @p3, '', -1, 0)", primo, "Primo " & n, secondo, "Secondo " & n)
+                Dim f = Sessione.Avvia("admin", "admin")
+                Try
+                    Clicca(f.Ribbon1, "Reparti")
+                    Dim v = DirectCast(f.objCurrentView.myView, viewReparti)
+                    Dim posizione = Function(codice As String) v.gridReparto.GetRows().Single(Function(r) CStr(r.Cells("Codice").Value) = codice).Position
+                    v.gridReparto.Row = posizione(primo)
+                    Dim vista = Trova(Of DataGridView)(v.gridReparto).First()
+                    Dim riga = vista.GetRowDisplayRectangle(posizione(secondo), False)
+                    GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(vista, {New MouseEventArgs(MouseButtons.Left, 1, vista.RowHeadersWidth \ 2, riga.Top + riga.Height \ 2, 0)})
+                    Dim domanda = ""
+                    ConRisposte(Sub() Clicca(f.Ribbon1, "Cancella"),
+                                Sub(w)
+                                    domanda = DirectCast(w, frmMsgBox).lblMsg.Text
+                                    Premi(w, "No")
+                                End Sub)
+                    Assert.Contains("Secondo " & n, domanda)
+                Finally
+                    f.Close()
+                End Try
+            Finally
+                Esegui(cnn, "DELETE FROM defReparto WHERE Codice IN (@p0, @p1)", primo, secondo)
+            End Try
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ValoriDelleChiaviAggiuntiModificatiCancellatiEListeRicaricate()
         Dim priorita = "P" & n, documento = "D" & n
@@ -231,6 +263,37 @@ Public Class GestioneTests
                 End Try
             Finally
                 Esegui(cnn, "DELETE FROM Desvar WHERE Codice IN (@p0, @p1)", priorita, documento)
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>After Salva the values' grid still takes a new row.</summary>
+    <Fact>
+    Public Sub ValoriAncoraModificabiliDopoSalva()
+        Dim primo = "P" & n, secondo = "Q" & n
+        Using cnn = Connessione()
+            Try
+                Dim f = Sessione.Avvia("admin", "admin")
+                Try
+                    ConRisposte(Sub() Clicca(f.Ribbon1, "Definizioni"),
+                                Sub(w)
+                                    If TypeOf w Is frmDesVar Then
+                                        Dim d = DirectCast(w, frmDesVar)
+                                        d.BeginInvoke(Sub()
+                                                          Aggiungi(d.gridDesVar, primo, "Primo " & n)
+                                                          Premi(d, "Salva")
+                                                          Aggiungi(d.gridDesVar, secondo, "Secondo " & n)
+                                                          Premi(d, "Salva")
+                                                          Premi(d, "Chiudi")
+                                                      End Sub)
+                                    End If
+                                End Sub)
+                    Assert.Equal(2, CInt(Valore(cnn, "SELECT COUNT(*) FROM Desvar WHERE Codice IN (@p0, @p1)", primo, secondo)))
+                Finally
+                    f.Close()
+                End Try
+            Finally
+                Esegui(cnn, "DELETE FROM Desvar WHERE Codice IN (@p0, @p1)", primo, secondo)
             End Try
         End Using
     End Sub

@@ -381,6 +381,31 @@ Public Class LavoriTests
         End Using
     End Sub
 
+    ''' <summary>The preferred operator picked from the cell's list, as the mouse does, is saved.</summary>
+    <Fact>
+    Public Sub OperatoreSceltoDallaListaNellaGriglia()
+        Using cnn = Connessione()
+            Try
+                Definizioni(cnn)
+                Operatore(cnn, "")
+                Dim id = Lavoro(cnn, "NORMALE", Now.AddDays(-1), G & ":DAAVVIARE")
+                Dim v = Avvia()
+                Seleziona(v.gridLavori, "IDLavoro", id)
+                Dim vista = Trova(Of DataGridView)(v.gridAttivita).First()
+                vista.CurrentCell = vista(vista.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.HeaderText = "Operatore").Index, v.gridAttivita.GetRow().Position)
+                vista.BeginEdit(True)
+                Dim lista = DirectCast(vista.EditingControl, ComboBox)
+                lista.SelectedIndex = lista.Items.IndexOf("op" & n)
+                GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(lista, {EventArgs.Empty})
+                Assert.Equal("op" & n, Valore(cnn, "SELECT OperatorePref FROM Attivita WHERE ID = @p0", id * 10))
+            Finally
+                Chiudi()
+                Esegui(cnn, "DELETE FROM Utente WHERE Nome = @p0", "op" & n)
+                Pulisci(cnn)
+            End Try
+        End Using
+    End Sub
+
     ''' <summary>
     ''' Two parcel labels made for a job: Etichette rows, parcels not yet loaded, the label file as the
     ''' spooler would get it (the spooler itself is not to be had: its error is answered).

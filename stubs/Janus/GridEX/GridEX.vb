@@ -885,7 +885,7 @@ Namespace Janus.Windows.GridEX
 
 #Region "Display"
         Private Function CanAddNew() As Boolean
-            Return Owner Is Nothing AndAlso _list IsNot Nothing AndAlso _list.AllowNew AndAlso _allowAddNew = InheritableBoolean.True AndAlso _editMode = EditMode.EditOn
+            Return Owner Is Nothing AndAlso _list IsNot Nothing AndAlso _list.AllowNew AndAlso _allowAddNew = InheritableBoolean.True
         End Function
 
         Private Function FirstDataColumn() As Integer
@@ -1098,7 +1098,7 @@ Namespace Janus.Windows.GridEX
 
 #Region "User actions"
         Private Function CanEdit(row As GridEXRow, column As GridEXColumn) As Boolean
-            If row Is Nothing OrElse column Is Nothing OrElse row.RowType <> RowType.Record OrElse _editMode <> EditMode.EditOn Then Return False
+            If row Is Nothing OrElse column Is Nothing OrElse row.RowType <> RowType.Record Then Return False
             If column.ColumnType = GridEXColumn.Kind.Button OrElse Not column.Selectable OrElse (column.SelectableCells And SelectableCells.SingleCell) = 0 Then Return False
             If column.Descriptor IsNot Nothing AndAlso column.Descriptor.IsReadOnly Then Return False
             Return If(row Is _newRow, CanAddNew(), _allowEdit = InheritableBoolean.True)
@@ -1298,12 +1298,14 @@ Namespace Janus.Windows.GridEX
             Dim row = CurrentRow
             Dim c = If(row Is Nothing OrElse _view.CurrentCell Is Nothing, Nothing, ColumnAt(row, _view.CurrentCell.ColumnIndex))
             If c IsNot Nothing AndAlso c.DropDownKey <> "" Then RaiseEvent DropDown(Me, New ColumnActionEventArgs(c))
+            ' A pick from the list (Mono's, with the mouse) ends the edit, as Enter does after typing.
+            If TypeOf e.Control Is ComboBox Then AddHandler DirectCast(e.Control, ComboBox).SelectionChangeCommitted, Sub(s, a) _view.EndEdit()
         End Sub
 
         Private Sub View_KeyDown(sender As Object, e As KeyEventArgs)
             OnKeyDown(e)
             If e.Handled Then Return
-            If e.KeyCode = Keys.Delete AndAlso AllowDelete = InheritableBoolean.True AndAlso _editMode = EditMode.EditOn Then
+            If e.KeyCode = Keys.Delete AndAlso AllowDelete = InheritableBoolean.True Then
                 Dim rows = SelectedItems.Cast(Of GridEXSelectedItem).Select(Function(s) s.GetRow()).Where(Function(r) r.RowType = RowType.Record AndAlso r.Item IsNot Nothing AndAlso r IsNot _newRow).ToList()
                 If rows.Count = 0 Then Return
                 e.Handled = True
@@ -1335,10 +1337,13 @@ Namespace Janus.Windows.GridEX
             Inherits DataGridView
 
             ' A click gives the grid the keyboard (Mono leaves the focus where it was when the
-            ' clicked view sits in a UserControl).
+            ' clicked view sits in a UserControl); one on a row selector makes that row current
+            ' (Mono's only selects it).
             Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
                 If Not Focused Then Focus()
                 MyBase.OnMouseDown(e)
+                Dim hit = HitTest(e.X, e.Y)
+                If hit.Type = DataGridViewHitTestType.RowHeader AndAlso CurrentCell IsNot Nothing Then CurrentCell = Me(CurrentCell.ColumnIndex, hit.RowIndex)
             End Sub
 
             Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
