@@ -79,13 +79,20 @@ Public Class frmReports
     ''' </summary>
     Private Sub documento_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles documento.PrintPage
         Dim g As Graphics = e.Graphics
+        ' Mono's printer places and sizes text in points but clips and draws the rest in 1/100 inch: there the
+        ' page is drawn in points scaled to 1/100 inch, as the preview draws it. Line heights are taken in
+        ' 1/100 inch, the page's unit, whatever the unit of the Graphics.
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Not documento.PrintController.IsPreview Then
+            g.PageUnit = GraphicsUnit.Point
+            g.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
+        End If
         Dim area As Rectangle = e.MarginBounds
-        Dim altezza As Single = fTesto.GetHeight(g) + 4
+        Dim altezza As Single = fTesto.GetHeight(100) + 4
         Dim y As Single = area.Top
         mPagina += 1
 
         g.DrawString("SCHEDA LAVORO  " & mLavoro.TipoDocumento & " " & mLavoro.CodiceDocumento & " del " & mLavoro.DataDocumento.ToString("dd/MM/yyyy"), fTitolo, Brushes.Black, area.Left, y)
-        y += fTitolo.GetHeight(g) + 10
+        y += fTitolo.GetHeight(100) + 10
 
         If mPagina = 1 Then
             Dim consegna As String = If(mLavoro.DataConsegna.HasValue, mLavoro.DataConsegna.Value.ToString("dd/MM/yyyy HH:mm"), "")
@@ -126,7 +133,7 @@ Public Class frmReports
         Dim rettangolo As New RectangleF(area.Left + 110, y, area.Width - 110, area.Bottom - y)
         g.DrawString(etichetta & ":", fGrassetto, Brushes.Black, area.Left, y)
         g.DrawString(valore, fTesto, Brushes.Black, rettangolo)
-        Return y + Math.Max(fTesto.GetHeight(g), g.MeasureString(valore, fTesto, CInt(rettangolo.Width)).Height) + 3
+        Return y + Math.Max(fTesto.GetHeight(100), g.MeasureString(valore, fTesto, CInt(rettangolo.Width)).Height) + 3
     End Function
 
     Private Sub scriviRiga(ByVal g As Graphics, ByVal area As Rectangle, ByVal y As Single, ByVal celle() As String, ByVal carattere As Font)
@@ -134,7 +141,7 @@ Public Class frmReports
         Dim x As Single = area.Left
         For i As Integer = 0 To celle.Length - 1
             Dim larghezza As Single = area.Width * larghezze(i)
-            g.DrawString(celle(i), carattere, Brushes.Black, New RectangleF(x, y, larghezza - 4, carattere.GetHeight(g) + 2), formato)
+            g.DrawString(celle(i), carattere, Brushes.Black, New RectangleF(x, y, larghezza - 4, carattere.GetHeight(100) + 2), formato)
             x += larghezza
         Next
     End Sub
