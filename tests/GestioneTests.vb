@@ -9,12 +9,12 @@ Public Class GestioneTests
     Private ReadOnly n As String = Guid.NewGuid().ToString("N").Substring(0, 8)
 
     ''' <summary>Types a cell as the user does: the grid's view edits the cell of the column with that caption.</summary>
-    Private Shared Sub Scrivi(ByVal griglia As GridEX, ByVal riga As Integer, ByVal intestazione As String, ByVal testo As String)
+    Private Shared Sub Scrivi(ByVal griglia As GridEX, ByVal riga As Integer, ByVal intestazione As String, ByVal testo As String, Optional ByVal fine As Boolean = True)
         Dim v = Trova(Of DataGridView)(griglia).First()
         v.CurrentCell = v(v.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.HeaderText = intestazione).Index, riga)
         v.BeginEdit(True)
         v.EditingControl.Text = testo
-        v.EndEdit()
+        If fine Then v.EndEdit()
     End Sub
 
     ''' <summary>A value in the grid's new row; moving to the first row ends the new record.</summary>
@@ -267,7 +267,7 @@ Public Class GestioneTests
         End Using
     End Sub
 
-    ''' <summary>After Salva the values' grid still takes a new row.</summary>
+    ''' <summary>After Salva the values' grid still takes a new row; Salva keeps a value still being typed.</summary>
     <Fact>
     Public Sub ValoriAncoraModificabiliDopoSalva()
         Dim primo = "P" & n, secondo = "Q" & n
@@ -284,11 +284,16 @@ Public Class GestioneTests
                                                           Premi(d, "Salva")
                                                           Aggiungi(d.gridDesVar, secondo, "Secondo " & n)
                                                           Premi(d, "Salva")
+                                                          ' A value still being typed is saved too.
+                                                          Dim riga = Trova(Of DataGridView)(d.gridDesVar).First().Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells.Cast(Of DataGridViewCell).Any(Function(c) primo.Equals(c.Value))).Index
+                                                          Scrivi(d.gridDesVar, riga, "Descrizione", "Scritto " & n, False)
+                                                          Premi(d, "Salva")
                                                           Premi(d, "Chiudi")
                                                       End Sub)
                                     End If
                                 End Sub)
                     Assert.Equal(2, CInt(Valore(cnn, "SELECT COUNT(*) FROM Desvar WHERE Codice IN (@p0, @p1)", primo, secondo)))
+                    Assert.Equal("Scritto " & n, Valore(cnn, "SELECT Descrizione FROM Desvar WHERE Codice = @p0", primo))
                 Finally
                     f.Close()
                 End Try

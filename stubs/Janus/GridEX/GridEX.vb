@@ -170,7 +170,7 @@ Namespace Janus.Windows.GridEX
             End Get
             Set(value As EditMode)
                 _editMode = value
-                If value = EditMode.EditOff Then _view.CancelEdit()
+                If value = EditMode.EditOff Then UpdateData()
                 Reflow()
             End Set
         End Property
