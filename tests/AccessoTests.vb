@@ -140,6 +140,8 @@ End Class
 Friend Module Sessione
     Friend Function Avvia(ByVal nome As String, ByVal password As String) As frmMain
         Connessione().Dispose()
+        ' A new main window, as the program starts with: tests that host a view without it leave theirs behind.
+        StatoAttivita.My.MyProject.Forms.frmMain = Nothing
         Dim f = StatoAttivita.My.MyProject.Forms.frmMain
         ConRisposte(Sub()
                         f.Show()

@@ -17,7 +17,6 @@ Public Class LavoriTests
 
     ''' <summary>The program's start in a main window of its own, the login answered; the production list is shown.</summary>
     Private Function Avvia(Optional ByVal nome As String = "admin", Optional ByVal password As String = "admin") As viewLavori
-        StatoAttivita.My.MyProject.Forms.frmMain = Nothing
         Return DirectCast(Sessione.Avvia(nome, password).objCurrentView.myView, viewLavori)
     End Function
 
