@@ -360,7 +360,7 @@ Public Class LavoriTests
         End Using
     End Sub
 
-    ''' <summary>Preferred operator and note of an activity set in the grid, then the operator taken off.</summary>
+    ''' <summary>Preferred operator and note of an activity set in the grid, the operator taken off, then picked from the list.</summary>
     <Fact>
     Public Sub OperatoreENotaNellaGriglia()
         Using cnn = Connessione()
@@ -376,24 +376,7 @@ Public Class LavoriTests
                 Assert.Equal("Carta lucida", Valore(cnn, "SELECT Note FROM Attivita WHERE ID = @p0", id * 10))
                 ScriviCella(v.gridAttivita, v.gridAttivita.GetRow(), "Operatore", "(nessuno)")
                 Assert.Equal("", Valore(cnn, "SELECT OperatorePref FROM Attivita WHERE ID = @p0", id * 10))
-            Finally
-                Chiudi()
-                Esegui(cnn, "DELETE FROM Utente WHERE Nome = @p0", "op" & n)
-                Pulisci(cnn)
-            End Try
-        End Using
-    End Sub
-
-    ''' <summary>The preferred operator picked from the cell's list, as the mouse does, is saved.</summary>
-    <Fact>
-    Public Sub OperatoreSceltoDallaListaNellaGriglia()
-        Using cnn = Connessione()
-            Try
-                Definizioni(cnn)
-                Operatore(cnn, "")
-                Dim id = Lavoro(cnn, "NORMALE", Now.AddDays(-1), G & ":DAAVVIARE")
-                Dim v = Avvia()
-                Seleziona(v.gridLavori, "IDLavoro", id)
+                ' Picked from the cell's list, as the mouse does, the operator is saved too.
                 Dim vista = Trova(Of DataGridView)(v.gridAttivita).First()
                 vista.CurrentCell = vista(vista.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.HeaderText = "Operatore").Index, v.gridAttivita.GetRow().Position)
                 vista.BeginEdit(True)
