@@ -375,17 +375,12 @@ Public Class Rewriter
       ElseIf t.Is("ORDER") AndAlso i + 1 < src.Count AndAlso src(i + 1).Is("BY") Then
         ' SQL Server sorts NULL lowest: first going up, last going down.
         r.Add(t) : r.Add(src(i + 1))
-        Dim depth = 0, e = i + 2
-        While e < src.Count
-          If src(e).Is("(") Then depth += 1
-          If src(e).Is(")") Then depth -= 1
-          If depth < 0 OrElse (depth = 0 AndAlso src(e).Is(";", "OFFSET", "FOR", "OPTION")) Then Exit While
-          e += 1
-        End While
-        For Each item In SplitCommas(src.GetRange(i + 2, e - i - 2))
-          If Not r(r.Count - 1).Is("BY") Then r.Add(O(","))
-          r.AddRange(Transform(item))
-          r.Add(W("NULLS")) : r.Add(W(If(item(item.Count - 1).Is("DESC"), "LAST", "FIRST")))
+        Dim e = PartEnd(src, i + 2, ";", "OFFSET", "FOR", "OPTION")
+        Dim items = SplitCommas(src.GetRange(i + 2, e - i - 2))
+        For k = 0 To items.Count - 1
+          If k > 0 Then r.Add(O(","))
+          r.AddRange(Transform(items(k)))
+          r.Add(W("NULLS")) : r.Add(W(If(items(k)(items(k).Count - 1).Is("DESC"), "LAST", "FIRST")))
         Next
         i = e
         Continue While
@@ -406,13 +401,7 @@ Public Class Rewriter
             limit = New List(Of Tok) From {src(i + 1)}
             i += 2
           End If
-          Dim depth = 0, e = i
-          While e < src.Count
-            If src(e).Is("(") Then depth += 1
-            If src(e).Is(")") Then depth -= 1
-            If depth < 0 OrElse (depth = 0 AndAlso src(e).Is(";")) Then Exit While
-            e += 1
-          End While
+          Dim e = PartEnd(src, i, ";")
           Dim body = Transform(src.GetRange(i, e - i))
           r.AddRange(body)
           r.Add(W("LIMIT")) : r.AddRange(limit)
@@ -425,6 +414,18 @@ Public Class Rewriter
       i += 1
     End While
     Return r
+  End Function
+
+  ''' <summary>Index where the part starting at start ends: its level's closing parenthesis, one of words at its level, or the end.</summary>
+  Private Shared Function PartEnd(src As List(Of Tok), start As Integer, ParamArray words As String()) As Integer
+    Dim depth = 0, e = start
+    While e < src.Count
+      If src(e).Is("(") Then depth += 1
+      If src(e).Is(")") Then depth -= 1
+      If depth < 0 OrElse (depth = 0 AndAlso src(e).Is(words)) Then Exit While
+      e += 1
+    End While
+    Return e
   End Function
 
   ''' <summary>CONVERT(type, expr [, style]).</summary>
