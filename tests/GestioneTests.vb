@@ -194,11 +194,10 @@ Public Class GestioneTests
                 Try
                     Clicca(f.Ribbon1, "Reparti")
                     Dim v = DirectCast(f.objCurrentView.myView, viewReparti)
-                    Dim posizione = Function(codice As String) v.gridReparto.GetRows().Single(Function(r) CStr(r.Cells("Codice").Value) = codice).Position
-                    v.gridReparto.Row = posizione(primo)
+                    v.gridReparto.Row = Riga(v.gridReparto, "Codice", primo).Position
                     Dim vista = Trova(Of DataGridView)(v.gridReparto).First()
-                    Dim riga = vista.GetRowDisplayRectangle(posizione(secondo), False)
-                    GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(vista, {New MouseEventArgs(MouseButtons.Left, 1, vista.RowHeadersWidth \ 2, riga.Top + riga.Height \ 2, 0)})
+                    Dim rettangolo = vista.GetRowDisplayRectangle(Riga(v.gridReparto, "Codice", secondo).Position, False)
+                    GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(vista, {New MouseEventArgs(MouseButtons.Left, 1, vista.RowHeadersWidth \ 2, rettangolo.Top + rettangolo.Height \ 2, 0)})
                     Dim domanda = ""
                     ConRisposte(Sub() Clicca(f.Ribbon1, "Cancella"),
                                 Sub(w)
@@ -285,8 +284,7 @@ Public Class GestioneTests
                                                           Aggiungi(d.gridDesVar, secondo, "Secondo " & n)
                                                           Premi(d, "Salva")
                                                           ' A value still being typed is saved too.
-                                                          Dim riga = Trova(Of DataGridView)(d.gridDesVar).First().Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells.Cast(Of DataGridViewCell).Any(Function(c) primo.Equals(c.Value))).Index
-                                                          Scrivi(d.gridDesVar, riga, "Descrizione", "Scritto " & n, False)
+                                                          Scrivi(d.gridDesVar, Riga(d.gridDesVar, "Codice", primo).Position, "Descrizione", "Scritto " & n, False)
                                                           Premi(d, "Salva")
                                                           Premi(d, "Chiudi")
                                                       End Sub)

@@ -377,10 +377,10 @@ Public Class LavoriTests
                 ScriviCella(v.gridAttivita, v.gridAttivita.GetRow(), "Operatore", "(nessuno)")
                 Assert.Equal("", Valore(cnn, "SELECT OperatorePref FROM Attivita WHERE ID = @p0", id * 10))
                 ' Picked from the cell's list, as the mouse does, the operator is saved too.
-                Dim vista = Trova(Of DataGridView)(v.gridAttivita).First()
-                vista.CurrentCell = vista(vista.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.HeaderText = "Operatore").Index, v.gridAttivita.GetRow().Position)
-                vista.BeginEdit(True)
-                Dim lista = DirectCast(vista.EditingControl, ComboBox)
+                Dim casella = Cella(v.gridAttivita, v.gridAttivita.GetRow(), "Operatore")
+                casella.DataGridView.CurrentCell = casella
+                casella.DataGridView.BeginEdit(True)
+                Dim lista = DirectCast(casella.DataGridView.EditingControl, ComboBox)
                 lista.SelectedIndex = lista.Items.IndexOf("op" & n)
                 GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(lista, {EventArgs.Empty})
                 Assert.Equal("op" & n, Valore(cnn, "SELECT OperatorePref FROM Attivita WHERE ID = @p0", id * 10))

@@ -30,7 +30,7 @@ Friend Module Accesso
     End Function
 
     ''' <summary>The cell of row r under the column headed intestazione.</summary>
-    Private Function Cella(ByVal grid As GridEX, ByVal r As GridEXRow, ByVal intestazione As String) As DataGridViewCell
+    Friend Function Cella(ByVal grid As GridEX, ByVal r As GridEXRow, ByVal intestazione As String) As DataGridViewCell
         Dim v = Trova(Of DataGridView)(grid).First()
         Return v(v.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.HeaderText = intestazione).Index, r.Position)
     End Function
