@@ -187,10 +187,11 @@ Public Class ArticoliCFManager
                 If mID = -1 Then
                     ' The counter is read on its own connection, outside TransactionSerializable,
                     ' so a rollback of the transaction does not undo anything done there.
-                    Dim cn2 As New SqlConnection(My.Settings.cnnDbSQL)
-                    cn2.Open()
-                    mID = fendalia.common.ContatoreManager.GetInstance.getLngContatore(cn2, "ArticoliCF")
-                    cn2.Close()
+                    Using cn2 As New SqlConnection(My.Settings.cnnDbSQL)
+                        cn2.Open()
+                        mID = fendalia.common.ContatoreManager.GetInstance.getLngContatore(cn2, "ArticoliCF")
+                        cn2.Close()
+                    End Using
 
                     'inserimento dell'articolo
                     cmdinsert.Transaction = TransactionSerializable
