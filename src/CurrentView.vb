@@ -74,8 +74,8 @@ Public Class CurrentView
 
     Private Sub CancellaControlli()
         'cancello altre istanze di controlli
-        For Each ctr As Control In Me.myContainer.Controls
-            ctr.Dispose()
+        For i As Integer = Me.myContainer.Controls.Count - 1 To 0 Step -1
+            Me.myContainer.Controls(i).Dispose()
             Application.DoEvents()
         Next
     End Sub
