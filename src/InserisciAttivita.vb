@@ -121,9 +121,8 @@ Partial Public Class InserisciAttivita
             Else
                 Dim row As GridEXRow
                 For Each row In gridAttivita.GetDataRows
-                    ' If a ProponiSempre value cannot be converted, the exception ends the loop.
-                    ' Later rows keep their current check state.
-                    If (CBool(row.Cells("ProponiSempre").Value) = True) Then
+                    ' A NULL ProponiSempre leaves the row unchecked.
+                    If ((Not IsDBNull(row.Cells("ProponiSempre").Value)) AndAlso CBool(row.Cells("ProponiSempre").Value) = True) Then
                         row.CheckState = RowCheckState.Checked
                     Else
                         row.CheckState = RowCheckState.Unchecked
