@@ -265,8 +265,6 @@ Namespace Manager
             cmdAggiornaAttivita.Parameters("@CodiceOld").Value = CodiceAttivitaOld
             cmdAggiornaAttivita.ExecuteNonQuery()
 
-            AggiornaUtenti(attivita.Codice, CodiceAttivitaOld)
-
             'cancello l'attivita con il vecchio codice
             cmdCancella.Transaction = TransactionSerializable
             cmdCancella.Connection = cnSave
@@ -550,6 +548,7 @@ Namespace Manager
           mVerificaColli = att.VerificaColli
           mNote = att.Note
           mReparto = att.Reparto
+          mDisabilitata = att.Disabilitata
         End If
         If Descrizione IsNot Nothing Then mDescrizione = Descrizione
         If Sequenza >= 0 Then mSequenza = Sequenza
