@@ -321,7 +321,7 @@ Namespace Manager
             "ISNULL( NTPClienti_Settore.NCPDescrizione,'') AS Settore, ISNULL(NTPClienti_Ruolo.NCPDescrizione, '') AS Ruolo " & _
             "FROM  NTPClienti_Settore LEFT OUTER JOIN  STDAnagraficaClienti ON NTPClienti_Settore.NCPIdSettore = STDAnagraficaClienti.NCPIdSettore LEFT OUTER JOIN " & _
             " NTPClienti_Ruolo ON STDAnagraficaClienti.NCPIdRuolo = NTPClienti_Ruolo.NCPIdRuolo RIGHT OUTER JOIN [STDViewAnagrafiche]  ON STDAnagraficaClienti.IdAnagrafica = STDViewAnagrafiche.IdAnagrafica" & _
-            " WHERE IDAnagrafica = @IDCliente")
+            " WHERE STDViewAnagrafiche.IdAnagrafica = @IDCliente")
             cmdLeggi.Parameters.Add(New SqlClient.SqlParameter("@IDCliente", SqlDbType.NVarChar, 20))
 
             cmdElencaReferenti = New SqlClient.SqlCommand( _
