@@ -143,12 +143,12 @@ Public Class RepartoManager
                 ' instead.
                 If cmdAggiorna.ExecuteNonQuery() = 0 Then
                     ' A Sequenza of 0 means the next multiple of ten after the current maximum.
-                    ' For example, a maximum of 30 gives (30 + 1) * 10 = 310, and an empty table
+                    ' For example, a maximum of 30 gives 40, and an empty table
                     ' gives 10. The maximum is read inside this same transaction.
                     If Sequenza = 0 Then
                         Me.cmdMaxSequenza.Transaction = Me.TransactionSerializable
                         Me.cmdMaxSequenza.Connection = cn
-                        Sequenza = (CInt(Me.cmdMaxSequenza.ExecuteScalar()) + 1) * 10
+                        Sequenza = (CInt(Me.cmdMaxSequenza.ExecuteScalar()) \ 10 + 1) * 10
                     End If
 
                     'inserimento
