@@ -516,6 +516,9 @@ Public Class MudaManager
                     cmdUpd.Parameters("@DataMod").Value = Now
 
                     cmdUpd.Parameters("@ID").Value = nuovoMuda.ID
+                    For Each p As SqlParameter In cmdUpd.Parameters
+                        If p.Value Is Nothing Then p.Value = DBNull.Value
+                    Next
                     cmdUpd.Connection = conn
                     ' The number of affected rows is not checked, so an unknown ID still returns
                     ' True.
