@@ -116,10 +116,10 @@ Public Class PlanningManager
     End Class
 
     Public Shared Function salvaRisorsa(ByRef risorsa As PlanningManager.Risorsa) As Boolean
-        ' This matches either the row with this ID or the row with the same name and type, and
-        ' only when some stored value differs. A resource saved with unchanged values therefore
-        ' also affects zero rows and goes on to the INSERT below.
-        Dim mysqlc_U As SqlCommand = New SqlCommand("UPDATE [Risorse] SET [Nome]=@NomeRisorsa,[Tipo]=@TipoRisorsa,[Ore]=@Ore,[Minuti]=@Minuti,[Disabilitata]=@Disabilitata,[UserMod]=@UserMod,[DataMod]=@DataMod WHERE ((ID=@ID) AND ([Nome]<>@NomeRisorsa OR [Tipo]<>@TipoRisorsa OR [Ore]<>@Ore OR [Minuti]<>@Minuti OR [Disabilitata]<>@Disabilitata)) OR (([Nome]=@NomeRisorsa AND [Tipo]=@TipoRisorsa) AND ([Ore]<>@Ore OR [Minuti]<>@Minuti OR [Disabilitata]<>@Disabilitata))")
+        ' This matches either the row with this ID or the row with the same name and type,
+        ' whether or not any stored value differs. Only a resource with no such row goes on to
+        ' the INSERT below.
+        Dim mysqlc_U As SqlCommand = New SqlCommand("UPDATE [Risorse] SET [Nome]=@NomeRisorsa,[Tipo]=@TipoRisorsa,[Ore]=@Ore,[Minuti]=@Minuti,[Disabilitata]=@Disabilitata,[UserMod]=@UserMod,[DataMod]=@DataMod WHERE (ID=@ID) OR ([Nome]=@NomeRisorsa AND [Tipo]=@TipoRisorsa)")
         mysqlc_U.Parameters.Add("@NomeRisorsa", SqlDbType.NVarChar, 50)
         mysqlc_U.Parameters.Add("@TipoRisorsa", SqlDbType.NVarChar, 20)
         mysqlc_U.Parameters.Add("@Ore", SqlDbType.Int)
@@ -170,8 +170,8 @@ Public Class PlanningManager
         Catch ex As Exception
             MyLog.SystemError(My.Computer.Name & " (" & My.Application.Info.Version.ToString & ") - PlanningManager", "Errore in salvaRisorse", ex)
             ' Every failure surfaces with this duplicate message, whatever its cause. The original
-            ' exception is kept only in the log.
-            Throw New Exception("Risorsa già presente: impossibile creare duplicati per nome e tipo risorsa.")
+            ' exception is kept in the log and as the inner exception.
+            Throw New Exception("Risorsa già presente: impossibile creare duplicati per nome e tipo risorsa.", ex)
         End Try
     End Function
 
@@ -409,7 +409,7 @@ Public Class PlanningManager
                         If pattern.Interval = 1 Then
                             recurrenceText = recurrenceText & " giorno"
                         Else
-                            recurrenceText = recurrenceText & CStr(pattern.Interval) & " giorni"
+                            recurrenceText = recurrenceText & " " & CStr(pattern.Interval) & " giorni"
                         End If
                     Case Schedule.DailyRecurrenceMode.EveryWeekDay
                         recurrenceText = recurrenceText & " giorno lavorativo"
@@ -418,9 +418,9 @@ Public Class PlanningManager
                 End Select
             Case Schedule.RecurrenceType.Weekly
                 If (pattern.Interval > 1) Then
-                    recurrenceText = recurrenceText & CStr(pattern.Interval) & " settimane il "
+                    recurrenceText = recurrenceText & " " & CStr(pattern.Interval) & " settimane il"
                 End If
-                recurrenceText = recurrenceText & getDayOfWeekText(pattern.DayOfWeek)
+                recurrenceText = recurrenceText & " " & getDayOfWeekText(pattern.DayOfWeek)
 
             Case Schedule.RecurrenceType.Monthly
                 ' An interval of 0 or 1 is worded as every month.
@@ -430,7 +430,7 @@ Public Class PlanningManager
                     recurrenceText = recurrenceText & " il giorno " & CStr(pattern.DayOfMonth) & " di ogni " & CStr(pattern.Interval) & " mesi"
                 End If
             Case Schedule.RecurrenceType.MonthNth
-                recurrenceText = recurrenceText & CStr(pattern.OccurrenceInMonth) & " " & getDayOfWeekText(pattern.DayOfWeek)
+                recurrenceText = recurrenceText & " " & CStr(pattern.OccurrenceInMonth) & " " & getDayOfWeekText(pattern.DayOfWeek)
                 If pattern.Interval <= 1 Then
                     recurrenceText = recurrenceText & " di ogni mese"
 
@@ -440,9 +440,9 @@ Public Class PlanningManager
             Case Schedule.RecurrenceType.Yearly
                 ' The month name comes from the current culture, so it is Italian only when the
                 ' thread culture is Italian.
-                recurrenceText = recurrenceText & Globalization.DateTimeFormatInfo.CurrentInfo.GetMonthName(pattern.MonthOfYear) & " " & CStr(pattern.DayOfMonth)
+                recurrenceText = recurrenceText & " " & Globalization.DateTimeFormatInfo.CurrentInfo.GetMonthName(pattern.MonthOfYear) & " " & CStr(pattern.DayOfMonth)
             Case Schedule.RecurrenceType.YearNth
-                recurrenceText = recurrenceText & CStr(pattern.OccurrenceInMonth) & " " & getDayOfWeekText(pattern.DayOfWeek)
+                recurrenceText = recurrenceText & " " & CStr(pattern.OccurrenceInMonth) & " " & getDayOfWeekText(pattern.DayOfWeek)
                 recurrenceText = recurrenceText & " di " & Globalization.DateTimeFormatInfo.CurrentInfo.GetMonthName(pattern.MonthOfYear)
 
 
