@@ -26,7 +26,12 @@ Public Class PrinterManager
         End Structure
 
         <DllImport("winspool.Drv", EntryPoint:="OpenPrinterW", ExactSpelling:=True, CharSet:=CharSet.Unicode, SetLastError:=True, CallingConvention:=CallingConvention.StdCall)>
+        Private Shared Function OpenPrinterNative(ByVal src As String, ByRef hPrinter As IntPtr, ByVal pd As IntPtr) As Boolean
+
+        End Function
+
         Shared Function OpenPrinter(ByVal src As String, ByRef hPrinter As IntPtr, ByVal pd As Long) As Boolean
+            Return OpenPrinterNative(src, hPrinter, New IntPtr(pd))
 
         End Function
 
@@ -105,7 +110,7 @@ Public Class PrinterManager
         ''' </summary>
         Public Shared Function SendFileToPrinter(ByVal szPrinterName As String, ByVal szFileName As String) As Boolean
 
-            Dim fs As New FileStream(szFileName, FileMode.Open)
+            Dim fs As New FileStream(szFileName, FileMode.Open, FileAccess.Read)
             'Create a BinaryReader on the file
             Dim br As New BinaryReader(fs)
             'Dim an array of bytes large enough to hold the file's contents
