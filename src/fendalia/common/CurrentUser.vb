@@ -275,12 +275,12 @@ Namespace fendalia.common
 
                 cmdAutentifica.Connection = cnn
                 cmdAutentifica.Parameters("@Nome").Value = Nome
-                cmdAutentifica.Parameters("@Password").Value = cleanPassword
+                cmdAutentifica.Parameters("@Password").Value = If(CObj(cleanPassword), DBNull.Value)
                 result = cmdAutentifica.ExecuteScalar
                 If result Is Nothing OrElse result Is DBNull.Value Then
                     'prova a vedere se esiste il vecchio utente nella versione precedente
                     cleanPassword = Encode(Password)
-                    cmdAutentifica.Parameters("@Password").Value = cleanPassword
+                    cmdAutentifica.Parameters("@Password").Value = If(CObj(cleanPassword), DBNull.Value)
                     result = cmdAutentifica.ExecuteScalar
                 End If
 
