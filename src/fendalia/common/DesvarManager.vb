@@ -140,7 +140,8 @@ Namespace fendalia.common
                     leggi = Vars
                 End Using
             Catch ex As Exception
-                leggi = Nothing
+                MyLog.SystemError(My.Computer.Name & " (" & My.Application.Info.Version.ToString & "): " & "DesvarManager", "Errore nella lettura della chiave in desvar", ex)
+                Throw New Exception("Errore nella lettura della chiave in desvar.", ex)
             Finally
                 If Not r Is Nothing Then
                     If Not r.IsClosed Then
