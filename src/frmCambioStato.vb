@@ -136,13 +136,14 @@ Public Class frmCambioStato
 		' are.
 		If e.Row.Table.Key = gridLavoriModificati.RootTable.Key Then
 			' Evidenzia cambiamenti
-			Dim gFormat As New Janus.Windows.GridEX.GridEXFormatStyle
-			gFormat.FontBold = Janus.Windows.GridEX.TriState.True
+			Dim gFormat As Janus.Windows.GridEX.GridEXFormatStyle
 			' Cells 7 to 16 are compared in pairs by position (7-8, 9-10, 11-12, 13-14, 15-16), so
 			' moving columns in the layout changes which values are compared. Offsets 0, 4 and 8
 			' (cells 7, 11, 15) turn red and offsets 2 and 6 (cells 9, 13) turn yellow.
 			For myrow As Integer = 7 To 15 Step 2
 				If e.Row.Cells(myrow).Text <> e.Row.Cells(myrow + 1).Text Then
+					gFormat = New Janus.Windows.GridEX.GridEXFormatStyle
+					gFormat.FontBold = Janus.Windows.GridEX.TriState.True
 					Select Case myrow - 7
 						Case 0, 4, 8
 							gFormat.BackColor = Color.Red
