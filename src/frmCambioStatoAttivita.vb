@@ -266,6 +266,12 @@ Public Class frmCambioStatoAttivita
 
     Private Sub Salva()
 
+        If Me.cmbStato.SelectedValue Is Nothing Then
+            frmMsgBox.MostraMessaggio("Selezionare uno stato valido.", frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
+            Me.cmbStato.Focus()
+            Exit Sub
+        End If
+
         Me.mNuovoStato = Me.cmbStato.SelectedValue.ToString
 
         If Not Me.cmbOperatore.SelectedValue Is Nothing AndAlso Not Me.cmbOperatore.SelectedValue.ToString.Trim = "" Then
@@ -326,7 +332,7 @@ Public Class frmCambioStatoAttivita
             End If
 
             If Me.mStato <> Me.mNuovoStato Then 'lo stato che ho selezionato io è diverso dal valore originale di partenza (ricaricato da me)
-                If Me.mNuovoStato = "INLAVORO" AndAlso (Me.mAttivita.AvviataDa Is Nothing OrElse Me.mAttivita.AvviataDa = "") Then
+                If Me.mNuovoStato = "INLAVORO" AndAlso (Me.mAvviataDa Is Nothing OrElse Me.mAvviataDa = "") Then
 
                     Me.mAvviataDa = Me.mOperatore
                     Me.mAvviataIl = Now
@@ -357,10 +363,12 @@ Public Class frmCambioStatoAttivita
                 If Not Me.mAttivita Is Nothing Then
                     LMan.aggiornaStatoAttivita(IDAttivita, Me.mStato, Me.mOperatore, Me.mNoteOperatore, Me.mOre, Me.mMinuti, Me.mAvviataDa, Me.mAvviataIl, Me.mTerminataDa, Me.mTerminataIl, Me.mColliCaricati, Me.IDStato)
                     Manager.LavoroManager.aggiornaAttivitaLavoro(Me.IDAttivita, Me.mOperatorePreferenziale, Me.mNoteAmministrative, 0, 0)
-                End If
 
-                Me.DialogResult = Windows.Forms.DialogResult.OK
-                Me.Close()
+                    Me.DialogResult = Windows.Forms.DialogResult.OK
+                    Me.Close()
+                Else
+                    frmMsgBox.MostraMessaggio("Dati dell'attività non disponibili: impossibile salvare.", frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
+                End If
 
             Catch ex As Exception
                 fendalia.common.MyLog.SystemError(My.Computer.Name & " (" & My.Application.Info.Version.ToString & "): ViewLavori", "Errore in cambio stato attività.", ex)
@@ -409,6 +417,9 @@ Public Class frmCambioStatoAttivita
     End Sub
 
     Private Sub gestisciColli(Optional ByVal scarica As Boolean = False, Optional ByVal ncolli As Integer = 0)
+        If Me.mAttivita Is Nothing Then
+            Exit Sub
+        End If
         Dim finestraColli As New frmInserisciColli(Me.mAttivita.IDLavoro, 0, scarica, ncolli)
         finestraColli.ShowDialog()
 
@@ -425,8 +436,6 @@ Public Class frmCambioStatoAttivita
                 Me.edUtente.Text = finestraColli.operatore
                 Me.edPassword.Clear()
             End If
-
-            Me.edUtente.Text = finestraColli.operatore
         End If
         finestraColli.Dispose()
 
