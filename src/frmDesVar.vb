@@ -27,6 +27,7 @@ Public Class frmDesVar
     Private Sub DesVar_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ControllaModifiche()
+        If Me.DataSet.GetChanges IsNot Nothing Then e.Cancel = True
 
     End Sub
 
@@ -54,8 +55,8 @@ Public Class frmDesVar
 
         gridDesVar.Tables("DesVar").Columns("ID").DefaultValue = Nothing
         gridDesVar.Tables("DesVar").Columns("UserIns").DefaultValue = CurrentUser.GetInstance.Nome
-        ' Now() is read once here, so every row added while the form stays open gets the load time
-        ' as DataIns.
+        ' Now() is read once here as a fallback; AddingRecord sets DataIns to the time the row is
+        ' added.
         gridDesVar.Tables("DesVar").Columns("DataIns").DefaultValue = Now()
         gridDesVar.Tables("DesVar").Columns("Note").DefaultValue = ""
 
@@ -260,6 +261,8 @@ Public Class frmDesVar
 
             Else
 
+                gridDesVar.SetValue("DataIns", Now())
+
                 Dim SeqVal As Integer = -99
 
                 If gridDesVar.GetValue("Sequenza") IsNot Nothing Then
@@ -290,8 +293,8 @@ Public Class frmDesVar
 
     Private Sub gridDesVar_UpdatingRecord(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles gridDesVar.UpdatingRecord
 
-        ' Edited rows get the user and time of change; inserted rows get theirs from the column
-        ' defaults set at load.
+        ' Edited rows get the user and time of change; inserted rows get the user from the column
+        ' default and the time in AddingRecord.
         gridDesVar.CurrentRow.Cells("UserMod").Value = CurrentUser.GetInstance.Nome
         gridDesVar.CurrentRow.Cells("DataMod").Value = Now()
 
