@@ -380,6 +380,11 @@ Public Class frmInserisciColli
                 If operatore IsNot Nothing AndAlso operatore <> "" Then
                     edUtente.Text = operatore
                     Try
+                        If CType(CType(ColliBindingSource.Current, DataRowView).Row("Scaricato"), Boolean) Then
+                            frmMsgBox.MostraMessaggio("Il collo è già stato scaricato!", frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
+                            Me.edCodice.SelectAll()
+                            Return
+                        End If
                         ' Scanning is what sets Scaricato, ScaricatoDa and ScaricatoIl; salva
                         ' takes these from the row as they are.
                         CType(ColliBindingSource.Current, DataRowView).Row("Scaricato") = True
@@ -566,7 +571,7 @@ Public Class frmInserisciColli
                             CType(ColliBindingSource.Current, DataRowView).Row("Modificato") = True
                             CType(ColliBindingSource.Current, DataRowView).Row("Eliminato") = True
                             ColliBindingSource.EndEdit()
-                            aggiornaNrColli(-1)
+                            aggiornaNrColli(0)
                         End If
                         gridColli.Refetch()
                     Else
@@ -686,8 +691,10 @@ Public Class frmInserisciColli
                 Return False
             End If
         Catch ex As Exception
-            ' Any error, including one raised by the database lookup, rejects the label without a
-            ' message.
+            ' Any error, including one raised by the database lookup, rejects the label; the error
+            ' is logged and shown.
+            MyLog.SystemError(My.Computer.Name & " (" & My.Application.Info.Version.ToString & "): frmInserisciColli", "Errore in controllaEtichetta", ex)
+            frmMsgBox.MostraMessaggio("Errore durante la verifica dell'etichetta!", frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
             Return False
         End Try
     End Function

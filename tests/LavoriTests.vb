@@ -456,6 +456,7 @@ Public Class LavoriTests
                 Dim v = Avvia()
                 Dim codici = Enumerable.Range(0, 2).Select(Function(i) Format(id, "00000") & "." & Format(Manager.LavoroManager.salvaEtichetta(id, "admin", "Scatola").ID, "00000")).ToList()
                 Seleziona(v.gridLavori, "IDLavoro", id)
+                Dim scaricati = 0
                 For Each idAttivita In {id * 10, id * 10 + 1}
                     Seleziona(v.gridAttivita, "IDAttivita", idAttivita)
                     ConRisposte(Sub() v.btnTerminato.PerformClick(),
@@ -466,12 +467,19 @@ Public Class LavoriTests
                                             f.edCodice.Text = etichetta
                                             Premi(f, If(f.btnScarica.Visible, "Scarica", "Inserisci"))
                                         Next
+                                        ' A parcel scanned out twice is counted once.
+                                        If f.btnScarica.Visible Then
+                                            f.edCodice.Text = codici(0)
+                                            Premi(f, "Scarica")
+                                            scaricati = CInt(f.edColli.Value)
+                                        End If
                                         Dopo(f, "OK")
                                     Else
                                         Dopo(w, If(TypeOf w Is frmMsgBox AndAlso DirectCast(w, frmMsgBox).btnSi.Visible, "Si", "OK"))
                                     End If
                                 End Sub)
                 Next
+                Assert.Equal(2, scaricati)
                 Assert.Equal(2, Valore(cnn, "SELECT COUNT(*) FROM Colli WHERE IDLavoro = @p0 AND Eliminato = 0 AND Scaricato = 1 AND ScaricatoDa = 'admin'", id))
                 Assert.Equal(2, Valore(cnn, "SELECT Colli FROM StatoAttivita WHERE IDAttivita = @p0", id * 10))
                 Assert.Equal("TERMINATO", Valore(cnn, "SELECT Stato FROM Lavoro WHERE ID = @p0", id))
