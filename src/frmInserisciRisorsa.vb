@@ -133,13 +133,13 @@ Public Class frmInserisciRisorsa
     Private Sub edMinuti_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edMinuti.ValueChanged
         Dim minuti As Integer = CInt(edMinuti.Value)
         Dim ore As Integer = 0
-        ' Splits an over-60 entry into hours and minutes, e.g. 135 becomes 2 h 15 min. Writing
+        ' Splits an over-60 entry into hours and minutes, e.g. 135 adds 2 h and leaves 15 min. Writing
         ' edMinuti re-enters this handler with 15, so the split runs only once.
         If minuti > 60 Then
             minuti = minuti Mod 60
             ore = (CInt(edMinuti.Value) - minuti) \ 60
             edMinuti.Value = minuti
-            edOre.Value = ore
+            edOre.Value = CInt(edOre.Value) + ore
         End If
 
         If Not ccInizioPrg.IsNullDate Then
