@@ -198,7 +198,7 @@ Partial Public Class frmLavoro
                             ' A match on the source path wins over a match on the archive path, so
                             ' at most one existing row is marked removed for each selected file.
                             If (CInt(gridAllegati.GetTotal(gridAllegati.RootTable.Columns("NomeFile"), AggregateFunction.Count, condFindAdd)) > 0) Then
-                                If gridAllegati.Find(condFindAdd, -1, -1) Then
+                                If gridAllegati.Find(condFindAdd, -1, 1) Then
                                     ' When the same source path is already attached and not
                                     ' removed, that row is marked removed before the new one is
                                     ' added, so only one live row per path remains.
@@ -243,6 +243,8 @@ Partial Public Class frmLavoro
             ' Errors in selection or setup are logged, then wrapped and rethrown.
             MyLog.SystemError(My.Computer.Name & " (" & My.Application.Info.Version.ToString & "): frmLavoro", "Eccezione nella selezione dei files da allegare.", ex)
             Throw New Exception("Eccezione nella scelta dei files da allegare", ex)
+        Finally
+            ofdAllegati.Dispose()
         End Try
     End Sub
 
@@ -373,6 +375,7 @@ Partial Public Class frmLavoro
                             gridAttivita.SetValue("UtenteFine", frmMain.UtenteCorrente.Nome)
                             gridAttivita.SetValue("DataFine", Now)
                         End If
+                        frmStato.Dispose()
                     Else
                         ' non chiede le note
                         gridAttivita.SetValue("UtenteFine", frmMain.UtenteCorrente.Nome)
@@ -393,7 +396,9 @@ Partial Public Class frmLavoro
         ElseIf (e.Column.Key = "Sequenza") Then
             ' Runs before the new value is committed, with the old and new sequence numbers, so
             ' the other rows can be renumbered around it.
-            aggiornaSequenza(CInt(e.InitialValue), CInt(e.Value))
+            If e.InitialValue IsNot Nothing AndAlso e.InitialValue IsNot DBNull.Value Then
+                aggiornaSequenza(CInt(e.InitialValue), CInt(e.Value))
+            End If
         End If
     End Sub
 
