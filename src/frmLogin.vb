@@ -22,6 +22,7 @@ Public Class frmLogin
         If Me.DialogResult = Windows.Forms.DialogResult.OK Then
             Ut = Me.Ut
             mantieniLoggato = Me.mantieniLoggato
+            Return True
         End If
 
     End Function
