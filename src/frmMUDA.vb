@@ -52,6 +52,7 @@ Public Class frmMUDA
 
         ' The placeholder row lets the optional person combos be cleared. salva turns "(nessuno)"
         ' back into an empty string. All three optional combos share this one list.
+        utenti = New List(Of UtenteManager.Utente)(utenti)
         utenti.Add(New UtenteManager.Utente("(nessuno)", ""))
         Me.cmbOperatore1.DataSource = utenti
         Me.cmbOperatore1.ValueMember = "Nome"
@@ -230,9 +231,9 @@ Public Class frmMUDA
         ' Falls back to typed text when no list item is selected.
         Dim operatore As String = If(Me.cmbOperatore.Value, Me.cmbOperatore.Text).ToString()
         ' Empty string when nothing is chosen or the placeholder is chosen.
-        Dim Operatore1 As String = If(Not Me.cmbOperatore1.Value Is Nothing AndAlso Me.cmbOperatore1.Text <> "(nessuno)", Me.cmbOperatore1.Text, "")
-        Dim Operatore2 As String = If(Not Me.cmbOperatore2.Value Is Nothing AndAlso Me.cmbOperatore2.Text <> "(nessuno)", Me.cmbOperatore2.Text, "")
-        Dim operatore3 As String = If(Not Me.cmbOperatore3.Value Is Nothing AndAlso Me.cmbOperatore3.Text <> "(nessuno)", Me.cmbOperatore3.Text, "")
+        Dim Operatore1 As String = If(Me.cmbOperatore1.Text <> "(nessuno)", Me.cmbOperatore1.Text, "")
+        Dim Operatore2 As String = If(Me.cmbOperatore2.Text <> "(nessuno)", Me.cmbOperatore2.Text, "")
+        Dim operatore3 As String = If(Me.cmbOperatore3.Text <> "(nessuno)", Me.cmbOperatore3.Text, "")
 
         Dim reparto As String = If(Me.cmbReparto.Value, Me.cmbReparto.Text).ToString()
         Dim tipo As String = If(Me.cmbTipo.Value, Me.cmbTipo.Text).ToString()
@@ -278,7 +279,7 @@ Public Class frmMUDA
             Return False
         Else
             Dim controllo As String = frmMain.controllaOperatore(Me.edUtente.Text, Me.edPassword.Text)
-            If controllo IsNot Nothing AndAlso Not operatore = "" Then
+            If controllo IsNot Nothing AndAlso Not controllo = "" Then
                 Me.edUtente.Text = operatore
                 Try
                     ' id is 0 for a new record and the loaded ID otherwise. StatoRecord is passed
@@ -347,6 +348,7 @@ Public Class frmMUDA
     End Sub
 
     Private Sub btnCommenti_Click(sender As Object, e As EventArgs) Handles btnCommenti.Click
+        If mMuda Is Nothing Then Return
         Dim frm As New frmInserisciNote(mMuda.ID, mMuda.Commenti, "Annotazioni.", "")
         frm.ShowDialog()
         ' Replaces the flag with the notes dialog's result.
