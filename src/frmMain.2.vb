@@ -250,13 +250,14 @@ Partial Public Class frmMain
             End Select
 
             ' DoEvents lets the new view paint while the wait cursor is still shown. Errors in the
-            ' switch are swallowed, and Finally always puts the cursor back.
+            ' switch are shown, and Finally always puts the cursor back.
             System.Windows.Forms.Application.DoEvents()
 
             'AGGIORNO STATUS USER
             programmaInUtilizzo()
         Catch ex As Exception
-
+            frmMsgBox.MostraMessaggio(ex.Message, _
+                                    frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
         Finally
             Cursor.Current = Cursors.Default
         End Try
@@ -274,6 +275,7 @@ Partial Public Class frmMain
 
             If frmUtente.DialogResult = DialogResult.OK Then _
                 DirectCast(objCurrentView.myView, viewUtenti).CaricaUtenti()
+            frmUtente.Dispose()
 
         Else
             ' Without a selected row there is nothing to edit, so the user gets a message and
@@ -303,6 +305,7 @@ Partial Public Class frmMain
 
             If frmUtente.DialogResult = DialogResult.OK Then _
                 DirectCast(objCurrentView.myView, viewUtenti).CaricaUtenti()
+            frmUtente.Dispose()
         End If
     End Sub
 
@@ -311,7 +314,7 @@ Partial Public Class frmMain
 #Region "INIZIALIZZAZIONE"
 
     ''' <summary>
-    ''' The whole startup runs inside one Try that swallows every exception. A failure leaves the
+    ''' The whole startup runs inside one Try that shows any exception's message. A failure leaves the
     ''' form open with whatever had been loaded so far.
     ''' </summary>
     Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -370,7 +373,8 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-
+            frmMsgBox.MostraMessaggio(ex.Message, _
+                                    frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
         End Try
     End Sub
 
