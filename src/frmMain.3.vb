@@ -377,7 +377,7 @@ Partial Public Class frmMain
         ' alone would turn into 11. Rounded first it gives 10, so 2.1666… becomes "02:10". A true
         ' remainder still rounds up: 2.255 gives 15.3 minutes, then 16, so "02:16".
         Dim minuti As Integer = Math.Ceiling(Math.Round((oreDecimali - ore) * 60, 2, MidpointRounding.AwayFromZero))
-        Return Format(ore, "00") & ":" & Format(minuti, "00")
+        Return getOreFormattate(ore, minuti)
 
     End Function
     ''' <summary>
@@ -450,7 +450,7 @@ Partial Public Class frmMain
         ' The dialog is shown for "default", for an empty name, or for a different name given
         ' without a password.
         If operatore.ToLower = "default" OrElse operatore = "" OrElse Not (operatore.ToLower = CurrentUser.GetInstance.Nome.ToLower OrElse (password IsNot Nothing AndAlso password <> "")) Then
-            Dim frm As New frmInserisciOperatore(operatore)
+            Using frm As New frmInserisciOperatore(operatore)
             frm.ShowDialog(Me)
             If frm.DialogResult = System.Windows.Forms.DialogResult.Cancel OrElse frm.operatore Is Nothing OrElse frm.operatore.Trim = "" Then
                 Return Nothing
@@ -458,6 +458,7 @@ Partial Public Class frmMain
                 operatore = frm.operatore
                 password = frm.password
             End If
+            End Using
         End If
 
         If CurrentUser.GetInstance.Esiste(operatore, password) Then
