@@ -130,7 +130,7 @@ Partial Public Class frmMain
                     Cursor.Current = Cursors.Default
                     ' The CSV is read as Windows-1250 text, one order per line, with fields
                     ' separated by ";".
-                    Dim objReader As New StreamReader(nomeFileDaAprire, System.Text.Encoding.GetEncoding(1250))
+                    Using objReader As New StreamReader(nomeFileDaAprire, System.Text.Encoding.GetEncoding(1250))
                     Dim rigaLetta As String
                     Do While objReader.Peek() <> -1
                         rigaLetta = objReader.ReadLine
@@ -167,6 +167,7 @@ Partial Public Class frmMain
                             Threading.Thread.Sleep(500)
                         End If
                     Loop
+                    End Using
                     frmMsgBox.MostraMessaggio("Etichette stampate!", frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
                 Catch ex As Exception
                     MyLog.SystemError(My.Computer.Name & " (" & My.Application.Info.Version.ToString & "): viewArticoliCF", "Errore nell'importazione da XLS", ex)
