@@ -36,8 +36,12 @@ Public Class frmMsgBox
             f.btnOK.Visible = False
         End If
         f.CenterToParent()
-        f.ShowDialog()
-        Return f.ret
+        Try
+            f.ShowDialog()
+            Return f.ret
+        Finally
+            f.Dispose()
+        End Try
     End Function
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
