@@ -111,9 +111,9 @@ Public Class frmPrgRisorse
             Dim range As Janus.Windows.Schedule.DateRange = New Janus.Windows.Schedule.DateRange( _
                     GetCompleteStartDate().AddSeconds(1), GetCompleteEndDate().AddSeconds(-1))
 
-            ' A non-recurring booking is checked for clashes only when its start lies before now.
-            ' A recurring one gets the past line instead.
-            If range.Start < Date.Now Then
+            ' A non-recurring booking is always checked for clashes. A recurring one whose start
+            ' lies before now gets the past line instead.
+            If warning.Length = 0 OrElse range.Start < Date.Now Then
                 If warning.Length > 0 Then
                     Me.pnlInfo.Height += Me.lblInfo.Height - 4
                     warning += "  Questa programmazione ricorre nel passato!"
@@ -307,14 +307,14 @@ Public Class frmPrgRisorse
 
     Private Sub caricaRecurrenceValues()
         If Not mRecurrencePattern Is Nothing Then
-            ccRecurrenceEndDate.Value = mRecurrencePattern.PatternEndDate
             ccRecurrenceStart.Value = mRecurrencePattern.PatternStartDate
+            ccRecurrenceEndDate.Value = mRecurrencePattern.PatternEndDate
             ' EndTime can hold whole days, so adding it to the pattern start date can put
             ' ccEndTime on a later day than ccStartTime.
             ccStartTime.Value = ccRecurrenceStart.Value.Date.Add(mRecurrencePattern.StartTime)
             ccEndTime.Value = ccRecurrenceStart.Value.Date.Add(mRecurrencePattern.EndTime)
             txtOccurrences.Text = mRecurrencePattern.Occurrences.ToString
-            mRecurrencePattern.SetDefaultValuesForDate(mProgrammazione.StartTime.Date)
+            If mRecurrencePattern.RecurrenceType = Janus.Windows.Schedule.RecurrenceType.Daily Then mRecurrencePattern.SetDefaultValuesForDate(mProgrammazione.StartTime.Date)
 
             Select Case mRecurrencePattern.RecurrenceType
                 Case Janus.Windows.Schedule.RecurrenceType.Daily
@@ -533,7 +533,7 @@ Public Class frmPrgRisorse
         ' The booking's text is the resource's displayed name.
         mProgrammazione.Text = cmbRisorse.Text
         mProgrammazione.Description = txtDescription.Text
-        Me.impostaRecurrenceValues()
+        If Not Me.impostaRecurrenceValues() Then Return
 
         If mProgrammazione.Schedule Is Nothing Then
             mSchedule.Appointments.Add(Me.mProgrammazione)
