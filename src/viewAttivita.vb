@@ -35,6 +35,7 @@ Public Class viewAttivita
             If f.DialogResult = System.Windows.Forms.DialogResult.OK Then
                 CaricaAttivita()
             End If
+            f.Dispose()
         Else
             If gridAttivita.GetRow Is Nothing Then
                 frmMsgBox.MostraMessaggio("Nessuna Attività selezionata.", frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
@@ -46,6 +47,7 @@ Public Class viewAttivita
                 If f.DialogResult = System.Windows.Forms.DialogResult.OK Then
                     CaricaAttivita()
                 End If
+                f.Dispose()
             End If
         End If
     End Sub
@@ -63,7 +65,7 @@ Public Class viewAttivita
             Me.Cursor = Cursors.WaitCursor
             gridAttivita.EditMode = Janus.Windows.GridEX.EditMode.EditOn
 
-            For Each Riga As Janus.Windows.GridEX.GridEXRow In gridAttivita.GetRows
+            For Each Riga As Janus.Windows.GridEX.GridEXRow In gridAttivita.GetDataRows()
                 Manager.salva(Riga.Cells("Codice").Value.ToString, _
                               Riga.Cells("Reparto").Value.ToString, _
                               Riga.Cells("Descrizione").Value.ToString, _
@@ -373,7 +375,8 @@ Public Class viewAttivita
         If abilitaModifiche Then
             gridAttivita.SetValue("Disabilitata", chkDisabilitata.Checked)
         End If
-        ' This runs even when abilitaModifiche is False. When it is True, the up-down's
+        If Not abilitaModifiche Then Exit Sub
+        ' This runs only when abilitaModifiche is True; the up-down's
         ' ValueChanged then writes 99, or the 1-based row position, into the row's Sequenza.
         If chkDisabilitata.Checked Then
             SequenzaUpDown.Value = 99
