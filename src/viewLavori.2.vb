@@ -108,9 +108,9 @@ Partial Public Class viewLavori
                 ' The date is cut to midnight through a round trip via ToShortDateString, which
                 ' uses the current culture, and then the chosen hour is added. For example, a date
                 ' at 14:30 with hour 9 becomes 09:00 on the same day. With no date set, the value
-                ' stays Date.MinValue and the hour is ignored.
+                ' stays empty and the hour is ignored.
                 If datacompleta > Date.MinValue Then datacompleta = datacompleta.AddHours(CInt(If(gridLavori.GetValue("OraConsegna") Is DBNull.Value, 0, gridLavori.GetValue("OraConsegna"))))
-                gridLavori.SetValue("DataConsegna", datacompleta)
+                If datacompleta > Date.MinValue Then gridLavori.SetValue("DataConsegna", datacompleta)
             End If
             ' This flag is set for both a date edit and an hour edit, before the update is saved.
             dtaConsegnavariata = True
@@ -128,7 +128,7 @@ Partial Public Class viewLavori
                 Dim SoloData As Date = If(gridLavori.GetValue("DataConsegna") IsNot DBNull.Value, CDate(CDate(gridLavori.GetValue("DataConsegna")).ToShortDateString), Date.MinValue)
                 datacompleta = SoloData
                 If datacompleta > Date.MinValue Then datacompleta = datacompleta.AddHours(CInt(If(gridLavori.GetValue("OraConsegna") Is DBNull.Value, 0, gridLavori.GetValue("OraConsegna"))))
-                gridLavori.SetValue("DataConsegna", datacompleta)
+                If datacompleta > Date.MinValue Then gridLavori.SetValue("DataConsegna", datacompleta)
             End If
             dtaConsegnavariata = True
             aggiornaDataConsegna()
