@@ -30,7 +30,7 @@ Partial Public Class viewLavori
             Exit Sub
         End If
 
-        Dim OpenFileDialog1 As New OpenFileDialog
+        Using OpenFileDialog1 As New OpenFileDialog
         Try
             OpenFileDialog1.Title = "Seleziona file da allegare"
             OpenFileDialog1.InitialDirectory = fendalia.common.CFGManager.FilesSrcPath
@@ -119,9 +119,13 @@ Partial Public Class viewLavori
                         gridAllegati.Refetch()
                         gridAllegati.Refresh()
                     Catch ex As Exception
-                        ' An exception stops the remaining files and is only logged, not shown.
-                        ' EndEdit and the grid reload above are skipped.
+                        ' An exception stops the remaining files; it is logged and shown to the user.
+                        ' The rows added so far are committed and the grid is reloaded.
                         fendalia.common.MyLog.SystemError(My.Computer.Name & " (" & My.Application.Info.Version.ToString & "): viewLavori", "Errore in inserimento allegati.", ex)
+                        AllegatiBindingSource.EndEdit()
+                        gridAllegati.Refetch()
+                        gridAllegati.Refresh()
+                        frmMsgBox.MostraMessaggio("Errore nell'inserimento degli allegati:" & vbCrLf & ex.Message, frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
                     End Try
                 End If
                 ' The folder of the first selected file becomes the start folder for the next
@@ -134,6 +138,7 @@ Partial Public Class viewLavori
             ' logging.
             Throw New Exception("Eccezione nella scelta dei files da allegare", ex)
         End Try
+        End Using
     End Sub
 
     ''' <summary>
