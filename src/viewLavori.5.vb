@@ -16,6 +16,7 @@ Partial Public Class viewLavori
     Private filtraAttivita As New List(Of String)
 
     Private Sub VisualizzaDatiLavoro()
+        Dim timerAttivo As Boolean = False
         Try
             Dim giorno As Date
             Dim safety As String
@@ -23,7 +24,7 @@ Partial Public Class viewLavori
             ' The timer is paused while the details are rebuilt. Stopping and restarting a Windows
             ' Forms timer starts a fresh interval, so the next automatic reload comes a full
             ' interval after this refresh. A timer that was already off stays off.
-            Dim timerAttivo As Boolean = Timer1.Enabled
+            timerAttivo = Timer1.Enabled
             If timerAttivo Then
                 Timer1.Stop()
             End If
@@ -244,6 +245,9 @@ Partial Public Class viewLavori
             End If
 
         Catch ex As Exception
+            If timerAttivo Then
+                Timer1.Start()
+            End If
             ' Errors are only logged, not shown to the user.
             MyLog.SystemError(My.Computer.Name + " (" + My.Application.Info.Version.ToString + "): viewLavori", "Errore in visualizzazione Dati Lavoro", ex)
         End Try

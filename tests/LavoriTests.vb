@@ -204,6 +204,8 @@ Public Class LavoriTests
                 Esegui(cnn, "INSERT INTO Allegati (IDLavoro, PathFile, InseritoDa, InseritoIl) VALUES (@p0, 'x/a.pdf', 'admin', GETDATE())", id)
                 Esegui(cnn, "INSERT INTO Allegati (IDLavoro, PathFile, InseritoDa, InseritoIl, EliminatoDa, EliminatoIl) VALUES (@p0, 'x/b.pdf', 'admin', GETDATE(), 'admin', GETDATE())", id)
                 Esegui(cnn, "INSERT INTO Colli (IDLavoro, IDAttivita, Codice, Scaricato, Eliminato, UserIns, DataIns, UserMod, DataMod) VALUES (@p0, 0, 'K1', 0, 0, 'admin', GETDATE(), 'admin', GETDATE()), (@p0, 0, 'K2', 0, 1, 'admin', GETDATE(), 'admin', GETDATE())", id)
+                Dim senzaNote = Lavoro(cnn, "NORMALE", Now, G & ":DAAVVIARE")
+                Esegui(cnn, "UPDATE Lavoro SET NoteAmministrative = NULL WHERE ID = @p0", senzaNote)
 
                 Dim v = Avvia()
                 Seleziona(v.gridLavori, "IDLavoro", id)
@@ -213,6 +215,9 @@ Public Class LavoriTests
                 Assert.Equal({G, S}, v.gridAttivita.GetRows().Select(Function(r) CStr(r.Cells("Codice").Value)))
                 Assert.Equal({"x/a.pdf"}, v.gridAllegati.GetRows().Select(Function(r) CStr(r.Cells("PathFile").Value)))
                 Assert.Equal({"K1"}, v.gridColli.GetRows().Select(Function(r) CStr(r.Cells("Codice").Value)))
+                ' A job whose details cannot all be shown leaves the list's refresh running.
+                Seleziona(v.gridLavori, "IDLavoro", senzaNote)
+                Assert.True(v.Timer1.Enabled)
             Finally
                 Chiudi()
                 Pulisci(cnn)
