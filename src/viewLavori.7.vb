@@ -30,12 +30,12 @@ Partial Public Class viewLavori
         If gridLavori.GetRow.RowType = RowType.Record AndAlso
             (gridLavori.CurrentColumn.Key = "DataConsegna" OrElse gridLavori.CurrentColumn.Key = "OraConsegna") AndAlso
             dtaConsegnavariata Then
-            If Not dtaConsegna.Equals(gridLavori.GetValue("DataConsegna")) Then
-                ' An empty date is sent as DateTime.MinValue, and no hour is added to it.
-                Dim dataNuova As DateTime = If(gridLavori.GetValue("DataConsegna") IsNot DBNull.Value, CDate(CDate(gridLavori.GetValue("DataConsegna")).ToShortDateString()), DateTime.MinValue)
-                If dataNuova > DateTime.MinValue Then
-                    dataNuova = dataNuova.AddHours(CInt(If(gridLavori.GetValue("OraConsegna") IsNot DBNull.Value, gridLavori.GetValue("OraConsegna"), 0)))
-                End If
+            ' An empty date is sent as DateTime.MinValue, and no hour is added to it.
+            Dim dataNuova As DateTime = If(gridLavori.GetValue("DataConsegna") IsNot DBNull.Value, CDate(CDate(gridLavori.GetValue("DataConsegna")).ToShortDateString()), DateTime.MinValue)
+            If dataNuova > DateTime.MinValue Then
+                dataNuova = dataNuova.AddHours(CInt(If(gridLavori.GetValue("OraConsegna") IsNot DBNull.Value, gridLavori.GetValue("OraConsegna"), 0)))
+            End If
+            If Not dtaConsegna.Equals(dataNuova) Then
                 If Not LavoroManager.aggiornaLavoro(CLng(gridLavori.GetRow.Cells("IDLavoro").Value), dataNuova) Then
                     frmMsgBox.MostraMessaggio("Aggiornamento data consegna non riuscito.", frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
                 Else
