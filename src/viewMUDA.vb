@@ -152,10 +152,10 @@ Public Class viewMUDA
                             ' are skipped.
                             If riga.GetRow.RowType = Janus.Windows.GridEX.RowType.Record Then
                                 If riga.Table Is gridMuda.RootTable Then
-                                    cancellatoAttivita = MudaManager.cancella(CInt(riga.GetRow.Cells("ID").Value))
+                                    cancellatoAttivita = MudaManager.cancella(CInt(riga.GetRow.Cells("ID").Value)) Or cancellatoAttivita
                                 ElseIf riga.Table Is gridMuda.RootTable.ChildTables(0) Then
                                     If fendalia.common.CurrentUser.GetInstance.Tipo = fendalia.common.CurrentUser.TipoUtente.amministratore Then
-                                        cancellatoAttivita = MudaManager.cancellaCommento(CInt(riga.GetRow.Cells("ID").Value))
+                                        cancellatoAttivita = MudaManager.cancellaCommento(CInt(riga.GetRow.Cells("ID").Value)) Or cancellatoAttivita
                                     Else
                                         frmMsgBox.MostraMessaggio("La Cancellazione dei Commenti è possibile solo per utenti amministatori.", frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
                                     End If
@@ -225,6 +225,7 @@ Public Class viewMUDA
         edf = New frmMUDA(id)
         edf.ShowDialog()
         modificaMuda = edf.modificato
+        edf.Dispose()
         edf = Nothing
     End Function
 
@@ -270,9 +271,16 @@ Public Class viewMUDA
 
 
             ' FileMode.Create overwrites an existing file with the same name.
-            Dim stream As New System.IO.FileStream(.FileName, System.IO.FileMode.Create)
-            GridEXExporter1.Export(stream)
-            stream.Dispose()
+            Try
+                Using stream As New System.IO.FileStream(.FileName, System.IO.FileMode.Create)
+                    GridEXExporter1.Export(stream)
+                End Using
+            Catch ex As Exception
+                fendalia.common.MyLog.SystemError(My.Computer.Name & " (" & My.Application.Info.Version.ToString & "): viewMUDA", "Errore in esportazione", ex)
+                frmMsgBox.MostraMessaggio("Errore nell'esportazione dei muda:" & vbCrLf & ex.Message, frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
+                .Dispose()
+                Exit Sub
+            End Try
             frmMsgBox.MostraMessaggio("Esportazione avvenuta.", frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
 
             ' This restores the working directory to the program folder, because browsing in the
