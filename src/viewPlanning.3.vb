@@ -81,6 +81,7 @@ Partial Public Class viewPlanning
         If box.salva Then
             SalvaProgrammazione(tipoProgrammazione.Risorsa)
         End If
+        box.Dispose()
         Cursor = Cursors.Default
     End Sub
 
@@ -227,15 +228,16 @@ Partial Public Class viewPlanning
         ' For a recurring booking, cancelling the dialog aborts. ApplyToTheSeries edits the
         ' master, otherwise only the clicked occurrence is edited.
         If appointment.IsRecurring Then
-            Dim recurringDlg As New frmApriPrgRicorrente
-            recurringDlg.ShowRecurrenceOptionDialog(appointment.Text, False)
-            If recurringDlg.DialogResult <> DialogResult.OK Then
-                Exit Sub
-            Else
-                If recurringDlg.ApplyToTheSeries Then
-                    appointment = appointment.MasterAppointment
+            Using recurringDlg As New frmApriPrgRicorrente
+                recurringDlg.ShowRecurrenceOptionDialog(appointment.Text, False)
+                If recurringDlg.DialogResult <> DialogResult.OK Then
+                    Exit Sub
+                Else
+                    If recurringDlg.ApplyToTheSeries Then
+                        appointment = appointment.MasterAppointment
+                    End If
                 End If
-            End If
+            End Using
         End If
 
         ' The booking opens with the clicked appointment's own start and duration.
