@@ -85,7 +85,7 @@ Partial Public Class viewPlanning
                                         sch.SetValue("UserIns", fendalia.common.CurrentUser.GetInstance.Nome)
                                         sch.SetValue("DataIns", Now)
 
-                                        rw.Delete()
+                                        If i = qtaAttivita Then rw.Delete()
                                         lstAppointmentsAttivita.Add(sch)
                                         verificaProgrammazione(sch, False)
                                     Next
