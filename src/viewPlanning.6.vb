@@ -362,6 +362,8 @@ Partial Public Class viewPlanning
             preview.ShowDialog(Me)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Janus Schedule Net", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            preview.Dispose()
         End Try
     End Sub
 
@@ -477,8 +479,10 @@ Partial Public Class viewPlanning
                             ' The end date moves by the same number of minutes as the start,
                             ' keeping the duration: a start moved from 09:00 to 10:30 is 90
                             ' minutes, so an end of 11:00 becomes 12:30.
-                            Dim diffTime As Long = DateDiff(DateInterval.Minute, CDate(e.InitialValue), CDate(gridScadute.GetValue("DataInizioPrevista")))
-                            gridScadute.SetValue("DataFinePrevista", CDate(gridScadute.GetValue("DataFinePrevista")).AddMinutes(diffTime))
+                            If e.InitialValue IsNot Nothing AndAlso e.InitialValue IsNot DBNull.Value AndAlso gridScadute.GetValue("DataFinePrevista") IsNot DBNull.Value Then
+                                Dim diffTime As Long = DateDiff(DateInterval.Minute, CDate(e.InitialValue), CDate(gridScadute.GetValue("DataInizioPrevista")))
+                                gridScadute.SetValue("DataFinePrevista", CDate(gridScadute.GetValue("DataFinePrevista")).AddMinutes(diffTime))
+                            End If
                             gridScadute.GetRow.EndEdit()
                         Else
                             ' Clearing the start also clears the end, so a row never keeps an end
