@@ -268,6 +268,13 @@ Public Class viewRichiesteMagazzino
             Exit Sub
         End If
 
+        If edCodice.Text.ToUpper <> edBarcode.Text Then
+            edCodice.Text = edCodice.Text.ToUpper
+            edBarcode.Text = edCodice.Text
+            caricaDatiArticolo()
+            Exit Sub
+        End If
+
         If edQta.Text.Trim = "" OrElse CDbl(edQta.Value) = 0 Then
             frmMsgBox.MostraMessaggio("Inserisci una quantità diversa da 0.", frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
             edQta.SelectAll()
@@ -363,7 +370,7 @@ Public Class viewRichiesteMagazzino
         Try
 
             Dim sql As String
-            If Not edRichiesteArticolo.Text = "" Then
+            If Not edRichiesteArticolo.Text = "" AndAlso Not edRichiesteArticolo.Text = "<Inserisci Codice Articolo>" Then
                 ' The article code is used as a prefix: "AB" matches every code starting with AB.
                 ' An empty box lists every request that is new or already exported, newest first.
                 sql = "SELECT * FROM RichiesteMag WHERE (Stato=" & STATO_RICHIESTA.NUOVA & " OR Stato=" & STATO_RICHIESTA.ACQUISITA & ") and CodArt LIKE @CodArt ORDER BY [Data] DESC"
@@ -573,12 +580,14 @@ Public Class viewRichiesteMagazzino
         Dim objRec As Janus.Windows.GridEX.GridEXRow
         ' Both files use the machine's ANSI code page and overwrite any existing file of the same
         ' name.
-        Dim fw As StreamWriter = New StreamWriter(strFileName, False, System.Text.Encoding.Default)
+        Dim fw As StreamWriter = Nothing
         ' The semicolon file takes the chosen name with everything after the last dot replaced by
         ' .txt, for example Richieste.xls gives Richieste.txt. The chosen name must therefore
         ' contain a dot.
-        Dim fw_ots As New StreamWriter(strFileName.Substring(0, strFileName.LastIndexOf(".")) & ".txt", False, System.Text.Encoding.Default)
+        Dim fw_ots As StreamWriter = Nothing
         Try
+            fw = New StreamWriter(strFileName, False, System.Text.Encoding.Default)
+            fw_ots = New StreamWriter(strFileName.Substring(0, strFileName.LastIndexOf(".")) & ".txt", False, System.Text.Encoding.Default)
             str = "Data" & vbTab & "Ora" & vbTab & "Codice" & vbTab & "Descrizione" & vbTab & "Quantità" & vbTab & "Stato" & vbTab & "Note" & vbTab & "Barcode"
             fw.WriteLine(str)
 
@@ -617,8 +626,8 @@ Public Class viewRichiesteMagazzino
                 End If
             Next
         Finally
-            fw.Close()
-            fw_ots.Close()
+            If fw IsNot Nothing Then fw.Close()
+            If fw_ots IsNot Nothing Then fw_ots.Close()
         End Try
     End Sub
 
@@ -629,24 +638,29 @@ Public Class viewRichiesteMagazzino
 
             ' Aggiorna lo stato dei movimenti acquisiti
             Dim cmd As New SqlClient.SqlCommand
-            ' The state change goes by state, not by ID: every NUOVA row becomes ACQUISITA and
-            ' every CANCELLATA row becomes CANCELLATAACQUISITA, and Export gets the server time.
+            ' The state change goes by ID, for the written rows only: a NUOVA row becomes ACQUISITA and
+            ' a CANCELLATA row becomes CANCELLATAACQUISITA, and Export gets the server time.
             ' It runs only after both files are fully written, so a write error leaves all states
             ' unchanged.
             cmd.CommandText = "UPDATE RichiesteMag " & _
                                 "SET Stato=@NuovoStato, Export=GetDate() " & _
-                                "WHERE Stato=@Stato"
+                                "WHERE ID=@ID AND Stato=@Stato"
             cmd.Parameters.Add("@NuovoStato", SqlDbType.Int)
             cmd.Parameters.Add("@Stato", SqlDbType.Int)
+            cmd.Parameters.Add("@ID", SqlDbType.Int)
             Using cnn As SqlClient.SqlConnection = fendalia.common.SQLDatabase.getNewOpenConnection
                 cmd.Connection = cnn
-                cmd.Parameters("@NuovoStato").Value = StatoAttivita.viewRichiesteMagazzino.STATO_RICHIESTA.ACQUISITA
-                cmd.Parameters("@Stato").Value = StatoAttivita.viewRichiesteMagazzino.STATO_RICHIESTA.NUOVA
-                cmd.ExecuteScalar()
-
-                cmd.Parameters("@NuovoStato").Value = StatoAttivita.viewRichiesteMagazzino.STATO_RICHIESTA.CANCELLATAACQUISITA
-                cmd.Parameters("@Stato").Value = StatoAttivita.viewRichiesteMagazzino.STATO_RICHIESTA.CANCELLATA
-                cmd.ExecuteScalar()
+                For Each objRec In grdEsporta.GetRows
+                    If CInt(objRec.Cells("Stato").Value) = StatoAttivita.viewRichiesteMagazzino.STATO_RICHIESTA.CANCELLATA Then
+                        cmd.Parameters("@NuovoStato").Value = StatoAttivita.viewRichiesteMagazzino.STATO_RICHIESTA.CANCELLATAACQUISITA
+                        cmd.Parameters("@Stato").Value = StatoAttivita.viewRichiesteMagazzino.STATO_RICHIESTA.CANCELLATA
+                    Else
+                        cmd.Parameters("@NuovoStato").Value = StatoAttivita.viewRichiesteMagazzino.STATO_RICHIESTA.ACQUISITA
+                        cmd.Parameters("@Stato").Value = StatoAttivita.viewRichiesteMagazzino.STATO_RICHIESTA.NUOVA
+                    End If
+                    cmd.Parameters("@ID").Value = CInt(objRec.Cells("ID").Value)
+                    cmd.ExecuteScalar()
+                Next
 
             End Using
 

@@ -280,6 +280,8 @@ Public Class MagazzinoTests
                 Richieste("Esporta")
                 Dim v = DirectCast(f.objCurrentView.myView, viewRichiesteMagazzino)
                 Assert.Equal({a & "0", a & "2"}, Codici(v.grdEsporta, "CodArt", a))
+                ' A request made after the list was loaded is not in the files, and stays to export.
+                Richiesta(cnn, a & "3", 0, Now)
                 ' The save dialog gets the file name, then the message is answered.
                 ConRisposte(Sub() v.btnAcquisisci.PerformClick(),
                             Sub(w)
@@ -298,8 +300,8 @@ Public Class MagazzinoTests
                 Dim testo = IO.File.ReadAllText(Path.Combine(cartella, "Richieste.txt"))
                 Assert.Contains(a & "0;" & Format(2.5D, "0.0") & ";", testo)
                 Assert.DoesNotContain(a & "2", testo)
-                Assert.Equal(New Dictionary(Of String, Integer) From {{a & "0", 1}, {a & "2", 3}}, Stati(cnn, a))
-                Assert.Empty(Codici(v.grdEsporta, "CodArt", a))
+                Assert.Equal(New Dictionary(Of String, Integer) From {{a & "0", 1}, {a & "2", 3}, {a & "3", 0}}, Stati(cnn, a))
+                Assert.Equal({a & "3"}, Codici(v.grdEsporta, "CodArt", a))
             Finally
                 If f IsNot Nothing Then f.Close()
                 Esegui(cnn, "DELETE FROM RichiesteMag WHERE CodArt LIKE @p0", a & "%")
