@@ -37,6 +37,9 @@ Public Class viewStatistica
                 ' The default range ends now and starts MesiStatistica months earlier.
                 ccDataIni.Value = Now.AddMonths(-1 * fendalia.common.CFGManager.MesiStatistica)
                 ccDataFine.Value = Now
+                ' Built after the layout is bound, because it needs the Lavorabile column of the
+                ' root table.
+                fcLavorabile = New GridEXFilterCondition(gridStatistica.RootTable.Columns("Lavorabile"), ConditionOperator.Equal, "True")
                 ' Set before SelectPanel so that any SelectedPanelChanged raised from here on
                 ' loads the data.
                 init = True
@@ -48,9 +51,6 @@ Public Class viewStatistica
                 caricaDesvar()
                 ' Must run only once, since each call adds another copy of every format condition.
                 ColoraGriglie()
-                ' Built after the layout is bound, because it needs the Lavorabile column of the
-                ' root table.
-                fcLavorabile = New GridEXFilterCondition(gridStatistica.RootTable.Columns("Lavorabile"), ConditionOperator.Equal, "True")
             End If
         Catch ex As Exception
             ' The log entry carries the machine name and application version, so errors can be
@@ -270,7 +270,7 @@ Public Class viewStatistica
     ''' </summary>
     Private Function esporta(ByVal nomefile As String, Optional ByVal conDettaglio As Boolean = False) As Boolean
         Try
-            Dim s As New SaveFileDialog()
+            Using s As New SaveFileDialog()
             s.FileName = nomefile
             s.InitialDirectory = fendalia.common.CFGManager.PathExportStatistica
             s.DefaultExt = "*.xls"
@@ -281,11 +281,11 @@ Public Class viewStatistica
                 esporta = False
             Else
                 Cursor.Current = Cursors.WaitCursor
-                Dim stream As New System.IO.FileStream(s.FileName, System.IO.FileMode.Create)
+                Using stream As New System.IO.FileStream(s.FileName, System.IO.FileMode.Create)
                 Me.Refresh()
                 GridEXExporter1.IncludeChildTables = conDettaglio
                 GridEXExporter1.Export(stream)
-                stream.Dispose()
+                End Using
                 ' The dialog can change the process working directory, so it is set back to the
                 ' application folder.
                 ChDir(My.Application.Info.DirectoryPath)
@@ -296,7 +296,7 @@ Public Class viewStatistica
                 esporta = True
                 Cursor.Current = Cursors.Default
             End If
-            s.Dispose()
+            End Using
         Catch ex As Exception
             esporta = False
             frmMsgBox.MostraMessaggio("Errore nell'Esportazione:" & vbCrLf & ex.Message, frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
