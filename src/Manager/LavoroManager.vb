@@ -265,10 +265,11 @@ Public Class LavoroManager
                     ' The new ID comes from ContatoreManager on a second connection that is not
                     ' part of TransactionSerializable. Rolling back the save therefore does not
                     ' undo whatever the counter recorded on cnn2, so job IDs can have gaps.
-                    Dim cnn2 As New SqlClient.SqlConnection(My.Settings.cnnDbSQL)
-                    cnn2.Open()
-                    lavoro.ID = ContatoreManager.getInstance.getLngContatore(cnn2, "Lavoro")
-                    cnn2.Close()
+                    Using cnn2 As New SqlClient.SqlConnection(My.Settings.cnnDbSQL)
+                        cnn2.Open()
+                        lavoro.ID = ContatoreManager.getInstance.getLngContatore(cnn2, "Lavoro")
+                        cnn2.Close()
+                    End Using
                     cmdNuovoLavoro.Parameters("@IDLavoro").Value = lavoro.ID
                     cmdNuovoLavoro.Parameters("@IDCliente").Value = lavoro.CodiceCliente.Trim
                     cmdNuovoLavoro.Parameters("@RagioneSocialeCliente").Value = lavoro.RagioneSocialeCliente
@@ -364,12 +365,13 @@ Public Class LavoroManager
                     Else
                         cmdNuovaAttivita.Transaction = TransactionSerializable
                         cmdNuovaAttivita.Connection = cnn
-                        Dim cnn2 As New SqlClient.SqlConnection(My.Settings.cnnDbSQL)
-                        cnn2.Open()
-                        ' The counter value is narrowed to Integer, matching the Int parameter, so
-                        ' an ID above Integer.MaxValue overflows here.
-                        IDAttivita = CInt(ContatoreManager.getInstance.getLngContatore(cnn2, "Attivita"))
-                        cnn2.Close()
+                        Using cnn2 As New SqlClient.SqlConnection(My.Settings.cnnDbSQL)
+                            cnn2.Open()
+                            ' The counter value is narrowed to Integer, matching the Int parameter, so
+                            ' an ID above Integer.MaxValue overflows here.
+                            IDAttivita = CInt(ContatoreManager.getInstance.getLngContatore(cnn2, "Attivita"))
+                            cnn2.Close()
+                        End Using
                         cmdNuovaAttivita.Parameters("@IDAttivita").Value = IDAttivita
                         cmdNuovaAttivita.Parameters("@IDLavoro").Value = lavoro.ID
                         cmdNuovaAttivita.Parameters("@Codice").Value = a.Attivita.Codice
@@ -1341,10 +1343,11 @@ Public Class LavoroManager
         Dim SerialTran As SqlTransaction = Nothing
         Try
 
-            Dim nConn As New SqlClient.SqlConnection(My.Settings.cnnDbSQL)
-            nConn.Open()
-            newID = CInt(ContatoreManager.getInstance.getLngContatore(nConn, "Attivita"))
-            nConn.Close()
+            Using nConn As New SqlClient.SqlConnection(My.Settings.cnnDbSQL)
+                nConn.Open()
+                newID = CInt(ContatoreManager.getInstance.getLngContatore(nConn, "Attivita"))
+                nConn.Close()
+            End Using
 
             Using cnn As SqlConnection = SQLDatabase.getNewOpenConnection
                 SerialTran = cnn.BeginTransaction(IsolationLevel.ReadCommitted)
