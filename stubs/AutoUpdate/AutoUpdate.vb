@@ -1,4 +1,4 @@
-' Stand-in for the in-house AutoUpdate library, written from the program's calls (frmMain.2.vb, frmImpostazioni.vb):
+' Stand-in for the in-house AutoUpdate library, written from the program's calls (frmMain.RibbonEAvvio.vb, frmImpostazioni.vb):
 ' AutoUpdate(...) looks for a newer build of the calling program in a folder (the remote path), copies that folder
 ' into the program's folder and answers True; else False. The ping address is tried first when given.
 Imports System.Reflection
