@@ -142,7 +142,7 @@ Namespace Janus.Windows.GridEX
         MultipleSelection
     End Enum
 
-    ' SortOrder sits in a module: viewLavori.3.vb imports both Janus.Windows.GridEX and
+    ' SortOrder sits in a module: viewLavori.Caricamento.vb imports both Janus.Windows.GridEX and
     ' System.Data.SqlClient and writes SortOrder.Ascending. A type straight in this namespace
     ' would make that name ambiguous; a module's nested type is found only after the namespaces'
     ' own types, so there the SqlClient enum wins (same numbers as this one), while
