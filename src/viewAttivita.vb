@@ -372,12 +372,10 @@ Public Class viewAttivita
     End Sub
 
     Private Sub chkDisabilitata_CheckedChanged(sender As Object, e As EventArgs) Handles chkDisabilitata.CheckedChanged
-        If abilitaModifiche Then
-            gridAttivita.SetValue("Disabilitata", chkDisabilitata.Checked)
-        End If
         If Not abilitaModifiche Then Exit Sub
-        ' This runs only when abilitaModifiche is True; the up-down's
-        ' ValueChanged then writes 99, or the 1-based row position, into the row's Sequenza.
+        gridAttivita.SetValue("Disabilitata", chkDisabilitata.Checked)
+        ' The up-down's ValueChanged then writes 99, or the 1-based row position, into the row's
+        ' Sequenza.
         If chkDisabilitata.Checked Then
             SequenzaUpDown.Value = 99
         Else
