@@ -16,7 +16,7 @@ Public Class viewArticoliCliente
     ' modifiche alle articoli
     Private articoliconBarcode As New List(Of articoloXLS)
 
-    ' contiene le anagrafiche presenti nel file XLS
+    ' contiene le righe non salvate: quelle del file XLS e quelle aggiunte a mano
     Private articoliXLS As New List(Of articoloXLS)
 
     Private barcode As String
@@ -361,6 +361,7 @@ Public Class viewArticoliCliente
                             Dim artc As articoloXLS = New articoloXLS(clientesel, comboArticolo.Text, edDescrizione.Text, barcode)
                             If Not articoliconBarcode.Exists(AddressOf cercaArticoloXLS) Then
                                 articoliconBarcode.Add(artc)
+                                articoliXLS.Add(artc)
                             End If
                         Next
                         impostaStatoArticoliXLS()
@@ -375,6 +376,7 @@ Public Class viewArticoliCliente
                         Dim artc As articoloXLS = New articoloXLS(clientesel, comboArticolo.Text, edDescrizione.Text, barcode)
                         If Not articoliconBarcode.Exists(AddressOf cercaArticoloXLS) Then
                             articoliconBarcode.Add(artc)
+                            articoliXLS.Add(artc)
                         Else
                             frmMsgBox.MostraMessaggio("Etichetta '" & barcode & "' già presente.", frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
                         End If
@@ -384,6 +386,7 @@ Public Class viewArticoliCliente
                         Dim artc As articoloXLS = New articoloXLS(clientesel, comboArticolo.Text, edDescrizione.Text, barcode)
                         If Not articoliconBarcode.Exists(AddressOf cercaArticoloXLS) Then
                             articoliconBarcode.Add(artc)
+                            articoliXLS.Add(artc)
                         Else
                             frmMsgBox.MostraMessaggio("Etichetta '" & barcode & "' già presente.", frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
                         End If
@@ -397,6 +400,7 @@ Public Class viewArticoliCliente
                 Dim artc As articoloXLS = New articoloXLS(clientesel, comboArticolo.Text, edDescrizione.Text, barcode)
                 If Not articoliconBarcode.Exists(AddressOf cercaArticoloXLS) Then
                     articoliconBarcode.Add(artc)
+                    articoliXLS.Add(artc)
                 Else
                     frmMsgBox.MostraMessaggio("Etichetta '" & barcode & "' già presente.", frmMsgBox.tipoFinestra.Ok, frmMsgBox.defaultposition.Si)
                 End If
@@ -503,9 +507,8 @@ Public Class viewArticoliCliente
     End Sub
 
     ''' <summary>
-    ''' A reload rebuilds the list from the database. Rows added by hand exist only in the old list
-    ''' and are dropped. With resettaModifiche False the imported rows are added back; with True
-    ''' they are discarded.
+    ''' A reload rebuilds the list from the database. With resettaModifiche False the unsaved rows,
+    ''' imported or added by hand, are added back; with True they are discarded.
     ''' </summary>
     Public Sub caricaEtichette(Optional ByVal resettaModifiche As Boolean = True)
         Me.ArticoliconBarcodeTableAdapter.Fill(ArticoliCF.ArticoliconBarcode)

@@ -252,7 +252,7 @@ Public Class viewArticoliClienteTests
 
     ''' <summary>
     ''' A saved barcode leaves the database after confirmation; an imported one only the grid (it is
-    ''' the list's last row, which the grid then leaves).
+    ''' the list's last row, which the grid then leaves). One added by hand and not saved stays.
     ''' </summary>
     <Fact>
     Public Sub EliminaBarcode()
@@ -261,6 +261,9 @@ Public Class viewArticoliClienteTests
                 Articolo(cnn, 0, "A1", "Uno", "Z1", "Z2")
                 Dim v = Vista()
                 Importa("A1;Uno;Z9")
+                Scegli(v, 0)
+                v.edBarcode.Text = "Z5"
+                v.btnAggiungi.PerformClick()
                 Dim messaggi As New List(Of String)
                 For Each b In {"Z1", "Z9"}
                     ConRisposte(Sub() CliccaCella(v.gridArticoli, Riga(v.gridArticoli, "Barcode", b), ""),
@@ -271,7 +274,7 @@ Public Class viewArticoliClienteTests
                 Next
                 Assert.Equal({"Sei sicuro di voler eliminare il barcode 'Z1' per l'articolo 'A1'?"}, messaggi)
                 Assert.Equal("Z2", Barcodes(cnn, id))
-                Assert.Equal({"A1 Z2"}, Righe(v))
+                Assert.Equal({"A1 Z2", "A1 Z5"}, Righe(v))
             Finally
                 Pulisci(cnn)
             End Try
