@@ -232,9 +232,9 @@ Public Class viewArticoliCliente
         Dim campi() As String
         Dim riga As String
         If IO.File.Exists(filename) Then
-            With New IO.StreamReader(filename)
-                Do While .Peek <> -1
-                    riga = .ReadLine
+            Using lettore As New IO.StreamReader(filename)
+                Do While lettore.Peek <> -1
+                    riga = lettore.ReadLine
                     ' Without a customer, a line is customer;code;description;barcode and needs
                     ' the first two fields. With a customer, it is code;description;barcode. A
                     ' line with too few fields throws, and since rows are added only after the
@@ -250,7 +250,7 @@ Public Class viewArticoliCliente
                         End If
                     End If
                 Loop
-            End With
+            End Using
         End If
         ' Imported rows are also kept in articoliXLS so that caricaEtichette(False) can put them
         ' back after a reload.
