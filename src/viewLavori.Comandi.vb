@@ -659,6 +659,7 @@ Partial Public Class viewLavori
     End Sub
 
     Private Sub gridLavori_KeyDown(sender As Object, e As KeyEventArgs) Handles gridLavori.KeyDown
+        If gridLavori.GetRow Is Nothing Then Exit Sub
 
         'con Invio su data o ora di consegna aggiorno la data di consegna
         If e.KeyCode = Keys.Enter AndAlso (gridLavori.GetRow.RowType = Janus.Windows.GridEX.RowType.Record AndAlso _

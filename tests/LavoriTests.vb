@@ -225,7 +225,7 @@ Public Class LavoriTests
         End Using
     End Sub
 
-    ''' <summary>The delivery hour picked in the list, then the date typed: both saved to the job.</summary>
+    ''' <summary>The delivery hour picked in the list, then the date typed: both saved to the job; Enter in a list left empty by a filter does nothing.</summary>
     <Fact>
     Public Sub DataEOraDiConsegnaNellaGriglia()
         Using cnn = Connessione()
@@ -247,6 +247,15 @@ Public Class LavoriTests
                 Assert.Equal(giorno.AddHours(15), consegna())
                 ScriviCella(v.gridLavori, v.gridLavori.GetRow(), "Consegna", giorno.AddDays(1).ToShortDateString())
                 Assert.Equal(giorno.AddDays(1).AddHours(15), consegna())
+                ConRisposte(Sub() Clicca(Principale.Ribbon1, "Filtra"),
+                            Sub(w)
+                                Dim f = DirectCast(w, frmFiltraLavori)
+                                f.gridAttivita.UnCheckAllRecords()
+                                Riga(f.gridAttivita, "Codice", C).CheckState = RowCheckState.Checked
+                                Premi(f, "OK")
+                            End Sub)
+                Assert.Null(v.gridLavori.GetRow())
+                Tasto(v.gridLavori, Keys.Enter)
             Finally
                 Chiudi()
                 Pulisci(cnn)
