@@ -34,7 +34,7 @@ Public Class viewReparti
                                             ))
         ' This command reads defAttivita. It is paired with da_attivita, so the activity list
         ' fills AttivitaBindingSource.
-        Dim cmd_reparto As New SqlCommand(("" + "SELECT ROW_NUMBER() OVER(ORDER BY Sequenza) AS ID, Codice, Reparto, Descrizione, ISNULL(Disabilitata,0) AS Disabilitata, InProduzione, Note, " + _
+        Dim cmd_reparto As New SqlCommand(("" + "SELECT ROW_NUMBER() OVER(ORDER BY Sequenza) AS ID, Codice, Reparto, Descrizione, ProponiSempre, ISNULL(Disabilitata,0) AS Disabilitata, InProduzione, Note, " + _
                                             " UserIns, DataIns, UserMod, DataMod" + _
                                             " FROM defAttivita" + _
                                             " ORDER BY Sequenza" _

@@ -130,7 +130,7 @@ Public Class GestioneTests
                                     End If
                                 End Sub)
                     Assert.Contains(v.gridReparto.GetRows(), Function(r) CStr(r.Cells("Codice").Value) = reparto)
-                    Esegui(cnn, "INSERT INTO defAttivita (Codice, Reparto, Descrizione, Sequenza, Disabilitata) VALUES (@p0, @p1, 'Attività', 1, 0)", att, reparto)
+                    Esegui(cnn, "INSERT INTO defAttivita (Codice, Reparto, Descrizione, Sequenza, ProponiSempre, Disabilitata) VALUES (@p0, @p1, 'Attività', 1, 1, 0)", att, reparto)
                     Esegui(cnn, "INSERT INTO Muda (ID, Data, Reparto) VALUES (@p0, GETDATE(), @p1)", muda, reparto)
                     Dim seleziona = Sub(codice As String) v.gridReparto.Row = v.gridReparto.GetRows().Single(Function(r) CStr(r.Cells("Codice").Value) = codice).Position
                     Dim messaggi As New List(Of String)
@@ -160,9 +160,10 @@ Public Class GestioneTests
                     Assert.Equal(nuovo, Valore(cnn, "SELECT Reparto FROM Muda WHERE ID = @p0", muda))
                     Assert.Equal(0, CInt(Valore(cnn, "SELECT COUNT(*) FROM defReparto WHERE Codice = @p0", reparto)))
 
-                    ' Listed with its activities; put first in the grid, all are numbered again from 1 and saved.
+                    ' Listed with its activities and their own flag; put first in the grid, all are numbered again from 1 and saved.
                     seleziona(nuovo)
                     Assert.Equal({att}, v.gridAttivita.GetRows().Select(Function(r) CStr(r.Cells("Codice").Value)).ToArray())
+                    Assert.Equal(True, v.gridAttivita.GetRow().Cells("ProponiSempre").Value)
                     Scrivi(v.gridReparto, v.gridReparto.Row, "Seq.", "0")
                     ConRisposte(Sub() Clicca(f.Ribbon1, "Salva"), rispondi)
                     Assert.Equal(1, CInt(Valore(cnn, "SELECT Sequenza FROM defReparto WHERE Codice = @p0", nuovo)))
